@@ -1,0 +1,107 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FrmPhoneReferralEdit
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmPhoneReferralEdit))
+        Me.UltraGroupBox1 = New Infragistics.Win.Misc.UltraGroupBox
+        Me.UltraLabel2 = New Infragistics.Win.Misc.UltraLabel
+        Me.btnSaveExit = New Infragistics.Win.Misc.UltraButton
+        Me.btnExit = New Infragistics.Win.Misc.UltraButton
+        Me.txtReferral = New Infragistics.Win.UltraWinEditors.UltraTextEditor
+        CType(Me.UltraGroupBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.UltraGroupBox1.SuspendLayout()
+        CType(Me.txtReferral, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'UltraGroupBox1
+        '
+        Me.UltraGroupBox1.Controls.Add(Me.UltraLabel2)
+        Me.UltraGroupBox1.Controls.Add(Me.btnSaveExit)
+        Me.UltraGroupBox1.Controls.Add(Me.btnExit)
+        Me.UltraGroupBox1.Controls.Add(Me.txtReferral)
+        Me.UltraGroupBox1.Location = New System.Drawing.Point(12, 12)
+        Me.UltraGroupBox1.Name = "UltraGroupBox1"
+        Me.UltraGroupBox1.Size = New System.Drawing.Size(429, 124)
+        Me.UltraGroupBox1.TabIndex = 1
+        Me.UltraGroupBox1.Text = "Referral"
+        '
+        'UltraLabel2
+        '
+        Me.UltraLabel2.Location = New System.Drawing.Point(20, 36)
+        Me.UltraLabel2.Name = "UltraLabel2"
+        Me.UltraLabel2.Size = New System.Drawing.Size(59, 23)
+        Me.UltraLabel2.TabIndex = 11
+        Me.UltraLabel2.Text = "Value :"
+        '
+        'btnSaveExit
+        '
+        Me.btnSaveExit.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.btnSaveExit.Location = New System.Drawing.Point(252, 59)
+        Me.btnSaveExit.Name = "btnSaveExit"
+        Me.btnSaveExit.Size = New System.Drawing.Size(75, 40)
+        Me.btnSaveExit.TabIndex = 9
+        Me.btnSaveExit.Text = "Save/Exit"
+        '
+        'btnExit
+        '
+        Me.btnExit.Location = New System.Drawing.Point(333, 59)
+        Me.btnExit.Name = "btnExit"
+        Me.btnExit.Size = New System.Drawing.Size(75, 40)
+        Me.btnExit.TabIndex = 10
+        Me.btnExit.Text = "Exit"
+        '
+        'txtReferral
+        '
+        Me.txtReferral.Location = New System.Drawing.Point(96, 32)
+        Me.txtReferral.MaxLength = 100
+        Me.txtReferral.Name = "txtReferral"
+        Me.txtReferral.Size = New System.Drawing.Size(312, 21)
+        Me.txtReferral.TabIndex = 8
+        '
+        'FrmPhoneReferralEdit
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(453, 153)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.UltraGroupBox1)
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Name = "FrmPhoneReferralEdit"
+        Me.Padding = New System.Windows.Forms.Padding(5)
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.Text = "Call Referral"
+        CType(Me.UltraGroupBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.UltraGroupBox1.ResumeLayout(False)
+        Me.UltraGroupBox1.PerformLayout()
+        CType(Me.txtReferral, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents UltraGroupBox1 As Infragistics.Win.Misc.UltraGroupBox
+    Friend WithEvents UltraLabel2 As Infragistics.Win.Misc.UltraLabel
+    Friend WithEvents btnSaveExit As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents btnExit As Infragistics.Win.Misc.UltraButton
+    Friend WithEvents txtReferral As Infragistics.Win.UltraWinEditors.UltraTextEditor
+End Class

@@ -32,6 +32,7 @@ Module ApplicationVariables
     Public gJobUpdate As Boolean
     Public gJobType As String
     Public gConstructionCodeID As Integer
+    Public gStrDatabaseName As String
 
     ' Current User
     Private objCurrenUser As PhoneMonitoringBO.xUsers

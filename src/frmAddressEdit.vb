@@ -201,7 +201,7 @@ Public Class frmAddressEdit
         cmbStates.DisplayLayout.Bands(0).Columns(1).Width = 250
     End Sub
 
-    Private Sub btnState_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnState.LostFocus
+    Private Sub cmbStates_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbStates.LostFocus
         Dim strIDX As Integer
 
         If Not String.IsNullOrEmpty(cmbStates.Text) Then

@@ -206,12 +206,12 @@ Public Class frmContactEdit
         Dim isValid As Boolean = True
         Dim ds As New DataSet
         Try
-            ds = clsDatabaseFunctions.GetCompanyByCodeName(txtCode.Text, "")
+            ds = clsDatabaseFunctions.GetContactsByCodeName(txtCode.Text, "", "")
             If ds.Tables(0).Rows.Count > 0 Then
                 If strCode.Equals(txtCode.Text.Trim) = True Then
                     Return True
                 Else
-                    MessageBox.Show("Duplicate Company Code! Try again!", "Insert/Update Company", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    MessageBox.Show("Duplicate Contact Code! Try again!", "Insert/Update Contact", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     txtCode.Select()
                     Return False
                 End If
@@ -301,7 +301,7 @@ Public Class frmContactEdit
     End Sub
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' Cleared before the add dialog opens. The grid is then reloaded for gContactID.
-        ApplicationVariables.gAttachmentForiegnID = 0
+        ApplicationVariables.gAttachmentID = 0
         Dim frm As New frmAttachmentEdit()
         frm.ShowDialog()
         PopulateDataGrid(ApplicationVariables.gContactID)

@@ -132,8 +132,8 @@ Public Class frmDatabaseConnection
                 clsAppconfigSettings.WriteSetting("ConnectionString", strConnectionString)
 
                 ' Setting DialogResult closes a dialog shown with ShowDialog, and the caller
-                ' receives Retry.
-                Me.DialogResult = Windows.Forms.DialogResult.Retry
+                ' receives Cancel: the new connection string takes effect after a restart.
+                Me.DialogResult = Windows.Forms.DialogResult.Cancel
             End If
         Catch ex As Exception
             MessageBox.Show("frmDatabaseConnection (btnSave_Click) - " & ex.Message)

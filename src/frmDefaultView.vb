@@ -28,7 +28,7 @@ Public Class frmDefaultView
 	End Sub
 
 	Private Sub PopulateDG(ByVal strKey As String)
-		Dim ds As DataSet = clsDatabaseFunctions.DefaultGetDataset("")
+		Dim ds As DataSet = clsDatabaseFunctions.DefaultGetDataset(strKey)
 		dg.DataSource = ds
 		dg.DataBind()
 		gridNav.MyGrid = dg
@@ -111,4 +111,7 @@ Public Class frmDefaultView
 
 	End Sub
 #End Region
+	Private Sub btnSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click
+		Call PopulateDG(txtDefault.Text)
+	End Sub
 End Class

@@ -139,6 +139,7 @@ Public Class frmQuickAddCustomer
 
         objCoType = clsDatabaseFunctions.GetCompanyType(cmbCoType.Text)
         If IsNothing(objCoType) Then
+            blnIsValid = False
             cmbCoType.Appearance.BackColor = Color.Red
         Else
             cmbCoType.Appearance.BackColor = Color.White

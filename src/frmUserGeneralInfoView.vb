@@ -67,6 +67,8 @@ Public Class frmUserGeneralInfoView
     Private Function SaveUserInfo() As Boolean
         Dim result As Boolean = True
         If ValidateInputData() Then
+            ' The alert timer and this form read the loop time from the application settings.
+            ClsAppData.DesktopAlertLoopTime = CDbl(txtDesktopAlertLooptime.Text)
             Dim userinfo As UserInfo = GetCurrentUserInfo()
             If userinfo Is Nothing Then
                 userinfo = New UserInfo ' insert

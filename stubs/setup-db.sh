@@ -16,10 +16,14 @@ asp() { su postgres -c "psql -v ON_ERROR_STOP=1 -qAt $*"; }
 [ "${1:-}" = "--fresh" ] && asp "-c 'DROP DATABASE IF EXISTS \"$db\"'"
 [ -n "$(asp "-c \"SELECT 1 FROM pg_roles WHERE rolname='$user'\"")" ] ||
   asp "-c \"CREATE ROLE \\\"$user\\\" LOGIN SUPERUSER PASSWORD '$pass'\""
+# stubs/sqlserver.sql goes into template1 too, so that every database created later has it.
+su postgres -c "psql -v ON_ERROR_STOP=1 -q -d template1" < "$here/sqlserver.sql"
+fresh=
 if [ -z "$(asp "-c \"SELECT 1 FROM pg_database WHERE datname='$db'\"")" ]; then
   asp "-c 'CREATE DATABASE \"$db\" OWNER \"$user\"'"
-  for f in "$here/sqlserver.sql" "$top/src/Database/NetAdvantage.sql"; do
-    [ -f "$f" ] && PGPASSWORD="$pass" psql -v ON_ERROR_STOP=1 -q -h 127.0.0.1 -U "$user" -d "$db" -f "$f"
-  done
+  fresh=1
 fi
+sql() { PGPASSWORD="$pass" psql -v ON_ERROR_STOP=1 -q -h 127.0.0.1 -U "$user" -d "$db" -f "$1"; }
+sql "$here/sqlserver.sql"
+if [ -n "$fresh" ] && [ -f "$top/src/Database/NetAdvantage.sql" ]; then sql "$top/src/Database/NetAdvantage.sql"; fi
 echo "PostgreSQL ready: database $db, role $user"

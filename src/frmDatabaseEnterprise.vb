@@ -39,7 +39,7 @@ Public Class frmDatabaseEnterprise
             ' combo stays empty and the form still opens.
             Dim app As New SQLDMO.Application
             Dim nlst As SQLDMO.NameList = app.ListAvailableSQLServers
-            For i As Integer = 1 To nlst.Count - 1
+            For i As Integer = 1 To nlst.Count
                 Try
                     cmbServerNames.Items.Add(nlst.Item(i).ToString)
                     ' Lets the form repaint while names are added.
@@ -266,7 +266,7 @@ Public Class frmDatabaseEnterprise
 
             System.Threading.Thread.Sleep(5000)
 
-            For i As Integer = 1 To nlst.Count - 1
+            For i As Integer = 1 To nlst.Count
                 Try
                     cmbServerNames.Items.Add(nlst.Item(i).ToString)
                     System.Windows.Forms.Application.DoEvents()

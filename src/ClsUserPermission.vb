@@ -1,0 +1,47 @@
+''' <summary>
+''' The rights of one privilege, by the PrivilegeID that mdlStartUp seeds: 1 Administrator,
+''' 2 General User, 3 Guest User. Any other privilege has no rights.
+''' </summary>
+Public Class ClsUserPermission
+
+    Public Enum PermissionType
+        Read
+        Write
+        Delete
+    End Enum
+
+    Public Enum Section
+        Administrations
+        Contacts
+        Messages
+        PhoneMonitoring
+        MyAccount
+        Maintenance
+        Reports
+        Settings
+    End Enum
+
+    Private m_intPrivilegeID As Integer
+
+    Public Sub New(ByVal privilegeID As Integer)
+        m_intPrivilegeID = privilegeID
+    End Sub
+
+    Public Function HasAccess(ByVal permission As PermissionType, ByVal area As Section) As Boolean
+        Select Case m_intPrivilegeID
+            Case 1
+                ' Administrator: everything
+                Return True
+            Case 2
+                ' General User: everything but administration and maintenance
+                Return area <> Section.Administrations AndAlso area <> Section.Maintenance
+            Case 3
+                ' Guest User: reads calls, messages and the own account only
+                Return permission = PermissionType.Read AndAlso _
+                    (area = Section.PhoneMonitoring OrElse area = Section.Messages OrElse area = Section.MyAccount)
+            Case Else
+                Return False
+        End Select
+    End Function
+
+End Class

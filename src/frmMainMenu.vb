@@ -405,11 +405,12 @@ Public Class frmMainMenu
     End Sub
 
     ''' <summary>
-    ''' The child is given an MDI parent and then placed in the right-hand panel, so it shows beside
-    ''' the side menu. Its own title is always replaced.
+    ''' The child is made a non-top-level form and then placed in the right-hand panel, so it shows
+    ''' beside the side menu (Mono refuses a panel as the parent of a form with an MDI parent). Its
+    ''' own title is always replaced.
     ''' </summary>
     Private Sub ShowChildForm(ByVal frmChild As Form)
-        frmChild.MdiParent = Me
+        frmChild.TopLevel = False
         frmChild.Parent = SplitContainer1.Panel2
         frmChild.Text = "Window"
         frmChild.Show()

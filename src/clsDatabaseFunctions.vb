@@ -930,7 +930,7 @@ Public Class clsDatabaseFunctions
     ''' </summary>
     Public Shared Function RunCreateScriptsForSingleEnterprise(ByRef strErr As String, ByVal strConnectionString As String) As Boolean
         Try
-            Dim strScript As String = File.ReadAllText(Path.Combine(Application.StartupPath, "Database", "NetAdvantage.sql"))
+            Dim strScript As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database", "NetAdvantage.sql"))
             SQLHelper.ExecuteNonQuery(strConnectionString, CommandType.Text, strScript, Nothing)
             Return True
         Catch ex As Exception

@@ -1,0 +1,30 @@
+Imports NetAdvantage
+
+Public Class LoginTests
+
+    Public Sub New()
+        Db.Fresh()
+    End Sub
+
+    <Fact>
+    Public Sub LoginRefusesEmptyNameAndWrongPasswordThenAcceptsTheFirstUser()
+        Ui.Run(Sub()
+                   gResult = -1
+                   Dim f As New frmLogin(True)
+                   f.Show()
+                   f.txtUserName.Text = ""
+                   f.btnOK.PerformClick()
+                   Assert.Equal("Please enter your user name.", Ui.Messages.Last())
+                   f.txtUserName.Text = "admin"
+                   f.txtPassword.Text = "wrong"
+                   f.btnOK.PerformClick()
+                   Assert.Equal("The user name or password is incorrect.", Ui.Messages.Last())
+                   Assert.True(gResult <= 0)
+                   f.txtPassword.Text = "admin"
+                   f.btnOK.PerformClick()
+                   Assert.True(gResult > 0)
+                   Assert.Equal("admin", CurrentUser.UserName)
+               End Sub)
+    End Sub
+
+End Class

@@ -13,7 +13,7 @@ ver=$(ls /usr/lib/postgresql | sort -n | tail -n1)
 pg_ctlcluster "$ver" main start 2>/dev/null || true
 for i in $(seq 1 30); do su postgres -c "psql -qAtc 'select 1'" >/dev/null 2>&1 && break; sleep 1; done
 asp() { su postgres -c "psql -v ON_ERROR_STOP=1 -qAt $*"; }
-[ "${1:-}" = "--fresh" ] && asp "-c 'DROP DATABASE IF EXISTS \"$db\"'"
+[ "${1:-}" = "--fresh" ] && asp "-c 'DROP DATABASE IF EXISTS \"$db\" WITH (FORCE)'"
 [ -n "$(asp "-c \"SELECT 1 FROM pg_roles WHERE rolname='$user'\"")" ] ||
   asp "-c \"CREATE ROLE \\\"$user\\\" LOGIN SUPERUSER PASSWORD '$pass'\""
 # stubs/sqlserver.sql goes into template1 too, so that every database created later has it.

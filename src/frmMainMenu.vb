@@ -411,6 +411,7 @@ Public Class frmMainMenu
     ''' </summary>
     Private Sub ShowChildForm(ByVal frmChild As Form)
         frmChild.TopLevel = False
+        frmChild.StartPosition = FormStartPosition.Manual
         frmChild.Parent = SplitContainer1.Panel2
         frmChild.Text = "Window"
         frmChild.Show()

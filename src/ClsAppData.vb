@@ -100,6 +100,13 @@ Public Class ClsAppData
 
             'refresh section to apply changes
             ConfigurationManager.RefreshSection("appSettings")
+            ' Mono's RefreshSection does nothing: its cached configuration is dropped instead, so
+            ' that the next read loads the saved file.
+            Dim fldSystem As Reflection.FieldInfo = GetType(ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+            If fldSystem IsNot Nothing AndAlso fldSystem.GetValue(Nothing) IsNot Nothing Then
+                Dim fldCache As Reflection.FieldInfo = fldSystem.GetValue(Nothing).GetType.GetField("cfg", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                If fldCache IsNot Nothing Then fldCache.SetValue(fldSystem.GetValue(Nothing), Nothing)
+            End If
 
             'Read Value
             Dim strCurrentValue As String = ConfigurationManager.AppSettings(strKeyName)

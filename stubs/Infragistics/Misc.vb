@@ -79,12 +79,6 @@ Namespace Infragistics.Win.Misc
                 Add(b)
             Next
         End Sub
-
-        Default Public Overloads ReadOnly Property Item(ByVal key As String) As UltraDesktopAlertButton
-            Get
-                Return Me.FirstOrDefault(Function(b) b.Key = key)
-            End Get
-        End Property
     End Class
 
     Public Class AlertButtonClickedEventArgs
@@ -124,15 +118,11 @@ Namespace Infragistics.Win.Misc
 
     ''' <summary>One shown alert; Close may be called more than once.</summary>
     Public Class UltraDesktopAlertWindowInfo
-        Friend Sub New(ByVal window As System.Windows.Forms.Form, ByVal caption As String, ByVal text As String)
+        Friend Sub New(ByVal window As System.Windows.Forms.Form)
             DesktopAlertWindow = window
-            Me.Caption = caption
-            Me.Text = text
         End Sub
 
         Public ReadOnly Property DesktopAlertWindow As System.Windows.Forms.Form
-        Public ReadOnly Property Caption As String
-        Public ReadOnly Property Text As String
 
         Public Sub Close()
             If Not DesktopAlertWindow.IsDisposed Then DesktopAlertWindow.Close()
@@ -174,7 +164,7 @@ Namespace Infragistics.Win.Misc
 
         Public Function Show(ByVal caption As String, ByVal text As String) As UltraDesktopAlertWindowInfo
             Dim window As New AlertWindow
-            Dim info As New UltraDesktopAlertWindowInfo(window, caption, text)
+            Dim info As New UltraDesktopAlertWindowInfo(window)
             window.Controls.Add(New Label With {.Text = caption, .Font = New Font(SystemFonts.DefaultFont, FontStyle.Bold), .Location = New Point(8, 6), .AutoSize = True})
             Dim link As New LinkLabel With {.Text = text, .Location = New Point(8, 32), .Size = New Size(230, 36)}
             AddHandler link.LinkClicked, Sub() RaiseEvent DesktopAlertLinkClicked(Me, New DesktopAlertLinkClickedEventArgs(info))

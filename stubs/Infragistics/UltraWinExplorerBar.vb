@@ -74,10 +74,6 @@ Namespace Infragistics.Win.UltraWinExplorerBar
             End Get
         End Property
 
-        Public Function Exists(ByVal key As String) As Boolean
-            Return _list.Any(Function(x) _keyOf(x) = key)
-        End Function
-
         Public Function Add(ByVal value As T) As T
             _list.Add(value)
             _added(value)
@@ -89,10 +85,6 @@ Namespace Infragistics.Win.UltraWinExplorerBar
                 Add(v)
             Next
         End Sub
-
-        Public Function IndexOf(ByVal value As T) As Integer
-            Return _list.IndexOf(value)
-        End Function
 
         Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
             Return _list.GetEnumerator()

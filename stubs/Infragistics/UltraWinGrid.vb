@@ -73,12 +73,6 @@ Namespace Infragistics.Win.UltraWinGrid
 
     Public Class InitializeLayoutEventArgs
         Inherits EventArgs
-
-        Public Sub New(ByVal layout As UltraGridLayout)
-            Me.Layout = layout
-        End Sub
-
-        Public ReadOnly Property Layout As UltraGridLayout
     End Class
 
     Public Class DoubleClickRowEventArgs
@@ -168,8 +162,13 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' </summary>
         Friend Sub Bind(ByVal dataSource As Object)
             Dim list As IList = ResolveList(dataSource)
-            Dim props As PropertyDescriptorCollection = Nothing
-            If list IsNot Nothing Then props = ListBindingHelper.GetListItemProperties(list)
+            Dim props As List(Of PropertyDescriptor) = Nothing
+            If list IsNot Nothing Then
+                props = ListBindingHelper.GetListItemProperties(list).Cast(Of PropertyDescriptor).ToList()
+                ' A table's relations would be child bands: only its columns are kept.
+                Dim view = TryCast(list, DataView)
+                If view IsNot Nothing Then props = props.Where(Function(p) view.Table.Columns.Contains(p.Name)).ToList()
+            End If
             Bands(0).Columns.Bind(props)
             Rows.Bind(Me, list)
         End Sub
@@ -371,7 +370,7 @@ Namespace Infragistics.Win.UltraWinGrid
             Return col
         End Function
 
-        Public Function IndexOf(ByVal column As UltraGridColumn) As Integer
+        Friend Function IndexOf(ByVal column As UltraGridColumn) As Integer
             Return _columns.IndexOf(column)
         End Function
 
@@ -384,12 +383,12 @@ Namespace Infragistics.Win.UltraWinGrid
         End Function
 
         ''' <summary>A column per field; the existing columns stay when the fields are the same.</summary>
-        Friend Sub Bind(ByVal props As PropertyDescriptorCollection)
+        Friend Sub Bind(ByVal props As List(Of PropertyDescriptor))
             If props Is Nothing Then
                 _columns.Clear()
                 Return
             End If
-            Dim names = props.Cast(Of PropertyDescriptor).Select(Function(p) p.Name).ToList()
+            Dim names = props.Select(Function(p) p.Name).ToList()
             Dim boundNames = _columns.Where(Function(c) c.IsBound).Select(Function(c) c.Key).ToList()
             If Not names.SequenceEqual(boundNames) Then
                 _columns.Clear()
@@ -424,12 +423,6 @@ Namespace Infragistics.Win.UltraWinGrid
 
         Public ReadOnly Property Key As String
         Public ReadOnly Property Header As UltraGridColumnHeader
-
-        Public ReadOnly Property Band As UltraGridBand
-            Get
-                Return _owner.Band
-            End Get
-        End Property
 
         Public ReadOnly Property Index As Integer
             Get
@@ -522,12 +515,6 @@ Namespace Infragistics.Win.UltraWinGrid
             _column = column
         End Sub
 
-        Public ReadOnly Property Column As UltraGridColumn
-            Get
-                Return _column
-            End Get
-        End Property
-
         ''' <summary>The header text; the column key until set.</summary>
         Public Property Caption As String
             Get
@@ -602,7 +589,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
         End Property
 
-        Public ReadOnly Property Band As UltraGridBand
+        Friend ReadOnly Property Band As UltraGridBand
             Get
                 Return _layout.Bands(0)
             End Get
@@ -850,11 +837,11 @@ Namespace Infragistics.Win.UltraWinGrid
                 DisplayLayout.Bind(_dataSource)
                 Selected.Rows.List.Clear()
                 _activeRow = If(Rows.Count > 0, Rows(0), Nothing)
-                If _dataSource IsNot Nothing Then RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(DisplayLayout))
+                If _dataSource IsNot Nothing Then RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs)
             Finally
                 _binding = False
+                RebuildDisplay()
             End Try
-            RebuildDisplay()
         End Sub
 
         ''' <summary>The current row; setting it (Nothing too) raises no events.</summary>
@@ -1179,12 +1166,12 @@ Namespace Infragistics.Win.UltraWinGrid
             _binding = True
             Try
                 DisplayLayout.Bind(_dataSource)
-                If _dataSource IsNot Nothing Then RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(DisplayLayout))
+                If _dataSource IsNot Nothing Then RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs)
             Finally
                 _binding = False
+                FillItems()
+                SelectRow(Nothing, False)
             End Try
-            FillItems()
-            SelectRow(Nothing, False)
         End Sub
 
         ''' <summary>ValueMember of the selected row; Nothing when none is selected.</summary>
@@ -1304,11 +1291,11 @@ Namespace Infragistics.Win.UltraWinGrid
 
         ''' <summary>List entries show the visible columns side by side.</summary>
         Protected Overrides Sub OnDrawItem(ByVal e As DrawItemEventArgs)
-            e.DrawBackground()
+            If (e.State And DrawItemState.Selected) <> 0 Then e.DrawBackground() Else e.Graphics.FillRectangle(SystemBrushes.Window, e.Bounds)
             If e.Index >= 0 AndAlso e.Index < Rows.Count Then
                 Dim row = Rows(e.Index)
                 Dim cols = VisibleColumns()
-                Dim fore = If((e.State And DrawItemState.Selected) <> 0, SystemColors.HighlightText, e.ForeColor)
+                Dim fore = If((e.State And DrawItemState.Selected) <> 0, SystemColors.HighlightText, SystemColors.WindowText)
                 If cols.Count = 0 OrElse (e.State And DrawItemState.ComboBoxEdit) <> 0 Then
                     TextRenderer.DrawText(e.Graphics, DisplayText(row), e.Font, e.Bounds, fore, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
                 Else

@@ -60,12 +60,6 @@ Namespace Infragistics.Win.UltraWinTabControl
             _owner = owner
         End Sub
 
-        Default Public Overloads ReadOnly Property Item(ByVal key As String) As UltraTab
-            Get
-                Return Me.First(Function(t) t.Key = key)
-            End Get
-        End Property
-
         Public Sub AddRange(ByVal tabs As UltraTab())
             For Each t In tabs
                 Add(t)

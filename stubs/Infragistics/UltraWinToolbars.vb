@@ -109,10 +109,6 @@ Namespace Infragistics.Win.UltraWinToolbars
             End Get
         End Property
 
-        Public Function Exists(ByVal key As String) As Boolean
-            Return _tools.Any(Function(x) x.Key = key)
-        End Function
-
         Public Function Add(ByVal tool As ToolBase) As ToolBase
             If _manager IsNot Nothing Then tool.Manager = _manager
             _tools.Add(tool)

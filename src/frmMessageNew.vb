@@ -19,8 +19,9 @@ Public Class frmMessageNew
             If clsDatabaseFunctions.InsertMessage(txtMessage.Text, DateTime.Now, ApplicationVariables.CurrentUser.UserID, CLng(cbxTo.Value), txtTitle.Text) = False Then
                 MsgBox("Send Message Failed.", MsgBoxStyle.Critical, "Error")
             Else
-                ' Closes only on success; a failed insert keeps the typed text.
-                Me.Dispose()
+                ' Closes only on success; a failed insert keeps the typed text. Close, not Dispose:
+                ' under Mono a modal dialog disposed in its own handler leaves its owner disabled.
+                Me.Close()
             End If
         End If
     End Sub

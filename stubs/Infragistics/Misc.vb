@@ -1,4 +1,4 @@
-' Stand-in for Infragistics NetAdvantage, namespace Infragistics.Win.Misc: button, label and group box on the plain
+' Stand-in for the NetAdvantage controls, namespace Infragistics.Win.Misc: button, label and group box on the plain
 ' WinForms controls, and the desktop alert as a small pop-up window.
 Imports System.ComponentModel
 Imports Infragistics.Win

@@ -1,4 +1,4 @@
-' Stand-in for Infragistics NetAdvantage, namespace Infragistics.Win.UltraWinEditors: text, check, date and picture
+' Stand-in for the NetAdvantage controls, namespace Infragistics.Win.UltraWinEditors: text, check, date and picture
 ' editors on the plain WinForms controls.
 Imports System.ComponentModel
 Imports System.Globalization

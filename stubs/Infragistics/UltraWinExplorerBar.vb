@@ -1,4 +1,4 @@
-' Stand-in for Infragistics NetAdvantage, namespace Infragistics.Win.UltraWinExplorerBar: a panel of group headers
+' Stand-in for the NetAdvantage controls, namespace Infragistics.Win.UltraWinExplorerBar: a panel of group headers
 ' and clickable items, found by key, raising ItemClick.
 Imports System.ComponentModel
 Imports Infragistics.Win

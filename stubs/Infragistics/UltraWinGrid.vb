@@ -1,4 +1,4 @@
-' Stand-in for Infragistics NetAdvantage, namespace Infragistics.Win.UltraWinGrid: UltraGrid (on a DataGridView) and
+' Stand-in for the NetAdvantage controls, namespace Infragistics.Win.UltraWinGrid: UltraGrid (on a DataGridView) and
 ' UltraCombo (on a ComboBox), bound to a DataSet, DataTable or list of objects, with the layout members the forms use.
 Imports System.ComponentModel
 Imports System.Drawing.Printing

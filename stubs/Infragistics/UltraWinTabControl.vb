@@ -1,4 +1,4 @@
-' Stand-in for Infragistics NetAdvantage, namespace Infragistics.Win.UltraWinTabControl: a panel with a row of tab
+' Stand-in for the NetAdvantage controls, namespace Infragistics.Win.UltraWinTabControl: a panel with a row of tab
 ' buttons that shows one page at a time.
 Imports System.ComponentModel
 

@@ -1,4 +1,4 @@
-' Stand-in for Infragistics NetAdvantage, namespace Infragistics.Win.UltraWinToolbars: a manager of keyed tools whose
+' Stand-in for the NetAdvantage controls, namespace Infragistics.Win.UltraWinToolbars: a manager of keyed tools whose
 ' pop-up menu tool shows as a context menu and raises the manager's ToolClick.
 Imports System.ComponentModel
 

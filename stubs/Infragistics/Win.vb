@@ -1,6 +1,5 @@
-' Stand-in for Infragistics NetAdvantage, namespace Infragistics.Win: the Appearance style bag and the shared enums.
+' Stand-in for the NetAdvantage controls, namespace Infragistics.Win: the Appearance style bag and the shared enums.
 ' Written from how the program's forms use them; see also the other files in this folder.
-Imports System.ComponentModel
 
 Namespace Infragistics.Win
 

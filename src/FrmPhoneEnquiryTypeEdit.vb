@@ -44,14 +44,14 @@ Public Class FrmPhoneEnquiryTypeEdit
             If lngEditedID > 0 Then
                 If clsDatabaseFunctions.CallEnquiryTypeUpdate(txtEnquiry.Text, lngEditedID) = False Then
                     MsgBox("Edit failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 End If
             Else
                 Dim id As Long = 0
 
                 If clsDatabaseFunctions.CallEnquiryTypeInsert(txtEnquiry.Text, id) = False Then
                     MsgBox("Save failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 Else
                     ' successful, new enquiry type added
                     If IsNothing(cmbEnquiryType) = False Then
@@ -69,6 +69,9 @@ Public Class FrmPhoneEnquiryTypeEdit
 
             ' The dialog closes even after a failed save.
             Me.Close()
+        Else
+            ' The button's OK already closes the form before this handler runs; an invalid entry keeps it open.
+            Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub
 

@@ -42,7 +42,7 @@ Public Class FrmPhonePriorityEdit
     End Sub
 
     ''' <summary>
-    ''' The button's DialogResult is OK. It is switched to Abort when a save fails, so the caller
+    ''' The button's DialogResult is OK. The form's is switched to Abort when a save fails, so the caller
     ''' sees the failure.
     ''' </summary>
     Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
@@ -54,13 +54,13 @@ Public Class FrmPhonePriorityEdit
             If lngEditedID > 0 Then
                 If clsDatabaseFunctions.CallPriorityUpdate(txtPriority.Text, lngEditedID) = False Then
                     MsgBox("Edit failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 End If
             Else
                 lngReturnID = 0
                 If clsDatabaseFunctions.CallPriorityInsert(txtPriority.Text, lngReturnID) = False Then
                     MsgBox("Save failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 Else
                     If Not IsNothing(cmbPriority) Then
                         ' The combo is rebound and set only when the insert returned a positive
@@ -75,6 +75,9 @@ Public Class FrmPhonePriorityEdit
             End If
 
             Me.Close()
+        Else
+            ' The button's OK already closes the form before this handler runs; an invalid entry keeps it open.
+            Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub
 

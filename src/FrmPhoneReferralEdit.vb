@@ -54,7 +54,7 @@ Public Class FrmPhoneReferralEdit
 
                 If clsDatabaseFunctions.CallReferralUpdate(txtReferral.Text, lngEditedID) = False Then
                     MsgBox("Edit failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 End If
 
             Else
@@ -63,7 +63,7 @@ Public Class FrmPhoneReferralEdit
                 lngID = 0
                 If clsDatabaseFunctions.CallReferralInsert(txtReferral.Text, lngID) = False Then
                     MsgBox("Save failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 Else
 
                     If Not IsNothing(cmbReferral) Then
@@ -81,6 +81,9 @@ Public Class FrmPhoneReferralEdit
             End If
 
             Me.Close()
+        Else
+            ' The button's OK already closes the form before this handler runs; an invalid entry keeps it open.
+            Me.DialogResult = Windows.Forms.DialogResult.None
 
         End If
 

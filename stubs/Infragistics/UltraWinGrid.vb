@@ -1161,8 +1161,9 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
 
-        ''' <summary>Reads the data source again; the selection is cleared.</summary>
+        ''' <summary>Reads the data source again; the selected value stays when a new row has it.</summary>
         Public Sub DataBind()
+            Dim keep As Object = If(_valueMember <> "", Value, Nothing)
             _binding = True
             Try
                 DisplayLayout.Bind(_dataSource)
@@ -1170,7 +1171,11 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _binding = False
                 FillItems()
-                SelectRow(Nothing, False)
+                ' A new row with the same value keeps it selected, without a ValueChanged.
+                Dim row As UltraGridRow = Nothing
+                If keep IsNot Nothing Then row = Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) ValuesEqual(FieldValue(r, _valueMember), keep))
+                If row IsNot Nothing Then _selectedRow = row
+                SelectRow(row, row IsNot Nothing)
             End Try
         End Sub
 

@@ -68,10 +68,9 @@ Public Class FrmPhoneEnquiryTypeEdit
             End If
 
             ' The dialog closes even after a failed save.
+            ' The form closes with OK unless the save failed (Abort); an empty value keeps it open.
+            If Me.DialogResult <> Windows.Forms.DialogResult.Abort Then Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
-        Else
-            ' The button's OK already closes the form before this handler runs; an invalid entry keeps it open.
-            Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub
 

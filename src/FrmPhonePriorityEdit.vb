@@ -42,8 +42,7 @@ Public Class FrmPhonePriorityEdit
     End Sub
 
     ''' <summary>
-    ''' The button's DialogResult is OK. The form's is switched to Abort when a save fails, so the caller
-    ''' sees the failure.
+    ''' The form closes with OK, or with Abort when a save fails, so the caller sees the failure.
     ''' </summary>
     Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
         Dim lngReturnID As Long
@@ -74,10 +73,9 @@ Public Class FrmPhonePriorityEdit
                 End If
             End If
 
+            ' The form closes with OK unless the save failed (Abort); an empty value keeps it open.
+            If Me.DialogResult <> Windows.Forms.DialogResult.Abort Then Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
-        Else
-            ' The button's OK already closes the form before this handler runs; an invalid entry keeps it open.
-            Me.DialogResult = Windows.Forms.DialogResult.None
         End If
     End Sub
 

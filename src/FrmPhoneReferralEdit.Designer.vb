@@ -55,7 +55,6 @@ Partial Class FrmPhoneReferralEdit
         '
         'btnSaveExit
         '
-        Me.btnSaveExit.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnSaveExit.Location = New System.Drawing.Point(252, 59)
         Me.btnSaveExit.Name = "btnSaveExit"
         Me.btnSaveExit.Size = New System.Drawing.Size(75, 40)

@@ -80,10 +80,9 @@ Public Class FrmPhoneReferralEdit
 
             End If
 
+            ' The form closes with OK unless the save failed (Abort); an empty value keeps it open.
+            If Me.DialogResult <> Windows.Forms.DialogResult.Abort Then Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
-        Else
-            ' The button's OK already closes the form before this handler runs; an invalid entry keeps it open.
-            Me.DialogResult = Windows.Forms.DialogResult.None
 
         End If
 

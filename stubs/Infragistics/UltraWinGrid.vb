@@ -803,6 +803,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _activeRow As UltraGridRow
         Private _quiet As Integer
         Private _binding As Boolean
+        Private _bindActive As Boolean ' the active row came from binding and was not yet announced
 
         Public Event InitializeLayout(ByVal sender As Object, ByVal e As InitializeLayoutEventArgs)
         Public Event AfterRowActivate As EventHandler
@@ -850,6 +851,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 DisplayLayout.Bind(_dataSource)
                 Selected.Rows.List.Clear()
                 _activeRow = If(Rows.Count > 0, Rows(0), Nothing)
+                _bindActive = _activeRow IsNot Nothing
                 If _dataSource IsNot Nothing Then RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs(DisplayLayout))
             Finally
                 _binding = False
@@ -864,6 +866,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
             Set(ByVal value As UltraGridRow)
                 _activeRow = value
+                _bindActive = False
                 Quietly(Sub() ShowActiveRow())
             End Set
         End Property
@@ -1005,10 +1008,20 @@ Namespace Infragistics.Win.UltraWinGrid
             If _quiet > 0 OrElse CurrentCell Is Nothing Then Return
             Dim row = RowAt(CurrentCell.RowIndex)
             If row Is Nothing Then Return
-            Dim changed = row IsNot _activeRow
+            Dim changed = row IsNot _activeRow OrElse _bindActive
             _activeRow = row
+            _bindActive = False
             If changed Then RaiseEvent AfterRowActivate(Me, EventArgs.Empty)
             RaiseEvent AfterCellActivate(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>A click on the row that binding made active activates it (its cell is current already).</summary>
+        Protected Overrides Sub OnCellMouseDown(ByVal e As DataGridViewCellMouseEventArgs)
+            MyBase.OnCellMouseDown(e)
+            If _bindActive AndAlso _quiet = 0 AndAlso RowAt(e.RowIndex) Is _activeRow Then
+                _bindActive = False
+                RaiseEvent AfterRowActivate(Me, EventArgs.Empty)
+            End If
         End Sub
 
         Protected Overrides Sub OnSelectionChanged(ByVal e As EventArgs)

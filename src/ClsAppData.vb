@@ -100,6 +100,9 @@ Public Class ClsAppData
 
             'refresh section to apply changes
             ConfigurationManager.RefreshSection("appSettings")
+            ' Mono's RefreshSection does nothing: drop its cached configuration so the next read loads the file.
+            Dim system As Object = GetType(ConfigurationManager).GetField("configSystem", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)?.GetValue(Nothing)
+            system?.GetType().GetField("cfg", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(system, Nothing)
 
             'Read Value
             Dim strCurrentValue As String = ConfigurationManager.AppSettings(strKeyName)

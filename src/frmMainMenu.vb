@@ -64,15 +64,14 @@ Public Class frmMainMenu
             'Set previous window state
             previousWindowState = IIf(Me.WindowState = System.Windows.Forms.FormWindowState.Minimized, System.Windows.Forms.FormWindowState.Normal, Me.WindowState)
 
-            ' A System.Timers.Timer needs a positive interval. With a zero or negative loop time
-            ' no timer is made and desktop alerts are never started.
-            If ClsAppData.DesktopAlertLoopTime > 0 Then
-                timerDesktopAlert = New Timers.Timer(ClsAppData.DesktopAlertLoopTime)
-                AddHandler timerDesktopAlert.Elapsed, New System.Timers.ElapsedEventHandler(AddressOf OnTimedDesktopAlert)
-                ' The timer is created stopped. Whether it starts depends on the user's alert
-                ' setting.
-                ToggleDesktopAlertThread()
-            End If
+            ' The timer is made even with a zero loop time, so that a loop time saved later in My
+            ' Account reaches it: ToggleDesktopAlertThread sets the interval (a zero one throws and
+            ' is logged) before it starts the timer.
+            timerDesktopAlert = New Timers.Timer
+            AddHandler timerDesktopAlert.Elapsed, New System.Timers.ElapsedEventHandler(AddressOf OnTimedDesktopAlert)
+            ' The timer is created stopped. Whether it starts depends on the user's alert
+            ' setting.
+            ToggleDesktopAlertThread()
             ' The call list is the view shown after login.
             frm = New frmPhoneCallList(Me)
             ShowChildForm(frm)

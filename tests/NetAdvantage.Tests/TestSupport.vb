@@ -71,6 +71,26 @@ Public Module Ui
         Return m.Invoke(If(TypeOf target Is Type, Nothing, target), args)
     End Function
 
+    ''' <summary>The next time a dialog of type T shows, fill runs on it and its Save/Exit button is clicked; a
+    ''' dialog that stays open is then closed. This runs after the timer's tick, so that message boxes are answered.</summary>
+    Public Sub SaveDialog(Of T As Form)(ByVal fill As Action(Of T))
+        OnShown(Of T)(Sub(f) f.BeginInvoke(New Action(Sub()
+                                                          fill(f)
+                                                          CType(f.Controls.Find("btnSaveExit", True)(0), Button).PerformClick()
+                                                          If f.Visible Then f.Close()
+                                                      End Sub)))
+    End Sub
+
+    ''' <summary>Clicks the shown explorer-bar item with that text, as a user does.</summary>
+    Public Sub ClickItem(ByVal bar As Control, ByVal text As String)
+        bar.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
+    End Sub
+
+    ''' <summary>The texts of one column of a grid's or combo's rows.</summary>
+    Public Function Column(ByVal rows As Infragistics.Win.UltraWinGrid.RowsCollection, ByVal index As Integer) As List(Of String)
+        Return rows.Cast(Of Infragistics.Win.UltraWinGrid.UltraGridRow)().Select(Function(r) CStr(r.Cells(index).Value)).ToList()
+    End Function
+
 End Module
 
 ''' <summary>A fresh test database (the ConnectionString of this project's App.config), made by the program's own

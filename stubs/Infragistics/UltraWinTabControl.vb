@@ -1,4 +1,4 @@
-' Stand-in for Infragistics NetAdvantage, namespace Infragistics.Win.UltraWinTabControl: a panel with a row of tab
+' Stand-in for the NetAdvantage controls, namespace Infragistics.Win.UltraWinTabControl: a panel with a row of tab
 ' buttons that shows one page at a time.
 Imports System.ComponentModel
 
@@ -59,12 +59,6 @@ Namespace Infragistics.Win.UltraWinTabControl
         Friend Sub New(ByVal owner As UltraTabControl)
             _owner = owner
         End Sub
-
-        Default Public Overloads ReadOnly Property Item(ByVal key As String) As UltraTab
-            Get
-                Return Me.First(Function(t) t.Key = key)
-            End Get
-        End Property
 
         Public Sub AddRange(ByVal tabs As UltraTab())
             For Each t In tabs

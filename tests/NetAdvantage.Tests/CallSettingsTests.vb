@@ -19,7 +19,9 @@ Public Class CallSettingsTests
         sue = CLng(Db.Scalar("SELECT UserID FROM xUsers WHERE UserName = 'sue'"))
     End Sub
 
+    ' The defaults and the login (gResult) go back to their start-up values for the other tests.
     Public Sub Dispose() Implements IDisposable.Dispose
+        gResult = 0
         ClsAppData.DefaultCompanyTradeAsLinkID = 0
         ClsAppData.DefaultReferToID = 0
         ClsAppData.DefaultEnquiryTypeID = 0

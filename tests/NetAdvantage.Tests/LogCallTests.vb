@@ -30,7 +30,9 @@ Public Class LogCallTests
         Directory.CreateDirectory(MailDir)
     End Sub
 
+    ' The defaults and the login (gResult) go back to their start-up values for the other tests.
     Public Sub Dispose() Implements IDisposable.Dispose
+        gResult = 0
         ClsAppData.DefaultCompanyTradeAsLinkID = 0
         ClsAppData.DefaultReferToID = 0
         ClsAppData.DefaultEnquiryTypeID = 0

@@ -1,4 +1,4 @@
-' Stand-in for Infragistics NetAdvantage, namespace Infragistics.Win.UltraWinToolbars: a manager of keyed tools whose
+' Stand-in for the NetAdvantage controls, namespace Infragistics.Win.UltraWinToolbars: a manager of keyed tools whose
 ' pop-up menu tool shows as a context menu and raises the manager's ToolClick.
 Imports System.ComponentModel
 
@@ -108,10 +108,6 @@ Namespace Infragistics.Win.UltraWinToolbars
                 Return _tools.Count
             End Get
         End Property
-
-        Public Function Exists(ByVal key As String) As Boolean
-            Return _tools.Any(Function(x) x.Key = key)
-        End Function
 
         Public Function Add(ByVal tool As ToolBase) As ToolBase
             If _manager IsNot Nothing Then tool.Manager = _manager

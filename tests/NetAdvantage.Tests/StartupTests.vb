@@ -47,25 +47,30 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub FirstStartSeedsEachLookupOnceAndTheNextStartConnectsWithoutTheDialog()
+    Public Sub FirstStartOnAnEmptyDatabaseSeedsEachLookupOnceAndTheNextStartAddsNoneWithoutTheDialog()
+        Dim c As New SqlConnectionStringBuilder(Db.Cnx), err As String = ""
+        Npgsql.NpgsqlConnection.ClearAllPools()
+        SQLHelper.ExecuteNonQuery(New SqlConnectionStringBuilder(Db.Cnx) With {.InitialCatalog = "master"}.ConnectionString, CommandType.Text, "DROP DATABASE netadvantage_test WITH (FORCE)", Nothing)
+        Assert.True(clsDatabaseFunctions.CreateDatabaseForEnterprise(err, c.DataSource, c.InitialCatalog, c.UserID, c.Password) AndAlso clsDatabaseFunctions.RunCreateScriptsForSingleEnterprise(err, Db.Cnx), err)
         Dim counts As String = "SELECT (SELECT COUNT(*) FROM xCompanyStatus) || ',' || (SELECT COUNT(*) FROM CallStatus) || ',' || (SELECT COUNT(*) FROM CallPriority) || ',' || " &
             "(SELECT COUNT(*) FROM CallReferral) || ',' || (SELECT COUNT(*) FROM CallEnquiryType) || ',' || (SELECT COUNT(*) FROM xAddressTypes) || ',' || " &
             "(SELECT COUNT(*) FROM xSalutation) || ',' || (SELECT COUNT(*) FROM xState) || ',' || (SELECT COUNT(*) FROM xDefaults)"
-        Assert.Equal("4,4,3,1,1,2,4,7,2", Db.Scalar(counts))
+        Assert.Equal("0,0,0,0,0,0,0,0,0", Db.Scalar(counts))
+        For start As Integer = 1 To 2
+            Dim dialogShown As Boolean = False
+            Ui.OnShown(Of frmDatabaseConnection)(Sub(f)
+                                                      dialogShown = True
+                                                      f.DialogResult = DialogResult.No
+                                                  End Sub)
+            Ui.OnShown(Of frmLogin)(Sub(f) f.btnCancel.PerformClick())
+            Ui.Run(Sub() Ui.Invoke(GetType(mdlStartUp), "Main"))
+            Assert.False(dialogShown)
+            Assert.Empty(Ui.Messages)
+            Assert.Equal("4,4,3,1,1,2,4,7,2", Db.Scalar(counts))
+        Next
         Assert.Equal("1 Default,2 Customer,3 Employee,4 Supplier,5 TradingAs", Db.Scalar("SELECT string_agg(CompanyTypeID || ' ' || CompanyTypeName, ',' ORDER BY CompanyTypeID) FROM xCompanyTypes"))
         Assert.Equal("1 Administrator,2 General User,3 Guest User", Db.Scalar("SELECT string_agg(PrivilegeID || ' ' || PrivilegeDescription, ',' ORDER BY PrivilegeID) FROM xPrivileges"))
         Assert.Equal("1 Aus Australia", Db.Scalar("SELECT string_agg(CountryID || ' ' || CountryCode || ' ' || CountryName, ',') FROM xCountry"))
-
-        Dim dialogShown As Boolean = False
-        Ui.OnShown(Of frmDatabaseConnection)(Sub(f)
-                                                  dialogShown = True
-                                                  f.DialogResult = DialogResult.No
-                                              End Sub)
-        Ui.OnShown(Of frmLogin)(Sub(f) f.btnCancel.PerformClick())
-        Ui.Run(Sub() Ui.Invoke(GetType(mdlStartUp), "Main"))
-        Assert.False(dialogShown)
-        Assert.Empty(Ui.Messages)
-        Assert.Equal("4,4,3,1,1,2,4,7,2", Db.Scalar(counts))
         ' Names compare case-insensitively, as on SQL Server.
         Assert.Equal("Unprocessed", clsDatabaseFunctions.GetCallStatus("UnProcessed").CallStatus)
     End Sub

@@ -231,20 +231,12 @@ Public Class frmDatabaseEnterprise
         strCon = "Data Source=" & strServerName & ";Initial Catalog=master" & _
                 ";Persist Security Info=True;User ID=" & strLoginName & ";Password=" & strPassword
 
-        Dim connection As SqlConnection = Nothing
-
         Try
-            connection = New SqlConnection(strCon)
-            connection.Open()
+            ' Through SQLHelper, as all data access: SqlConnection can't reach this machine's database server.
+            SQLHelper.ExecuteScalar(strCon, CommandType.Text, "SELECT 1", Nothing)
             MsgBox("Connection Successful")
         Catch ex As Exception
             MsgBox("Connection Failure")
-        Finally
-            ' Stays Nothing when the constructor throws, for example on a malformed connection
-            ' string.
-            If connection IsNot Nothing Then
-                connection.Close()
-            End If
         End Try
 
     End Sub

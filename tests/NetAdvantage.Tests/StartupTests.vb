@@ -83,7 +83,7 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub EnterpriseScreenCreatesADatabaseWithTheSchemaAndReportsAFailure()
+    Public Sub EnterpriseScreenTestsTheLoginCreatesADatabaseWithTheSchemaAndReportsAFailure()
         Dim original As String = File.ReadAllText(ExeConfig)
         Dim b As New SqlConnectionStringBuilder(Db.Cnx) With {.InitialCatalog = "master"}
         SQLHelper.ExecuteNonQuery(b.ConnectionString, CommandType.Text, "DROP DATABASE IF EXISTS netadvantage_test_ent WITH (FORCE)", Nothing)
@@ -94,11 +94,15 @@ Public Class StartupTests
                        f.cmbServerNames.SelectedIndex = 0
                        f.cmbDatabaseNames.Text = "netadvantage_test_ent"
                        f.txtLogin.Text = "netadvantage"
+                       f.txtPassword.Text = "wrong"
+                       f.btnTest.PerformClick()
                        f.txtPassword.Text = "netadvantage"
+                       f.btnTest.PerformClick()
                        f.btnCreate.PerformClick()
                        Assert.Equal(DialogResult.Yes, f.DialogResult)
                        f.btnCreate.PerformClick()
-                       Assert.StartsWith("Failed to create Database !", Ui.Messages.Single())
+                       Assert.Equal({"Connection Failure", "Connection Successful"}, Ui.Messages.Take(2))
+                       Assert.StartsWith("Failed to create Database !", Ui.Messages(2))
                    End Sub)
             Dim saved As String = Xml.Linq.XDocument.Load(ExeConfig).Descendants("add").First(Function(x) x.@key = "ConnectionString").@value
             Assert.Contains("Initial Catalog=netadvantage_test_ent", saved)

@@ -31,8 +31,7 @@ Public Class ReportTests
         Dim menu As New frmMainMenu
         menu.Show()
         menu.exMainMenu.SelectedGroup = menu.exMainMenu.Groups("Reports")
-        Dim text As String = menu.exMainMenu.Groups("Reports").Items(key).Text
-        menu.exMainMenu.Controls.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
+        Ui.ClickItem(menu.exMainMenu, menu.exMainMenu.Groups("Reports").Items(key).Text)
         Return menu.SplitContainer1.Panel2.Controls.OfType(Of T)().Single()
     End Function
 

@@ -57,6 +57,7 @@ Public Class StartupTests
             "(SELECT COUNT(*) FROM xSalutation) || ',' || (SELECT COUNT(*) FROM xState) || ',' || (SELECT COUNT(*) FROM xDefaults)"
         Assert.Equal("0,0,0,0,0,0,0,0,0", Db.Scalar(counts))
         For start As Integer = 1 To 2
+            gResult = 0 ' as at a program's start: not logged in
             Dim dialogShown As Boolean = False
             Ui.OnShown(Of frmDatabaseConnection)(Sub(f)
                                                       dialogShown = True

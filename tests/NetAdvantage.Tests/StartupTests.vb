@@ -47,25 +47,31 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub FirstStartSeedsEachLookupOnceAndTheNextStartConnectsWithoutTheDialog()
+    Public Sub FirstStartOnAnEmptyDatabaseSeedsEachLookupOnceAndTheNextStartAddsNoneWithoutTheDialog()
+        Dim c As New SqlConnectionStringBuilder(Db.Cnx), err As String = ""
+        Npgsql.NpgsqlConnection.ClearAllPools()
+        SQLHelper.ExecuteNonQuery(New SqlConnectionStringBuilder(Db.Cnx) With {.InitialCatalog = "master"}.ConnectionString, CommandType.Text, "DROP DATABASE netadvantage_test WITH (FORCE)", Nothing)
+        Assert.True(clsDatabaseFunctions.CreateDatabaseForEnterprise(err, c.DataSource, c.InitialCatalog, c.UserID, c.Password) AndAlso clsDatabaseFunctions.RunCreateScriptsForSingleEnterprise(err, Db.Cnx), err)
         Dim counts As String = "SELECT (SELECT COUNT(*) FROM xCompanyStatus) || ',' || (SELECT COUNT(*) FROM CallStatus) || ',' || (SELECT COUNT(*) FROM CallPriority) || ',' || " &
             "(SELECT COUNT(*) FROM CallReferral) || ',' || (SELECT COUNT(*) FROM CallEnquiryType) || ',' || (SELECT COUNT(*) FROM xAddressTypes) || ',' || " &
             "(SELECT COUNT(*) FROM xSalutation) || ',' || (SELECT COUNT(*) FROM xState) || ',' || (SELECT COUNT(*) FROM xDefaults)"
-        Assert.Equal("4,4,3,1,1,2,4,7,2", Db.Scalar(counts))
+        Assert.Equal("0,0,0,0,0,0,0,0,0", Db.Scalar(counts))
+        For start As Integer = 1 To 2
+            gResult = 0 ' as at a program's start: not logged in
+            Dim dialogShown As Boolean = False
+            Ui.OnShown(Of frmDatabaseConnection)(Sub(f)
+                                                      dialogShown = True
+                                                      f.DialogResult = DialogResult.No
+                                                  End Sub)
+            Ui.OnShown(Of frmLogin)(Sub(f) f.btnCancel.PerformClick())
+            Ui.Run(Sub() Ui.Invoke(GetType(mdlStartUp), "Main"))
+            Assert.False(dialogShown)
+            Assert.Empty(Ui.Messages)
+            Assert.Equal("4,4,3,1,1,2,4,7,2", Db.Scalar(counts))
+        Next
         Assert.Equal("1 Default,2 Customer,3 Employee,4 Supplier,5 TradingAs", Db.Scalar("SELECT string_agg(CompanyTypeID || ' ' || CompanyTypeName, ',' ORDER BY CompanyTypeID) FROM xCompanyTypes"))
         Assert.Equal("1 Administrator,2 General User,3 Guest User", Db.Scalar("SELECT string_agg(PrivilegeID || ' ' || PrivilegeDescription, ',' ORDER BY PrivilegeID) FROM xPrivileges"))
         Assert.Equal("1 Aus Australia", Db.Scalar("SELECT string_agg(CountryID || ' ' || CountryCode || ' ' || CountryName, ',') FROM xCountry"))
-
-        Dim dialogShown As Boolean = False
-        Ui.OnShown(Of frmDatabaseConnection)(Sub(f)
-                                                  dialogShown = True
-                                                  f.DialogResult = DialogResult.No
-                                              End Sub)
-        Ui.OnShown(Of frmLogin)(Sub(f) f.btnCancel.PerformClick())
-        Ui.Run(Sub() Ui.Invoke(GetType(mdlStartUp), "Main"))
-        Assert.False(dialogShown)
-        Assert.Empty(Ui.Messages)
-        Assert.Equal("4,4,3,1,1,2,4,7,2", Db.Scalar(counts))
         ' Names compare case-insensitively, as on SQL Server.
         Assert.Equal("Unprocessed", clsDatabaseFunctions.GetCallStatus("UnProcessed").CallStatus)
     End Sub
@@ -78,7 +84,7 @@ Public Class StartupTests
     End Sub
 
     <Fact>
-    Public Sub EnterpriseScreenCreatesADatabaseWithTheSchemaAndReportsAFailure()
+    Public Sub EnterpriseScreenTestsTheLoginCreatesADatabaseWithTheSchemaAndReportsAFailure()
         Dim original As String = File.ReadAllText(ExeConfig)
         Dim b As New SqlConnectionStringBuilder(Db.Cnx) With {.InitialCatalog = "master"}
         SQLHelper.ExecuteNonQuery(b.ConnectionString, CommandType.Text, "DROP DATABASE IF EXISTS netadvantage_test_ent WITH (FORCE)", Nothing)
@@ -89,11 +95,15 @@ Public Class StartupTests
                        f.cmbServerNames.SelectedIndex = 0
                        f.cmbDatabaseNames.Text = "netadvantage_test_ent"
                        f.txtLogin.Text = "netadvantage"
+                       f.txtPassword.Text = "wrong"
+                       f.btnTest.PerformClick()
                        f.txtPassword.Text = "netadvantage"
+                       f.btnTest.PerformClick()
                        f.btnCreate.PerformClick()
                        Assert.Equal(DialogResult.Yes, f.DialogResult)
                        f.btnCreate.PerformClick()
-                       Assert.StartsWith("Failed to create Database !", Ui.Messages.Single())
+                       Assert.Equal({"Connection Failure", "Connection Successful"}, Ui.Messages.Take(2))
+                       Assert.StartsWith("Failed to create Database !", Ui.Messages(2))
                    End Sub)
             Dim saved As String = Xml.Linq.XDocument.Load(ExeConfig).Descendants("add").First(Function(x) x.@key = "ConnectionString").@value
             Assert.Contains("Initial Catalog=netadvantage_test_ent", saved)

@@ -27,4 +27,24 @@ Public Class LoginTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub InactiveUserIsRefusedAndCancelAtStartEndsTheProgram()
+        clsDatabaseFunctions.UserInsert("old", "pw", False, 2, "Old", "User", "old@localhost")
+        Dim mainShown As Boolean
+        Ui.OnShown(Of frmLogin)(Sub(f) f.BeginInvoke(Sub()
+                                                         f.txtUserName.Text = "old"
+                                                         f.txtPassword.Text = "pw"
+                                                         f.btnOK.PerformClick()
+                                                         f.btnCancel.PerformClick()
+                                                     End Sub))
+        Ui.OnShown(Of frmMainMenu)(Sub(m)
+                                       mainShown = True
+                                       m.Dispose()
+                                   End Sub)
+        gResult = 0
+        Ui.Run(Sub() Ui.Invoke(GetType(mdlStartUp), "Main"))
+        Assert.Equal({"This user is not active."}, Ui.Messages)
+        Assert.False(mainShown)
+    End Sub
+
 End Class

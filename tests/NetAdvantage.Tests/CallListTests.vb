@@ -169,4 +169,32 @@ Public Class CallListTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PrintSearchResultsPreviewsAfterThePageSetup()
+        Dim pages As Integer = -1
+        Ui.OnShown(Of PrintPreviewDialog)(Sub(d)
+                                              ' The pages of the previewed document.
+                                              Dim pc As New Drawing.Printing.PreviewPrintController
+                                              d.Document.PrintController = pc
+                                              d.Document.Print()
+                                              pages = pc.GetPreviewPageInfo().Length
+                                              d.Close()
+                                          End Sub)
+        Ui.Run(Sub()
+                   Dim l = OpenCallList()
+                   ' The page setup (a dialog of the printing system) is answered with OK.
+                   Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+                   AddHandler t.Tick, Sub()
+                                          Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Text = "Page Setup" AndAlso x.Visible)
+                                          If f Is Nothing Then Exit Sub
+                                          t.Stop()
+                                          CType(f.AcceptButton, Button).PerformClick()
+                                      End Sub
+                   t.Start()
+                   Click(l, "Print Search Results")
+                   t.Dispose()
+               End Sub)
+        Assert.Equal(1, pages)
+    End Sub
+
 End Class

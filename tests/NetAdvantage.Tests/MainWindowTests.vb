@@ -129,7 +129,8 @@ Public Class MainWindowTests
         clsDatabaseFunctions.SaveCall(Now, 0, "Ring", 0, 1, 0, 0, 0, clsDatabaseFunctions.GetCallStatus("Unprocessed").CallStatusID, company, 0, "1", "", False, "", "", "", 1)
         Dim info = clsDatabaseFunctions.GetUserInfo(1)
         clsDatabaseFunctions.UserInfoUpdate(info.UserInfoEmail, False, 1, info.UserInfoID, info.UserInfoFirstName, "", True, 1)
-        ' The test config's DesktopAlertLoopTime is 1 (minute): the main window makes the alert timer as it loads.
+        ' Every minute, as My Account saves it.
+        ClsAppData.DesktopAlertLoopTime = 1
         Ui.Run(Sub()
                    Dim m = Open(1)
                    Dim alerts = Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name = "AlertWindow").ToList()
@@ -151,6 +152,7 @@ Public Class MainWindowTests
                    Assert.Empty(alerts())
                    Ui.Invoke(m, "toolbarManager_ToolClick", m.toolbarManager, New ToolClickEventArgs(m.toolbarManager.Tools("DisableAlert")))
                    Assert.False(clsDatabaseFunctions.GetUserInfo(1).UserInfoEnableDesktopAlert)
+                   ClsAppData.DesktopAlertLoopTime = 0
                End Sub)
     End Sub
 

@@ -63,7 +63,7 @@ Partial Class ucGridNavigation
         'ucGridNavigation
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Inherit
         Me.Controls.Add(Me.btnFirst)
         Me.Controls.Add(Me.btnPrevious)
         Me.Controls.Add(Me.btnNext)

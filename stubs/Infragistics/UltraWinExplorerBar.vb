@@ -317,11 +317,8 @@ Namespace Infragistics.Win.UltraWinExplorerBar
         Friend Sub Rebuild()
             If _initializing Then Return
             Dim old = Controls.Cast(Of Control).ToList()
+            Dim focused = old.FirstOrDefault(Function(c) c.Focused)
             SuspendLayout()
-            Controls.Clear()
-            For Each c In old
-                c.Dispose()
-            Next
             Dim visibleGroups = Groups.ToList().Where(Function(g) g.Visible).ToList()
             Dim shown = _selectedGroup
             If shown Is Nothing OrElse Not shown.Visible Then shown = visibleGroups.FirstOrDefault()
@@ -366,6 +363,16 @@ Namespace Infragistics.Win.UltraWinExplorerBar
                     Controls.Add(btn)
                     y += height
                 Next
+            Next
+            ' The focus passes to the new button of that text before the old ones go, so that no
+            ' other control of the form gets it (and raises its Enter).
+            If focused IsNot Nothing Then
+                Dim same = Controls.Cast(Of Control).Except(old).FirstOrDefault(Function(c) c.Text = focused.Text AndAlso c.Enabled)
+                If same IsNot Nothing Then same.Focus()
+            End If
+            For Each c In old
+                Controls.Remove(c)
+                c.Dispose()
             Next
             ResumeLayout()
         End Sub

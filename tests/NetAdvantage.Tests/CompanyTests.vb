@@ -1,0 +1,361 @@
+Imports System.IO
+Imports Infragistics.Win.UltraWinExplorerBar
+Imports Infragistics.Win.UltraWinGrid
+Imports NetAdvantage
+
+Public Class CompanyTests
+
+    Public Sub New()
+        Db.Fresh()
+        clsDatabaseFunctions.DepartmentInsert("SAL", "Sales", True)
+    End Sub
+
+    ''' <summary>Clicks an item of an explorer bar as the user does: its group's header, then the item's button.</summary>
+    Private Shared Sub Click(ByVal bar As UltraExplorerBar, ByVal group As String, ByVal item As String)
+        bar.Groups(group).Selected = True
+        Dim inGroup As Boolean = False
+        For Each b As Button In bar.Controls.OfType(Of Button)().ToList()
+            If b.Font.Bold Then
+                inGroup = (b.Text = bar.Groups(group).Text)
+            ElseIf inGroup AndAlso b.Text = item Then
+                b.PerformClick()
+                Return
+            End If
+        Next
+        Throw New InvalidOperationException("No item " & item & " in " & group)
+    End Sub
+
+    Private Shared Sub ItemClick(ByVal f As frmCompanyEdit, ByVal group As String, ByVal item As String)
+        Ui.Invoke(f, "UltraExplorerBar1_ItemClick", f.uebMainMenu, New ItemEventArgs(f.uebMainMenu.Groups(group).Items(item)))
+    End Sub
+
+    Private Shared Sub Code(ByVal f As frmCompanyEdit, ByVal strCode As String, ByVal strName As String)
+        f.txtCode.Text = strCode
+        f.txtName.Text = strName
+        Click(f.uebMainMenu, "Company", "Save")
+    End Sub
+
+    Private Shared Function Id(ByVal sql As String) As Integer
+        Return CInt(Db.Scalar(sql))
+    End Function
+
+    <Fact>
+    Public Sub CompanyViewShowsItsTypeInsertsSearchesAndMakesInactive()
+        Ui.Run(Sub()
+                   For Each t In {"Customers|Customer", "Suppliers|Supplier", "Employees|Employee"}
+                       gCompanyType = t.Split("|"c)(0)
+                       Dim v As New frmCompanyView(New Form)
+                       v.Show()
+                       Assert.Equal(t.Split("|"c)(1), v.cmbTypes.Text)
+                       Assert.False(v.UltraExplorerBar1.Groups("Company").Items("CompanySelect").Visible)
+                       v.Close()
+                   Next
+                   Dim f As New frmCompanyView(New Form)
+                   f.Show()
+                   Ui.OnShown(Of frmCompanyEdit)(Sub(e)
+                                                     Assert.False(e.cmbCoType.Enabled)
+                                                     Code(e, "BOLT", "Bolt Supplies")
+                                                     Click(e.uebMainMenu, "Company", "Exit")
+                                                 End Sub)
+                   Click(f.UltraExplorerBar1, "Company", "Insert")
+                   Assert.Equal("Bolt Supplies", f.dg.Rows(0).Cells(2).Value)
+                   Assert.Equal(3, Id("SELECT CompanyTypeID FROM xCompanies WHERE CompanyCode = 'BOLT'"))
+
+                   f.txtName.Text = "Nut"
+                   f.btnSearch.PerformClick()
+                   Assert.Equal(0, f.dg.Rows.Count)
+                   f.txtName.Text = "bolt"
+                   f.btnSearch.PerformClick()
+                   Assert.Equal(1, f.dg.Rows.Count)
+
+                   f.dg.ActiveRow = f.dg.Rows(0)
+                   Ui.OnShown(Of frmCompanyEdit)(Sub(e)
+                                                     Code(e, "BOLT", "Bolt Traders")
+                                                     e.Close()
+                                                 End Sub)
+                   Click(f.UltraExplorerBar1, "Company", "Update")
+                   Assert.Equal("Bolt Traders", f.dg.Rows(0).Cells(2).Value)
+                   f.dg.ActiveRow = f.dg.Rows(0)
+                   Ui.Answers.Enqueue(DialogResult.OK)
+                   Click(f.UltraExplorerBar1, "Company", "Delete")
+                   Assert.Equal(0, f.dg.Rows.Count)
+                   Assert.False(CBool(Db.Scalar("SELECT CompanyIsActive FROM xCompanies WHERE CompanyCode = 'BOLT'")))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CompanyViewSelectPutsTheCompanyIntoTheCallersCombo()
+        Dim intID As Integer
+        clsDatabaseFunctions.CompanyInsert("ACME", "Acme Pty", "", True, "", "Customer", "", intID)
+        Ui.Run(Sub()
+                   Dim caller As New Form
+                   Dim combo As New UltraCombo With {.DisplayMember = "CompanyName", .ValueMember = "CompanyID"}
+                   caller.Controls.Add(combo)
+                   caller.Show()
+                   combo.DataSource = clsDatabaseFunctions.GetAllCompanies()
+                   gCompanyType = "All"
+                   Ui.OnShown(Of frmCompanyView)(Sub(v)
+                                                     Assert.True(v.cmbTypes.Enabled)
+                                                     v.dg.ActiveRow = v.dg.Rows(0)
+                                                     Click(v.UltraExplorerBar1, "Company", "Select")
+                                                 End Sub)
+                   Dim f As New frmCompanyView(combo, caller)
+                   f.ShowDialog()
+                   Assert.Equal(intID, CInt(combo.Value))
+                   Assert.Equal("Acme Pty", combo.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CompanyEditAddsUpdatesAndDeletesAddressesContactsAndTradingAs()
+        Ui.Run(Sub()
+                   gCompanyID = 0
+                   gCompanyTypeID = 2
+                   Dim f As New frmCompanyEdit(frmCompanyEdit.FormMode.Create)
+                   f.Show()
+                   Code(f, "", "")
+                   Code(f, "ACME", "")
+                   Code(f, "ACME", "Acme Pty")
+                   Assert.Equal({"Company code can not be blank.", "Company name can not be blank."}, Ui.Messages)
+                   Dim intID As Integer = Id("SELECT CompanyID FROM xCompanies WHERE CompanyCode = 'ACME'")
+                   Assert.Equal(intID, gCompanyID)
+
+                   Ui.OnShown(Of frmAddressEdit)(Sub(a)
+                                                     a.cmbAddressTypes.Text = "Postal"
+                                                     a.txtLine1.Text = "1 Hay St"
+                                                     a.cmbSuburbs.Text = "Subiaco"
+                                                     Ui.Invoke(a.cmbSuburbs, "OnLostFocus", EventArgs.Empty)
+                                                     a.cmbPostcode.Text = "6008"
+                                                     Ui.Invoke(a.cmbPostcode, "OnLostFocus", EventArgs.Empty)
+                                                     a.btnSaveExit.PerformClick()
+                                                 End Sub)
+                   Click(f.uebMainMenu, "Addresses", "Insert")
+                   Assert.Equal("1 Hay St", f.dgAddresses.Rows(0).Cells(2).Value)
+                   f.dgAddresses.ActiveRow = f.dgAddresses.Rows(0)
+                   Ui.OnShown(Of frmAddressEdit)(Sub(a)
+                                                     Assert.Equal("Subiaco", a.cmbSuburbs.Text)
+                                                     a.txtLine1.Text = "2 Hay St"
+                                                     a.btnSaveExit.PerformClick()
+                                                 End Sub)
+                   Click(f.uebMainMenu, "Addresses", "Update")
+                   Assert.Equal("2 Hay St", f.dgAddresses.Rows(0).Cells(2).Value)
+
+                   Ui.OnShown(Of frmContactEdit)(Sub(c)
+                                                     c.cmbSalutation.Text = "Ms"
+                                                     c.txtCode.Text = "JC"
+                                                     c.txtFirstName.Text = "Jane"
+                                                     c.txtLastName.Text = "Citizen"
+                                                     c.cmbDepartment.Text = "Sales"
+                                                     c.btnSaveExit.PerformClick()
+                                                 End Sub)
+                   Click(f.uebMainMenu, "Contacts", "Insert")
+                   Assert.Equal("Jane", f.dgContacts.Rows(0).Cells(4).Value)
+                   f.dgContacts.ActiveRow = f.dgContacts.Rows(0)
+                   Ui.OnShown(Of frmContactEdit)(Sub(c)
+                                                     Assert.Equal("JC", c.txtCode.Text)
+                                                     c.txtFirstName.Text = "Janet"
+                                                     c.btnSaveExit.PerformClick()
+                                                 End Sub)
+                   Click(f.uebMainMenu, "Contacts", "Update")
+                   Assert.Equal("Janet", f.dgContacts.Rows(0).Cells(4).Value)
+
+                   Ui.OnShown(Of frmCompanyEdit)(Sub(t)
+                                                     Assert.Equal("TradingAs", t.cmbCoType.Text)
+                                                     Code(t, "ACMEW", "Acme Widgets")
+                                                     t.Close()
+                                                 End Sub)
+                   ' The trading-as dialog is a frmCompanyEdit too: this one hides, so that only the dialog answers.
+                   f.Hide()
+                   ItemClick(f, "TradingAs", "TradingAsInsert")
+                   Assert.Equal("Acme Widgets", f.dgTradingAs.Rows(0).Cells("CompanyName").Value)
+                   f.dgTradingAs.ActiveRow = f.dgTradingAs.Rows(0)
+                   Ui.OnShown(Of frmCompanyEdit)(Sub(t)
+                                                     Code(t, "ACMEW", "Acme Gadgets")
+                                                     t.Close()
+                                                 End Sub)
+                   ItemClick(f, "TradingAs", "TradingAsUpdate")
+                   f.Show()
+                   Assert.Equal("Acme Gadgets", f.dgTradingAs.Rows(0).Cells("CompanyName").Value)
+                   Assert.Equal("Acme Pty", Db.Scalar("SELECT CompanyName FROM xCompanies WHERE CompanyID = " & intID))
+
+                   f.dgAddresses.ActiveRow = f.dgAddresses.Rows(0)
+                   Click(f.uebMainMenu, "Addresses", "Delete")
+                   f.dgContacts.ActiveRow = f.dgContacts.Rows(0)
+                   Click(f.uebMainMenu, "Contacts", "Delete")
+                   f.dgTradingAs.ActiveRow = f.dgTradingAs.Rows(0)
+                   Click(f.uebMainMenu, "TradingAs", "Delete")
+                   Assert.Equal(0, f.dgAddresses.Rows.Count + f.dgContacts.Rows.Count + f.dgTradingAs.Rows.Count)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddressRefusesEmptyFieldsAndAddsTypedAndDialogLookups()
+        Dim intID As Integer
+        clsDatabaseFunctions.CompanyInsert("ACME", "Acme Pty", "", True, "", "Customer", "", intID)
+        Ui.Run(Sub()
+                   gCompanyID = intID
+                   gAddressID = 0
+                   Dim a As New frmAddressEdit(0)
+                   a.Show()
+                   Assert.Equal("W.A.", a.cmbStates.Text)
+                   Assert.Equal("Australia", a.cmbCountries.Text)
+                   a.btnSaveExit.PerformClick()
+                   Assert.True(a.lblErrorInfo.Visible)
+                   Assert.Equal(0, Id("SELECT COUNT(*) FROM xAddresses"))
+
+                   a.cmbAddressTypes.Text = "Physical"
+                   a.cmbSuburbs.Text = "Subiaco"
+                   Ui.Invoke(a.cmbSuburbs, "OnLostFocus", EventArgs.Empty)
+                   a.cmbStates.Text = ""
+                   a.cmbStates.Text = "Jervis Bay"
+                   Ui.Invoke(a.cmbStates, "OnLostFocus", EventArgs.Empty)
+                   Assert.Equal(1, Id("SELECT COUNT(*) FROM xState WHERE StateName = 'Jervis Bay'"))
+                   Assert.Equal("Jervis Bay", a.cmbStates.Text)
+                   Ui.OnShown(Of frmPostcodeEdit)(Sub(d)
+                                                      d.txtPostcode.Text = "2540"
+                                                      d.btnSaveExit.PerformClick()
+                                                  End Sub)
+                   a.btnPostcodes.PerformClick()
+                   Ui.OnShown(Of frmCountryEdit)(Sub(d)
+                                                     d.txtCountry.Text = "New Zealand"
+                                                     d.txtCode.Text = "NZ"
+                                                     d.btnSaveExit.PerformClick()
+                                                 End Sub)
+                   a.btnCountries.PerformClick()
+                   Ui.OnShown(Of frmSuburbEdit)(Sub(d)
+                                                    d.txtSuburb.Text = "Hyams Beach"
+                                                    d.btnSaveExit.PerformClick()
+                                                End Sub)
+                   a.btnSuburbs.PerformClick()
+                   Ui.OnShown(Of frmStateEdit)(Sub(d)
+                                                   d.txtState.Text = "N.S.W."
+                                                   d.btnSaveExit.PerformClick()
+                                               End Sub)
+                   a.btnState.PerformClick()
+                   a.btnSaveExit.PerformClick()
+                   Assert.Equal("Physical|Hyams Beach|2540|N.S.W.|New Zealand", Db.Scalar("SELECT t.AddressTypeName || '|' || s.SuburbName || '|' || p.PostcodeNumber || '|' || " & _
+                       "st.StateName || '|' || c.CountryName FROM xAddresses a JOIN xAddressTypes t ON t.AddressTypeID = a.AddressTypeID JOIN xSuburb s ON s.SuburbID = a.SuburbID " & _
+                       "JOIN xPostcode p ON p.PostcodeID = a.PostcodeID JOIN xState st ON st.StateID = a.StateID JOIN xCountry c ON c.CountryID = a.CountryID WHERE a.CompanyID = " & intID))
+                   Assert.Equal(1, Id("SELECT COUNT(*) FROM xState WHERE StateName = 'N.S.W.'"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ContactRefusesEmptyNameAndADuplicateCodeAndClearsItsPicture()
+        Dim intID As Integer
+        clsDatabaseFunctions.CompanyInsert("ACME", "Acme Pty", "", True, "", "Customer", "", intID)
+        Ui.Run(Sub()
+                   gCompanyID = intID
+                   For Each strCode In {"C1", "C2"}
+                       gContactID = 0
+                       gContactPicture = Nothing
+                       Dim f As New frmContactEdit(frmContactEdit.FormMode.Create)
+                       f.Show()
+                       Assert.False(f.UltraTabControl1.Tabs(1).Visible)
+                       f.cmbSalutation.Text = "Mr"
+                       f.cmbDepartment.Text = "Sales"
+                       f.txtCode.Text = strCode
+                       f.txtFirstName.Text = "John"
+                       f.btnSaveExit.PerformClick()
+                       Assert.True(f.lblErrorInfo.Visible)
+                       f.txtLastName.Text = strCode
+                       f.btnSaveExit.PerformClick()
+                       Assert.Equal("Contact Saved", f.lblMsg.Text)
+                       Assert.True(f.UltraTabControl1.Tabs(1).Visible)
+                       f.Close()
+                   Next
+                   Assert.Equal(2, Id("SELECT COUNT(*) FROM xContacts WHERE CompanyID = " & intID))
+
+                   gContactID = Id("SELECT ContactID FROM xContacts WHERE ContactCode = 'C2'")
+                   Dim e As New frmContactEdit(frmContactEdit.FormMode.Edit)
+                   e.Show()
+                   e.txtCode.Text = "C1"
+                   e.btnSaveExit.PerformClick()
+                   Assert.Equal("Duplicate Contact Code! Try again!", Ui.Messages.Last())
+                   Assert.Equal(1, Id("SELECT COUNT(*) FROM xContacts WHERE ContactCode = 'C1'"))
+
+                   Dbx("UPDATE xContacts SET ContactPicture = NULL WHERE ContactID = " & gContactID)
+                   e.UltraTabControl1.SelectedTab = e.UltraTabControl1.Tabs(2)
+                   e.btnClearPicture.PerformClick()
+                   Assert.NotNull(e.pbPicture.Image)
+                   Assert.Equal(New FileInfo("cross.jpg").Length,
+                                CLng(Db.Scalar("SELECT LENGTH(ContactPicture) FROM xContacts WHERE ContactID = " & gContactID)))
+               End Sub)
+    End Sub
+
+    Private Shared Sub Dbx(ByVal sql As String)
+        SQLHelper.ExecuteNonQuery(Db.Cnx, CommandType.Text, sql, Nothing)
+    End Sub
+
+    <Fact>
+    Public Sub ContactAttachmentsAreAddedUpdatedAndDeletedWithTheirFile()
+        Dim intID As Integer
+        clsDatabaseFunctions.CompanyInsert("ACME", "Acme Pty", "", True, "", "Customer", "", intID)
+        clsDatabaseFunctions.ContactInsert("JC", "", "Jane", "Citizen", "", "", "", "", "", "", "", True, 1, intID, 1, New Byte() {})
+        clsDatabaseFunctions.AttachmentTypeInsert("Letter")
+        Dim files = {Path.GetTempFileName(), Path.GetTempFileName()}
+        Ui.Run(Sub()
+                   gCompanyID = intID
+                   gContactID = Id("SELECT ContactID FROM xContacts")
+                   Dim f As New frmContactEdit(frmContactEdit.FormMode.Edit)
+                   f.Show()
+                   f.UltraTabControl1.SelectedTab = f.UltraTabControl1.Tabs(1)
+                   Ui.OnShown(Of frmAttachmentEdit)(Sub(a)
+                                                        a.btnSaveExit.PerformClick()
+                                                        Assert.True(a.lblErrorInfo.Visible)
+                                                        a.cmbAttachmentType.Text = "Letter"
+                                                        a.txtFileName.Text = files(0)
+                                                        a.btnSaveExit.PerformClick()
+                                                    End Sub)
+                   f.btnAdd.PerformClick()
+                   f.dgAttachments.ActiveRow = f.dgAttachments.Rows(0)
+                   Ui.OnShown(Of frmAttachmentEdit)(Sub(a)
+                                                        Assert.Equal(files(0), a.txtFileName.Text)
+                                                        a.txtFileName.Text = files(1)
+                                                        a.btnSaveExit.PerformClick()
+                                                    End Sub)
+                   f.btnUpdate.PerformClick()
+                   Ui.OnShown(Of frmAttachmentEdit)(Sub(a)
+                                                        Assert.Equal("", a.txtFileName.Text)
+                                                        a.cmbAttachmentType.Text = "Letter"
+                                                        a.txtFileName.Text = files(0)
+                                                        a.btnSaveExit.PerformClick()
+                                                    End Sub)
+                   f.btnAdd.PerformClick()
+                   Assert.Equal(2, Id("SELECT COUNT(*) FROM xAttachment WHERE AttachmentForeignID = " & gContactID))
+                   Assert.Equal(files.OrderBy(Function(x) x), f.dgAttachments.Rows.Cast(Of UltraGridRow)().Select(Function(r) CStr(r.Cells(1).Value)).OrderBy(Function(x) x))
+
+                   f.dgAttachments.ActiveRow = f.dgAttachments.Rows.Cast(Of UltraGridRow)().First(Function(r) CStr(r.Cells(1).Value) = files(1))
+                   f.btnDelete.PerformClick()
+                   Assert.False(File.Exists(files(1)))
+                   Assert.Equal(files(0), f.dgAttachments.Rows(0).Cells(1).Value)
+                   Assert.Equal(1, f.dgAttachments.Rows.Count)
+               End Sub)
+        File.Delete(files(0))
+    End Sub
+
+    <Fact>
+    Public Sub QuickAddRefusesAnUnknownTypeThenAddsTheCustomerAndContact()
+        Ui.Run(Sub()
+                   gContactID = 0
+                   Dim f As New frmQuickAddCustomer(New Form, "Bob's Shop")
+                   f.Show()
+                   f.cmbCoType.Text = "Wholesaler"
+                   f.txtCode.Text = "BOB"
+                   f.cmbSalutation.Text = "Mr"
+                   f.txtContactCode.Text = "BOB1"
+                   f.txtFirstName.Text = "Bob"
+                   f.txtLastName.Text = "Brown"
+                   f.cmbDepartment.Text = "Sales"
+                   f.btnSaveExit.PerformClick()
+                   Assert.Equal(DialogResult.None, f.DialogResult)
+                   Assert.Equal(0, Id("SELECT COUNT(*) FROM xCompanies"))
+                   f.cmbCoType.Text = "Customer"
+                   f.btnSaveExit.PerformClick()
+                   Assert.Equal(DialogResult.OK, f.DialogResult)
+                   Assert.Equal(gCompanyID, Id("SELECT c.CompanyID FROM xCompanies c JOIN xContacts k ON k.CompanyID = c.CompanyID " & _
+                                               "WHERE c.CompanyName = 'Bob''s Shop' AND c.CompanyTypeID = 2 AND k.ContactCode = 'BOB1'"))
+               End Sub)
+    End Sub
+
+End Class

@@ -10,19 +10,10 @@ Public Class CompanyTests
         clsDatabaseFunctions.DepartmentInsert("SAL", "Sales", True)
     End Sub
 
-    ''' <summary>Clicks an item of an explorer bar as the user does: its group's header, then the item's button.</summary>
+    ''' <summary>Clicks an item of an explorer bar as the user does: its group's header, then the item.</summary>
     Private Shared Sub Click(ByVal bar As UltraExplorerBar, ByVal group As String, ByVal item As String)
         bar.Groups(group).Selected = True
-        Dim inGroup As Boolean = False
-        For Each b As Button In bar.Controls.OfType(Of Button)().ToList()
-            If b.Font.Bold Then
-                inGroup = (b.Text = bar.Groups(group).Text)
-            ElseIf inGroup AndAlso b.Text = item Then
-                b.PerformClick()
-                Return
-            End If
-        Next
-        Throw New InvalidOperationException("No item " & item & " in " & group)
+        Ui.ClickItem(bar, item)
     End Sub
 
     Private Shared Sub ItemClick(ByVal f As frmCompanyEdit, ByVal group As String, ByVal item As String)
@@ -120,44 +111,35 @@ Public Class CompanyTests
                    Dim intID As Integer = Id("SELECT CompanyID FROM xCompanies WHERE CompanyCode = 'ACME'")
                    Assert.Equal(intID, gCompanyID)
 
-                   Ui.OnShown(Of frmAddressEdit)(Sub(a)
-                                                     a.cmbAddressTypes.Text = "Postal"
-                                                     a.txtLine1.Text = "1 Hay St"
-                                                     a.cmbSuburbs.Text = "Subiaco"
-                                                     Ui.Invoke(a.cmbSuburbs, "OnLostFocus", EventArgs.Empty)
-                                                     a.cmbPostcode.Text = "6008"
-                                                     Ui.Invoke(a.cmbPostcode, "OnLostFocus", EventArgs.Empty)
-                                                     a.btnSaveExit.PerformClick()
-                                                 End Sub)
+                   Ui.SaveDialog(Of frmAddressEdit)(Sub(a)
+                                                        a.cmbAddressTypes.Text = "Postal"
+                                                        a.txtLine1.Text = "1 Hay St"
+                                                        a.cmbSuburbs.Text = "Subiaco"
+                                                        Ui.Invoke(a.cmbSuburbs, "OnLostFocus", EventArgs.Empty)
+                                                        a.cmbPostcode.Text = "6008"
+                                                        Ui.Invoke(a.cmbPostcode, "OnLostFocus", EventArgs.Empty)
+                                                    End Sub)
                    Click(f.uebMainMenu, "Addresses", "Insert")
                    Assert.Equal("1 Hay St", f.dgAddresses.Rows(0).Cells(2).Value)
                    f.dgAddresses.ActiveRow = f.dgAddresses.Rows(0)
-                   Ui.OnShown(Of frmAddressEdit)(Sub(a)
-                                                     Assert.Equal("Subiaco", a.cmbSuburbs.Text)
-                                                     a.txtLine1.Text = "2 Hay St"
-                                                     a.btnSaveExit.PerformClick()
-                                                 End Sub)
+                   Ui.SaveDialog(Of frmAddressEdit)(Sub(a) a.txtLine1.Text = "2 Hay St")
                    Click(f.uebMainMenu, "Addresses", "Update")
-                   Assert.Equal("2 Hay St", f.dgAddresses.Rows(0).Cells(2).Value)
+                   Assert.Equal({"Postal", "2 Hay St", "", "Subiaco", "6008", "W.A.", "Australia"},
+                                Enumerable.Range(1, 7).Select(Function(i) CStr(f.dgAddresses.Rows(0).Cells(i).Value)))
 
-                   Ui.OnShown(Of frmContactEdit)(Sub(c)
-                                                     c.cmbSalutation.Text = "Ms"
-                                                     c.txtCode.Text = "JC"
-                                                     c.txtFirstName.Text = "Jane"
-                                                     c.txtLastName.Text = "Citizen"
-                                                     c.cmbDepartment.Text = "Sales"
-                                                     c.btnSaveExit.PerformClick()
-                                                 End Sub)
+                   Ui.SaveDialog(Of frmContactEdit)(Sub(c)
+                                                        c.cmbSalutation.Text = "Ms"
+                                                        c.txtCode.Text = "JC"
+                                                        c.txtFirstName.Text = "Jane"
+                                                        c.txtLastName.Text = "Citizen"
+                                                        c.cmbDepartment.Text = "Sales"
+                                                    End Sub)
                    Click(f.uebMainMenu, "Contacts", "Insert")
                    Assert.Equal("Jane", f.dgContacts.Rows(0).Cells(4).Value)
                    f.dgContacts.ActiveRow = f.dgContacts.Rows(0)
-                   Ui.OnShown(Of frmContactEdit)(Sub(c)
-                                                     Assert.Equal("JC", c.txtCode.Text)
-                                                     c.txtFirstName.Text = "Janet"
-                                                     c.btnSaveExit.PerformClick()
-                                                 End Sub)
+                   Ui.SaveDialog(Of frmContactEdit)(Sub(c) c.txtFirstName.Text = "Janet")
                    Click(f.uebMainMenu, "Contacts", "Update")
-                   Assert.Equal("Janet", f.dgContacts.Rows(0).Cells(4).Value)
+                   Assert.Equal({"JC", "Ms", "Janet", "Citizen"}, {1, 3, 4, 5}.Select(Function(i) CStr(f.dgContacts.Rows(0).Cells(i).Value)))
 
                    Ui.OnShown(Of frmCompanyEdit)(Sub(t)
                                                      Assert.Equal("TradingAs", t.cmbCoType.Text)
@@ -211,26 +193,19 @@ Public Class CompanyTests
                    Ui.Invoke(a.cmbStates, "OnLostFocus", EventArgs.Empty)
                    Assert.Equal(1, Id("SELECT COUNT(*) FROM xState WHERE StateName = 'Jervis Bay'"))
                    Assert.Equal("Jervis Bay", a.cmbStates.Text)
-                   Ui.OnShown(Of frmPostcodeEdit)(Sub(d)
-                                                      d.txtPostcode.Text = "2540"
-                                                      d.btnSaveExit.PerformClick()
-                                                  End Sub)
+                   Ui.SaveDialog(Of frmPostcodeEdit)(Sub(d) d.txtPostcode.Text = "2540")
                    a.btnPostcodes.PerformClick()
-                   Ui.OnShown(Of frmCountryEdit)(Sub(d)
-                                                     d.txtCountry.Text = "New Zealand"
-                                                     d.txtCode.Text = "NZ"
-                                                     d.btnSaveExit.PerformClick()
-                                                 End Sub)
+                   Ui.SaveDialog(Of frmCountryEdit)(Sub(d) d.txtCountry.Text = "New Zealand")
                    a.btnCountries.PerformClick()
-                   Ui.OnShown(Of frmSuburbEdit)(Sub(d)
-                                                    d.txtSuburb.Text = "Hyams Beach"
-                                                    d.btnSaveExit.PerformClick()
-                                                End Sub)
+                   Assert.Equal("Country code is empty.", Ui.Messages.Last())
+                   Ui.SaveDialog(Of frmCountryEdit)(Sub(d)
+                                                        d.txtCountry.Text = "New Zealand"
+                                                        d.txtCode.Text = "NZ"
+                                                    End Sub)
+                   a.btnCountries.PerformClick()
+                   Ui.SaveDialog(Of frmSuburbEdit)(Sub(d) d.txtSuburb.Text = "Hyams Beach")
                    a.btnSuburbs.PerformClick()
-                   Ui.OnShown(Of frmStateEdit)(Sub(d)
-                                                   d.txtState.Text = "N.S.W."
-                                                   d.btnSaveExit.PerformClick()
-                                               End Sub)
+                   Ui.SaveDialog(Of frmStateEdit)(Sub(d) d.txtState.Text = "N.S.W.")
                    a.btnState.PerformClick()
                    a.btnSaveExit.PerformClick()
                    Assert.Equal("Physical|Hyams Beach|2540|N.S.W.|New Zealand", Db.Scalar("SELECT t.AddressTypeName || '|' || s.SuburbName || '|' || p.PostcodeNumber || '|' || " & _
@@ -300,30 +275,29 @@ Public Class CompanyTests
                    Dim f As New frmContactEdit(frmContactEdit.FormMode.Edit)
                    f.Show()
                    f.UltraTabControl1.SelectedTab = f.UltraTabControl1.Tabs(1)
-                   Ui.OnShown(Of frmAttachmentEdit)(Sub(a)
-                                                        a.btnSaveExit.PerformClick()
-                                                        Assert.True(a.lblErrorInfo.Visible)
-                                                        a.cmbAttachmentType.Text = "Letter"
-                                                        a.txtFileName.Text = files(0)
-                                                        a.btnSaveExit.PerformClick()
-                                                    End Sub)
+                   Dim shown As New List(Of String)
+                   Ui.SaveDialog(Of frmAttachmentEdit)(Sub(a)
+                                                           a.btnSaveExit.PerformClick()
+                                                           shown.Add(a.lblErrorInfo.Visible.ToString)
+                                                           a.cmbAttachmentType.Text = "Letter"
+                                                           a.txtFileName.Text = files(0)
+                                                       End Sub)
                    f.btnAdd.PerformClick()
                    f.dgAttachments.ActiveRow = f.dgAttachments.Rows(0)
-                   Ui.OnShown(Of frmAttachmentEdit)(Sub(a)
-                                                        Assert.Equal(files(0), a.txtFileName.Text)
-                                                        a.txtFileName.Text = files(1)
-                                                        a.btnSaveExit.PerformClick()
-                                                    End Sub)
+                   Ui.SaveDialog(Of frmAttachmentEdit)(Sub(a)
+                                                           shown.Add(a.txtFileName.Text)
+                                                           a.txtFileName.Text = files(1)
+                                                       End Sub)
                    f.btnUpdate.PerformClick()
-                   Ui.OnShown(Of frmAttachmentEdit)(Sub(a)
-                                                        Assert.Equal("", a.txtFileName.Text)
-                                                        a.cmbAttachmentType.Text = "Letter"
-                                                        a.txtFileName.Text = files(0)
-                                                        a.btnSaveExit.PerformClick()
-                                                    End Sub)
+                   Ui.SaveDialog(Of frmAttachmentEdit)(Sub(a)
+                                                           shown.Add(a.txtFileName.Text)
+                                                           a.cmbAttachmentType.Text = "Letter"
+                                                           a.txtFileName.Text = files(0)
+                                                       End Sub)
                    f.btnAdd.PerformClick()
+                   Assert.Equal({"True", files(0), ""}, shown)
                    Assert.Equal(2, Id("SELECT COUNT(*) FROM xAttachment WHERE AttachmentForeignID = " & gContactID))
-                   Assert.Equal(files.OrderBy(Function(x) x), f.dgAttachments.Rows.Cast(Of UltraGridRow)().Select(Function(r) CStr(r.Cells(1).Value)).OrderBy(Function(x) x))
+                   Assert.Equal(files.OrderBy(Function(x) x), Ui.Column(f.dgAttachments.Rows, 1).OrderBy(Function(x) x))
 
                    f.dgAttachments.ActiveRow = f.dgAttachments.Rows.Cast(Of UltraGridRow)().First(Function(r) CStr(r.Cells(1).Value) = files(1))
                    f.btnDelete.PerformClick()

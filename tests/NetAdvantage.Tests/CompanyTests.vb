@@ -75,29 +75,6 @@ Public Class CompanyTests
     End Sub
 
     <Fact>
-    Public Sub CompanyViewSelectPutsTheCompanyIntoTheCallersCombo()
-        Dim intID As Integer
-        clsDatabaseFunctions.CompanyInsert("ACME", "Acme Pty", "", True, "", "Customer", "", intID)
-        Ui.Run(Sub()
-                   Dim caller As New Form
-                   Dim combo As New UltraCombo With {.DisplayMember = "CompanyName", .ValueMember = "CompanyID"}
-                   caller.Controls.Add(combo)
-                   caller.Show()
-                   combo.DataSource = clsDatabaseFunctions.GetAllCompanies()
-                   gCompanyType = "All"
-                   Ui.OnShown(Of frmCompanyView)(Sub(v)
-                                                     Assert.True(v.cmbTypes.Enabled)
-                                                     v.dg.ActiveRow = v.dg.Rows(0)
-                                                     Click(v.UltraExplorerBar1, "Company", "Select")
-                                                 End Sub)
-                   Dim f As New frmCompanyView(combo, caller)
-                   f.ShowDialog()
-                   Assert.Equal(intID, CInt(combo.Value))
-                   Assert.Equal("Acme Pty", combo.Text)
-               End Sub)
-    End Sub
-
-    <Fact>
     Public Sub CompanyEditAddsUpdatesAndDeletesAddressesContactsAndTradingAs()
         Ui.Run(Sub()
                    gCompanyID = 0
@@ -309,24 +286,39 @@ Public Class CompanyTests
     End Sub
 
     <Fact>
-    Public Sub QuickAddRefusesAnUnknownTypeThenAddsTheCustomerAndContact()
+    Public Sub LogCallsPicksACustomerAndQuickAddsAnUnknownOneRefusingAnUnknownType()
+        Dim intID As Integer
+        clsDatabaseFunctions.CompanyInsert("ACME", "Acme Pty", "", True, "", "Customer", "", intID)
         Ui.Run(Sub()
-                   gContactID = 0
-                   Dim f As New frmQuickAddCustomer(New Form, "Bob's Shop")
-                   f.Show()
-                   f.cmbCoType.Text = "Wholesaler"
-                   f.txtCode.Text = "BOB"
-                   f.cmbSalutation.Text = "Mr"
-                   f.txtContactCode.Text = "BOB1"
-                   f.txtFirstName.Text = "Bob"
-                   f.txtLastName.Text = "Brown"
-                   f.cmbDepartment.Text = "Sales"
-                   f.btnSaveExit.PerformClick()
-                   Assert.Equal(DialogResult.None, f.DialogResult)
-                   Assert.Equal(0, Id("SELECT COUNT(*) FROM xCompanies"))
-                   f.cmbCoType.Text = "Customer"
-                   f.btnSaveExit.PerformClick()
-                   Assert.Equal(DialogResult.OK, f.DialogResult)
+                   Dim lc As New frmPhoneMonitoringLogCalls(New Form)
+                   lc.Show()
+                   Ui.OnShown(Of frmCompanyView)(Sub(v)
+                                                     v.dg.ActiveRow = v.dg.Rows(0)
+                                                     Click(v.UltraExplorerBar1, "Company", "Select")
+                                                 End Sub)
+                   lc.btnNewCustomerCompany.PerformClick()
+                   Assert.Equal(intID, CInt(lc.cbxCustomerCompany.Value))
+
+                   Dim refused As Boolean
+                   Ui.SaveDialog(Of frmQuickAddCustomer)(Sub(f)
+                                                             f.cmbCoType.Text = "Wholesaler"
+                                                             f.txtCode.Text = "BOB"
+                                                             f.cmbSalutation.Text = "Mr"
+                                                             f.txtContactCode.Text = "BOB1"
+                                                             f.txtFirstName.Text = "Bob"
+                                                             f.txtLastName.Text = "Brown"
+                                                             f.cmbDepartment.Text = "Sales"
+                                                             f.btnSaveExit.PerformClick()
+                                                             refused = f.Visible AndAlso Id("SELECT COUNT(*) FROM xCompanies") = 1
+                                                             f.cmbCoType.Text = "Customer"
+                                                         End Sub)
+                   lc.cbxCustomerCompany.Text = ""
+                   lc.cbxCustomerCompany.Text = "Bob's Shop"
+                   Ui.Invoke(lc.cbxCustomerCompany, "OnLeave", EventArgs.Empty)
+                   Assert.True(refused)
+                   Assert.Contains("Customer not exist! Do you want to create now?", Ui.Messages)
+                   Assert.Equal(gCompanyID, CInt(lc.cbxCustomerCompany.Value))
+                   Assert.Equal("Bob", lc.cbxCustomerContactName.Text)
                    Assert.Equal(gCompanyID, Id("SELECT c.CompanyID FROM xCompanies c JOIN xContacts k ON k.CompanyID = c.CompanyID " & _
                                                "WHERE c.CompanyName = 'Bob''s Shop' AND c.CompanyTypeID = 2 AND k.ContactCode = 'BOB1'"))
                End Sub)

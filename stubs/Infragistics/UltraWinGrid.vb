@@ -1174,8 +1174,10 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
 
-        ''' <summary>Reads the data source again; the selection is cleared.</summary>
+        ''' <summary>Reads the data source again; the value stays selected when a new row holds it (callers rebind
+        ''' their combo after a picker has set it), else the selection is cleared.</summary>
         Public Sub DataBind()
+            Dim keep = Value
             _binding = True
             Try
                 DisplayLayout.Bind(_dataSource)
@@ -1183,7 +1185,8 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _binding = False
                 FillItems()
-                SelectRow(Nothing, False)
+                Dim row = If(keep Is Nothing OrElse _valueMember = "", Nothing, Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) ValuesEqual(FieldValue(r, _valueMember), keep)))
+                SelectRow(row, row IsNot Nothing)
             End Try
         End Sub
 

@@ -44,14 +44,14 @@ Public Class FrmPhoneEnquiryTypeEdit
             If lngEditedID > 0 Then
                 If clsDatabaseFunctions.CallEnquiryTypeUpdate(txtEnquiry.Text, lngEditedID) = False Then
                     MsgBox("Edit failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 End If
             Else
                 Dim id As Long = 0
 
                 If clsDatabaseFunctions.CallEnquiryTypeInsert(txtEnquiry.Text, id) = False Then
                     MsgBox("Save failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 Else
                     ' successful, new enquiry type added
                     If IsNothing(cmbEnquiryType) = False Then
@@ -68,6 +68,8 @@ Public Class FrmPhoneEnquiryTypeEdit
             End If
 
             ' The dialog closes even after a failed save.
+            ' The form closes with OK unless the save failed (Abort); an empty value keeps it open.
+            If Me.DialogResult <> Windows.Forms.DialogResult.Abort Then Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         End If
     End Sub

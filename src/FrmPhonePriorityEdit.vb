@@ -42,8 +42,7 @@ Public Class FrmPhonePriorityEdit
     End Sub
 
     ''' <summary>
-    ''' The button's DialogResult is OK. It is switched to Abort when a save fails, so the caller
-    ''' sees the failure.
+    ''' The form closes with OK, or with Abort when a save fails, so the caller sees the failure.
     ''' </summary>
     Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
         Dim lngReturnID As Long
@@ -54,13 +53,13 @@ Public Class FrmPhonePriorityEdit
             If lngEditedID > 0 Then
                 If clsDatabaseFunctions.CallPriorityUpdate(txtPriority.Text, lngEditedID) = False Then
                     MsgBox("Edit failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 End If
             Else
                 lngReturnID = 0
                 If clsDatabaseFunctions.CallPriorityInsert(txtPriority.Text, lngReturnID) = False Then
                     MsgBox("Save failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 Else
                     If Not IsNothing(cmbPriority) Then
                         ' The combo is rebound and set only when the insert returned a positive
@@ -74,6 +73,8 @@ Public Class FrmPhonePriorityEdit
                 End If
             End If
 
+            ' The form closes with OK unless the save failed (Abort); an empty value keeps it open.
+            If Me.DialogResult <> Windows.Forms.DialogResult.Abort Then Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
         End If
     End Sub

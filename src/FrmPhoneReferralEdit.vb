@@ -54,7 +54,7 @@ Public Class FrmPhoneReferralEdit
 
                 If clsDatabaseFunctions.CallReferralUpdate(txtReferral.Text, lngEditedID) = False Then
                     MsgBox("Edit failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 End If
 
             Else
@@ -63,7 +63,7 @@ Public Class FrmPhoneReferralEdit
                 lngID = 0
                 If clsDatabaseFunctions.CallReferralInsert(txtReferral.Text, lngID) = False Then
                     MsgBox("Save failed", MsgBoxStyle.OkOnly, "Error")
-                    btnSaveExit.DialogResult = Windows.Forms.DialogResult.Abort
+                    Me.DialogResult = Windows.Forms.DialogResult.Abort
                 Else
 
                     If Not IsNothing(cmbReferral) Then
@@ -80,6 +80,8 @@ Public Class FrmPhoneReferralEdit
 
             End If
 
+            ' The form closes with OK unless the save failed (Abort); an empty value keeps it open.
+            If Me.DialogResult <> Windows.Forms.DialogResult.Abort Then Me.DialogResult = Windows.Forms.DialogResult.OK
             Me.Close()
 
         End If

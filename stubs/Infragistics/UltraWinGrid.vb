@@ -1174,10 +1174,9 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
 
-        ''' <summary>Reads the data source again; the value stays selected when a new row holds it (callers rebind
-        ''' their combo after a picker has set it), else the selection is cleared.</summary>
+        ''' <summary>Reads the data source again; the selected value stays when a new row has it.</summary>
         Public Sub DataBind()
-            Dim keep = Value
+            Dim keep As Object = If(_valueMember <> "", Value, Nothing)
             _binding = True
             Try
                 DisplayLayout.Bind(_dataSource)
@@ -1185,7 +1184,10 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _binding = False
                 FillItems()
-                Dim row = If(keep Is Nothing OrElse _valueMember = "", Nothing, Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) ValuesEqual(FieldValue(r, _valueMember), keep)))
+                ' A new row with the same value keeps it selected, without a ValueChanged.
+                Dim row As UltraGridRow = Nothing
+                If keep IsNot Nothing Then row = Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) ValuesEqual(FieldValue(r, _valueMember), keep))
+                If row IsNot Nothing Then _selectedRow = row
                 SelectRow(row, row IsNot Nothing)
             End Try
         End Sub

@@ -35,8 +35,9 @@ Public Module Ui
                                 End Try
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
         t.Start()
-        If Not t.Join(180000) Then Throw New TimeoutException("The form did not finish")
+        If Not t.Join(90000) Then Throw New TimeoutException("The form did not finish")
         handlers.Clear()
         Answers.Clear()
         If err IsNot Nothing Then Throw New TargetInvocationException(err)

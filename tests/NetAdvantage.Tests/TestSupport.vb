@@ -60,7 +60,9 @@ Public Module Ui
             If i >= 0 Then
                 Dim h As Action(Of Form) = handlers(i).Value
                 handlers.RemoveAt(i)
-                h(f)
+                ' Run after this tick: Mono doesn't tick the timer again inside its own handler, so a message box
+                ' that the handler opens would never be answered.
+                f.BeginInvoke(New Action(Sub() h(f)))
             End If
         Next
     End Sub

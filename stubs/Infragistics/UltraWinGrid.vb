@@ -1278,7 +1278,15 @@ Namespace Infragistics.Win.UltraWinGrid
             Try
                 Dim index = If(row Is Nothing, -1, row.Index)
                 If index >= Items.Count Then index = -1
+                ' A typed or set text stays as it is, with its caret, when the selection follows it.
+                Dim t = MyBase.Text, start = SelectionStart, length = SelectionLength
                 If SelectedIndex <> index Then MyBase.SelectedIndex = index
+                If Not setText AndAlso MyBase.Text <> t Then
+                    ' Mono's Text setter would put back the matching item's casing: set the edit box itself.
+                    Dim box = Controls.OfType(Of TextBox)().FirstOrDefault()
+                    If box IsNot Nothing Then box.Text = t Else MyBase.Text = t
+                End If
+                If Not setText AndAlso Focused Then [Select](start, length)
                 If setText Then MyBase.Text = If(row Is Nothing, "", DisplayText(row))
             Finally
                 _quiet -= 1

@@ -1283,7 +1283,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 If SelectedIndex <> index Then MyBase.SelectedIndex = index
                 If Not setText AndAlso MyBase.Text <> t Then
                     ' Mono's Text setter would put back the matching item's casing: set the edit box itself.
-                    Dim box = Controls.OfType(Of TextBox)().FirstOrDefault()
+                    Dim box = TryCast(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.GetValue(Me), TextBox)
                     If box IsNot Nothing Then box.Text = t Else MyBase.Text = t
                 End If
                 If Not setText AndAlso Focused Then [Select](start, length)

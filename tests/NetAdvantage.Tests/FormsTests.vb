@@ -26,4 +26,35 @@ Public Class FormsTests
                End Sub)
     End Sub
 
+    ''' <summary>Text typed into the address form's suburb combo stays whole when a shorter row matches on the way
+    ''' ("Mount" in "Mount Lawley") and when a row was selected before; leaving the combo adds it as a new suburb and
+    ''' selects it, and a text equal to a row but for case selects that row as it is typed.</summary>
+    <Fact>
+    Public Sub TypedComboTextIsKeptAndAdded()
+        Ui.Run(Sub()
+                   CurrentUser = clsDatabaseFunctions.GetXUser(1)
+                   Dim f As New frmAddressEdit(0)
+                   f.Show()
+                   Dim cmb = CType(f.Controls.Find("cmbSuburbs", True)(0), Infragistics.Win.UltraWinGrid.UltraCombo)
+                   Dim typeIn = Sub(text As String)
+                                    cmb.Focus()
+                                    cmb.SelectAll()
+                                    For Each ch As Char In text
+                                        cmb.SelectedText = ch
+                                    Next
+                                End Sub
+                   Dim leave = Sub() f.Controls.Find("cmbPostcode", True)(0).Focus()
+                   typeIn("Mount")
+                   leave()
+                   typeIn("Mount Lawley")
+                   leave()
+                   Dim id = Db.Scalar("SELECT SuburbID FROM dbo.XSuburb WHERE SuburbName = 'Mount Lawley'")
+                   Assert.Equal(2L, CLng(Db.Scalar("SELECT COUNT(*) FROM dbo.XSuburb")))
+                   Assert.Equal(CInt(id), CInt(cmb.Value))
+                   typeIn("mount lawley")
+                   Assert.Equal("mount lawley", cmb.Text)
+                   Assert.Equal(CInt(id), CInt(cmb.Value))
+               End Sub)
+    End Sub
+
 End Class

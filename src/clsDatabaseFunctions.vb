@@ -275,7 +275,7 @@ Public Class clsDatabaseFunctions
     ''' The active contacts of a company (none when no company is chosen).
     ''' </summary>
     Public Shared Function GetContacts(ByVal lngCompanyID As Long) As List(Of xContacts)
-        Return ListOf(Function(r) New xContacts(r), ContactSelect & "WHERE CompanyID = @Company AND ContactIsActive ORDER BY ContactFirstName", P("@Company", lngCompanyID))
+        Return ListOf(Function(r) New xContacts(r), ContactSelect & "WHERE CompanyID = @Company AND ContactIsActive ORDER BY ContactID", P("@Company", lngCompanyID))
     End Function
 
     Public Shared Function GetContactsByID(ByVal lngContactID As Long) As xContacts

@@ -304,7 +304,7 @@ Public Class frmAddressEdit
                 End If
 
                 'get id to return
-                ds = clsDatabaseFunctions.CountryGetDataset(Mid(strValue, 1, 3), strValue)
+                ds = clsDatabaseFunctions.CountryGetDataset("", strValue)
                 intId = CInt(ds.Tables(0).Rows(0).Item(0))
         End Select
 

@@ -159,6 +159,7 @@ Public Class frmCompanyView
         Try
             Dim intContactID As Integer = dgEmployee.ActiveRow.Cells(0).Value
             ApplicationVariables.gContactID = intContactID
+            ApplicationVariables.gCompanyID = intCoID
             Dim frmContact As Form
             frmContact = New frmContactEdit(frmContactEdit.FormMode.Edit)
             frmContact.ShowDialog()

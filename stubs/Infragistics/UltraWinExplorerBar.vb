@@ -357,8 +357,13 @@ Namespace Infragistics.Win.UltraWinExplorerBar
                 Next
             Next
             ' The focus passes to the new button of that text before the old ones go, so that no
-            ' other control of the form gets it (and raises its Enter).
-            If focused IsNot Nothing Then
+            ' other control of the form gets it (and raises its Enter); not when it is moving to a
+            ' control outside the bar, whose Enter selected a group.
+            Dim active As Control = FindForm()
+            Do While TypeOf active Is ContainerControl AndAlso DirectCast(active, ContainerControl).ActiveControl IsNot Nothing
+                active = DirectCast(active, ContainerControl).ActiveControl
+            Loop
+            If focused IsNot Nothing AndAlso (active Is Nothing OrElse Contains(active)) Then
                 Dim same = Controls.Cast(Of Control).Except(old).FirstOrDefault(Function(c) c.Text = focused.Text AndAlso c.Enabled)
                 If same IsNot Nothing Then same.Focus()
             End If

@@ -790,7 +790,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _activeRow As UltraGridRow
         Private _quiet As Integer
         Private _binding As Boolean
-        Private _bindActive As Boolean ' the active row came from binding and was not yet announced
 
         Public Event InitializeLayout(ByVal sender As Object, ByVal e As InitializeLayoutEventArgs)
         Public Event AfterRowActivate As EventHandler
@@ -831,19 +830,19 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
 
-        ''' <summary>Reads the data source again.</summary>
+        ''' <summary>Reads the data source again; its first row becomes active and AfterRowActivate is raised for it.</summary>
         Public Sub DataBind()
             _binding = True
             Try
                 DisplayLayout.Bind(_dataSource)
                 Selected.Rows.List.Clear()
                 _activeRow = If(Rows.Count > 0, Rows(0), Nothing)
-                _bindActive = _activeRow IsNot Nothing
                 If _dataSource IsNot Nothing Then RaiseEvent InitializeLayout(Me, New InitializeLayoutEventArgs)
             Finally
                 _binding = False
                 RebuildDisplay()
             End Try
+            If _activeRow IsNot Nothing Then RaiseEvent AfterRowActivate(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>The current row; setting it (Nothing too) raises no events.</summary>
@@ -853,7 +852,6 @@ Namespace Infragistics.Win.UltraWinGrid
             End Get
             Set(ByVal value As UltraGridRow)
                 _activeRow = value
-                _bindActive = False
                 Quietly(Sub() ShowActiveRow())
             End Set
         End Property
@@ -995,20 +993,10 @@ Namespace Infragistics.Win.UltraWinGrid
             If _quiet > 0 OrElse CurrentCell Is Nothing Then Return
             Dim row = RowAt(CurrentCell.RowIndex)
             If row Is Nothing Then Return
-            Dim changed = row IsNot _activeRow OrElse _bindActive
+            Dim changed = row IsNot _activeRow
             _activeRow = row
-            _bindActive = False
             If changed Then RaiseEvent AfterRowActivate(Me, EventArgs.Empty)
             RaiseEvent AfterCellActivate(Me, EventArgs.Empty)
-        End Sub
-
-        ''' <summary>A click on the row that binding made active activates it (its cell is current already).</summary>
-        Protected Overrides Sub OnCellMouseDown(ByVal e As DataGridViewCellMouseEventArgs)
-            MyBase.OnCellMouseDown(e)
-            If _bindActive AndAlso _quiet = 0 AndAlso RowAt(e.RowIndex) Is _activeRow Then
-                _bindActive = False
-                RaiseEvent AfterRowActivate(Me, EventArgs.Empty)
-            End If
         End Sub
 
         Protected Overrides Sub OnSelectionChanged(ByVal e As EventArgs)

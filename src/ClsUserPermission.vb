@@ -1,6 +1,6 @@
 ''' <summary>
-''' The rights of one privilege, by the PrivilegeID that mdlStartUp seeds: 1 Administrator,
-''' 2 General User, 3 Guest User. Any other privilege has no rights.
+''' The rights of one privilege, by its PrivilegeLevel (its Number), which mdlStartUp seeds as
+''' 1 Administrator, 2 General User, 3 Guest User. Any other level has no rights.
 ''' </summary>
 Public Class ClsUserPermission
 
@@ -21,14 +21,16 @@ Public Class ClsUserPermission
         Settings
     End Enum
 
-    Private m_intPrivilegeID As Integer
+    Private m_intPrivilegeLevel As Integer
 
     Public Sub New(ByVal privilegeID As Integer)
-        m_intPrivilegeID = privilegeID
+        For Each row As DataRow In clsDatabaseFunctions.PrivilegeGetDataset("").Tables(0).Rows
+            If CInt(row("PrivilegeID")) = privilegeID Then m_intPrivilegeLevel = CInt(row("PrivilegeLevel"))
+        Next
     End Sub
 
     Public Function HasAccess(ByVal permission As PermissionType, ByVal area As Section) As Boolean
-        Select Case m_intPrivilegeID
+        Select Case m_intPrivilegeLevel
             Case 1
                 ' Administrator: everything
                 Return True

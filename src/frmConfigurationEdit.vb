@@ -15,18 +15,24 @@ Public Class frmConfigurationEdit
         ' An empty key means a new configuration, so the fields start blank.
         If String.IsNullOrEmpty(strKey) Then Exit Sub
 
-        ' The lookup matches keys loosely, so the row whose key is this one is picked.
-        Dim ds As DataSet = clsDatabaseFunctions.ConfigurationGetDataset(strKey, "", "")
-        For Each row As DataRow In ds.Tables(0).Rows
-            If String.Compare(row.Item(0).ToString, strKey, True) = 0 Then
-                txtKey.Text = row.Item(0).ToString
-                txtValue.Text = row.Item(1).ToString
-                txtPC.Text = row.Item(2).ToString
-                Exit For
-            End If
-        Next
+        Dim row As DataRow = KeyRow(strKey)
+        If row IsNot Nothing Then
+            txtKey.Text = row.Item(0).ToString
+            txtValue.Text = row.Item(1).ToString
+            txtPC.Text = row.Item(2).ToString
+        End If
 
     End Sub
+
+    ''' <summary>
+    ''' The row whose key is this one, or Nothing: the lookup matches keys loosely.
+    ''' </summary>
+    Private Function KeyRow(ByVal strKey As String) As DataRow
+        For Each row As DataRow In clsDatabaseFunctions.ConfigurationGetDataset(strKey, "", "").Tables(0).Rows
+            If String.Compare(row.Item(0).ToString, strKey, True) = 0 Then Return row
+        Next
+        Return Nothing
+    End Function
 
     ''' <summary>
     ''' Marks an empty field red; True when the field has text.
@@ -50,6 +56,13 @@ Public Class frmConfigurationEdit
         Dim blnValid As Boolean = CheckField(txtKey) And CheckField(txtValue) And CheckField(txtPC)
         lblErrorInfo.Visible = Not blnValid
         If Not blnValid Then Exit Sub
+
+        ' A key that another configuration holds is refused, and the dialog stays open.
+        If String.Compare(txtKey.Text, ApplicationVariables.gConfigurationKey, True) <> 0 AndAlso KeyRow(txtKey.Text) IsNot Nothing Then
+            MsgBox("Configuration Key already existed!", MsgBoxStyle.Exclamation, "Insert/Update Configuration")
+            txtKey.Select()
+            Exit Sub
+        End If
 
         ' An empty gConfigurationKey means a new configuration; otherwise the row with that key is
         ' updated, its key included.

@@ -210,6 +210,18 @@ Public Class frmMainMenu
 
 #Region "CONTROL BOX RESIZE EVENT"
     ''' <summary>
+    ''' Mono leaves a Maximized form with a fixed border at its designer size: it then fills the
+    ''' screen's working area.
+    ''' </summary>
+    Private Sub frmMainMenu_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+        Dim area As Rectangle = Screen.FromControl(Me).WorkingArea
+        If Me.WindowState = FormWindowState.Maximized AndAlso Not Me.Bounds.Contains(area) Then
+            Me.WindowState = FormWindowState.Normal
+            Me.Bounds = area
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Does nothing, not even the base call, while gResult is not positive (for example during the
     ''' login dialog, where it is set to -1). So the Resize event and frmMainMenu_Resize only run
     ''' for a logged-in session.
@@ -412,6 +424,7 @@ Public Class frmMainMenu
         frmChild.TopLevel = False
         frmChild.StartPosition = FormStartPosition.Manual
         frmChild.Parent = SplitContainer1.Panel2
+        frmChild.Dock = DockStyle.Fill
         frmChild.Text = "Window"
         frmChild.Show()
     End Sub

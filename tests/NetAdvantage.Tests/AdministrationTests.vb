@@ -115,7 +115,18 @@ Public Class AdministrationTests
                                                               f.txtPC.Text = "PC2"
                                                           End Sub)
                    Ui.ClickItem(v.UltraExplorerBar1, "Insert")
+                   Dim stayed As Boolean
+                   Ui.SaveDialog(Of frmConfigurationEdit)(Sub(f)
+                                                              f.txtKey.Text = "mailhost"
+                                                              f.txtValue.Text = "other"
+                                                              f.txtPC.Text = "PC3"
+                                                              f.btnSaveExit.PerformClick()
+                                                              stayed = f.Visible
+                                                          End Sub)
+                   Ui.ClickItem(v.UltraExplorerBar1, "Insert")
                    Assert.True(refused)
+                   Assert.True(stayed)
+                   Assert.Equal("Configuration Key already existed!", Ui.Messages.Last())
                    Assert.Equal({"MailHost", "ReportPath"}, Ui.Column(v.dg.Rows, 0))
 
                    v.txtPC.Text = "PC2"

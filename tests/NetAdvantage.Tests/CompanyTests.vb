@@ -32,6 +32,9 @@ Public Class CompanyTests
 
     <Fact>
     Public Sub CompanyViewShowsItsTypeInsertsSearchesAndMakesInactive()
+        Dim acme As Integer
+        clsDatabaseFunctions.CompanyInsert("ZEN", "Zenith Staff", "", True, "", "Employee", "", acme)
+        clsDatabaseFunctions.ContactInsert("JC", "", "Jane", "Citizen", "", "", "", "", "", "", "", True, 1, acme, 1, New Byte() {})
         Ui.Run(Sub()
                    For Each t In {"Customers|Customer", "Suppliers|Supplier", "Employees|Employee"}
                        gCompanyType = t.Split("|"c)(0)
@@ -51,6 +54,13 @@ Public Class CompanyTests
                    Click(f.UltraExplorerBar1, "Company", "Insert")
                    Assert.Equal("Bolt Supplies", f.dg.Rows(0).Cells(2).Value)
                    Assert.Equal(3, Id("SELECT CompanyTypeID FROM xCompanies WHERE CompanyCode = 'BOLT'"))
+                   ' A contact of another company, opened from Staff, stays with that company when saved.
+                   CType(f.dg, DataGridView).CurrentCell = CType(f.dg, DataGridView).Rows(1).Cells(1)
+                   f.dgEmployee.ActiveRow = f.dgEmployee.Rows(0)
+                   Ui.SaveDialog(Of frmContactEdit)(Sub(c) c.txtPosition.Text = "Buyer")
+                   Ui.Invoke(f, "dgEmployee_DoubleClick", f.dgEmployee, EventArgs.Empty)
+                   Assert.Equal({"Jane"}, Ui.Column(f.dgEmployee.Rows, 1))
+                   Assert.Equal(acme, Id("SELECT CompanyID FROM xContacts WHERE ContactPosition = 'Buyer'"))
 
                    f.txtName.Text = "Nut"
                    f.btnSearch.PerformClick()
@@ -81,6 +91,8 @@ Public Class CompanyTests
                    gCompanyTypeID = 2
                    Dim f As New frmCompanyEdit(frmCompanyEdit.FormMode.Create)
                    f.Show()
+                   f.txtCode.Focus()
+                   Assert.True(f.txtCode.Focused)
                    Code(f, "", "")
                    Code(f, "ACME", "")
                    Code(f, "ACME", "Acme Pty")
@@ -180,6 +192,7 @@ Public Class CompanyTests
                                                         d.txtCode.Text = "NZ"
                                                     End Sub)
                    a.btnCountries.PerformClick()
+                   Ui.Invoke(a.cmbCountries, "OnLostFocus", EventArgs.Empty)
                    Ui.SaveDialog(Of frmSuburbEdit)(Sub(d) d.txtSuburb.Text = "Hyams Beach")
                    a.btnSuburbs.PerformClick()
                    Ui.SaveDialog(Of frmStateEdit)(Sub(d) d.txtState.Text = "N.S.W.")

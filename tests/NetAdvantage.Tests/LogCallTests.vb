@@ -261,15 +261,15 @@ Public Class LogCallTests
                                                End Sub)
                    f.btnNewUser.PerformClick()
                    OnShown(Of frmContactEdit)(Sub(d)
-                                                     d.txtCode.Text = "ZZ"
-                                                     d.txtFirstName.Text = "Zoe"
+                                                     d.txtCode.Text = "AL"
+                                                     d.txtFirstName.Text = "Amy"
                                                      d.txtLastName.Text = "Lee"
                                                      d.cmbSalutation.SelectedRow = d.cmbSalutation.Rows(0)
                                                      d.cmbDepartment.SelectedRow = d.cmbDepartment.Rows(0)
                                                      d.btnSaveExit.PerformClick()
                                                  End Sub)
                    f.btnNewContact.PerformClick()
-                   Assert.Equal({"Staff Co", "Staff Retail", "Bravo", "Sue", "Zoe"}, {f.cbxCompanyName.Text, f.cbxTradingAs.Text, f.cbxCustomerCompany.Text, f.cbxReferTo.Text, f.cbxCustomerContactName.Text})
+                   Assert.Equal({"Staff Co", "Staff Retail", "Bravo", "Sue", "Amy"}, {f.cbxCompanyName.Text, f.cbxTradingAs.Text, f.cbxCustomerCompany.Text, f.cbxReferTo.Text, f.cbxCustomerContactName.Text})
                End Sub)
         Check()
         Assert.Equal(1L, CLng(Db.Scalar("SELECT COUNT(*) FROM CompanyTradeAs l JOIN xCompanies c ON c.CompanyID = l.TradeAsID WHERE c.CompanyName = 'Staff Retail' AND l.CompanyID = " & staff)))

@@ -9,8 +9,7 @@ Public Class MaintenanceTests
     <Fact>
     Public Sub AddressTypesAddSearchAndEditAndShowInTheAddressForm()
         Ui.Run(Sub()
-                   Dim v As New frmAddressTypeView(New Form)
-                   v.Show()
+                   Dim v = LogCallTests.OpenFromMenu(Of frmAddressTypeView)("Maintenance", "Address Type")
                    Ui.SaveDialog(Of frmAddressTypeEdit)(Sub(f) f.txtAddressType.Text = "Delivery")
                    Ui.ClickItem(v.UltraExplorerBar1, "Insert")
                    Ui.SaveDialog(Of frmAddressTypeEdit)(Sub(f) f.txtAddressType.Text = "Billing")
@@ -19,6 +18,8 @@ Public Class MaintenanceTests
                    v.txtType.Text = "billing"
                    v.btnSearch.PerformClick()
                    Assert.Equal({"Billing"}, Ui.Column(v.dg.Rows, 1))
+                   ' The view hosted in the main window stays in place.
+                   Assert.Equal(v.Parent.ClientSize, v.Size)
                    v.dg.ActiveRow = v.dg.Rows(0)
                    v.txtType.Text = ""
                    Ui.SaveDialog(Of frmAddressTypeEdit)(Sub(f) f.txtAddressType.Text &= " Office")
@@ -96,8 +97,10 @@ Public Class MaintenanceTests
     <Fact>
     Public Sub PrivilegesAddSearchAndEditAndShowInTheUserFormAndAnEmptyFieldIsRefused()
         Ui.Run(Sub()
-                   Dim v As New frmPrivilegeView(New Form)
-                   v.Show()
+                   ' In the main window, which fills the screen, the Search button is not hidden by the right-hand panel.
+                   Dim v = LogCallTests.OpenFromMenu(Of frmPrivilegeView)("Maintenance", "Privileges")
+                   Dim panel = v.SplitContainer1.Panel1
+                   Assert.True(panel.RectangleToScreen(panel.ClientRectangle).Contains(v.btnSearch.PointToScreen(New Drawing.Point(5, 5))))
                    Dim refused As Boolean
                    Ui.SaveDialog(Of frmPrivilegeEdit)(Sub(f)
                                                           f.txtNumber.Text = "4"
@@ -107,12 +110,12 @@ Public Class MaintenanceTests
                                                       End Sub)
                    Ui.ClickItem(v.UltraExplorerBar1, "Insert")
                    Ui.SaveDialog(Of frmPrivilegeEdit)(Sub(f)
-                                                          f.txtNumber.Text = "5"
-                                                          f.txtDescription.Text = "Receptionist"
+                                                          f.txtNumber.Text = "2"
+                                                          f.txtDescription.Text = "Front Desk"
                                                       End Sub)
                    Ui.ClickItem(v.UltraExplorerBar1, "Insert")
                    Assert.True(refused)
-                   Assert.Equal({"Administrator", "General User", "Guest User", "Auditor", "Receptionist"}, Ui.Column(v.dg.Rows, 2))
+                   Assert.Equal({"Administrator", "General User", "Guest User", "Auditor", "Front Desk"}, Ui.Column(v.dg.Rows, 2))
                    v.txtPrivileges.Text = "Auditor"
                    v.btnSearch.PerformClick()
                    Assert.Equal({"Auditor"}, Ui.Column(v.dg.Rows, 2))
@@ -128,7 +131,14 @@ Public Class MaintenanceTests
                    gUserID = 0
                    Dim u As New frmUserEdit(frmUserEdit.FormMode.Create)
                    u.Show()
-                   Assert.Equal({"Administrator", "General User", "Guest User", "Senior Auditor", "Receptionist"}, Ui.Column(u.cmbUserPrivilege.Rows, 2))
+                   Assert.Equal({"Administrator", "General User", "Guest User", "Senior Auditor", "Front Desk"}, Ui.Column(u.cmbUserPrivilege.Rows, 2))
+                   ' A user of the new privilege has the rights of its Number: 2, a general user's.
+                   clsDatabaseFunctions.UserInsert("desk", "d", True, CInt(Db.Scalar("SELECT PrivilegeID FROM xPrivileges WHERE PrivilegeLevel = 2 AND PrivilegeID > 3")), "Front", "Desk", "d@localhost")
+                   CurrentUser = clsDatabaseFunctions.GetXUser(CInt(Db.Scalar("SELECT UserID FROM xUsers WHERE UserName = 'desk'")))
+                   Dim m As New frmMainMenu
+                   m.Show()
+                   Assert.Equal({"Reports", "Contacts", "Messages", "Calls", "MyAccount", "Settings"},
+                                m.exMainMenu.Groups.Cast(Of Infragistics.Win.UltraWinExplorerBar.UltraExplorerBarGroup)().Where(Function(g) g.Visible).Select(Function(g) g.Key))
                End Sub)
     End Sub
 

@@ -98,10 +98,15 @@ Public Class MessageTests
                    inbox.btnSearch.PerformClick()
                    Assert.Equal("Lunch", inbox.dgMessages.Rows(0).Cells("Title").Value)
                    Assert.Equal(1, inbox.dgMessages.Rows.Count)
+                   Activate(inbox.dgMessages, 0)
                    inbox.rdbAnyStatus.Checked = True
                    inbox.txtKeyword.Text = "FIGURES"
                    inbox.btnSearch.PerformClick()
                    Assert.Equal("Budget", inbox.dgMessages.Rows(0).Cells("Title").Value)
+                   ' The pane shows the row that the search made active, so the box writes that message.
+                   Assert.Equal("Budget", inbox.lblTitle.Text)
+                   inbox.cbxCompleted.Checked = False
+                   Assert.Equal({"Unprocessed", "Unprocessed"}, {Status("Budget"), Status("Lunch")})
                    Assert.Equal(1, inbox.dgMessages.Rows.Count)
                    inbox.txtKeyword.Text = ""
                    inbox.cbxIsUseDateRange.Checked = True

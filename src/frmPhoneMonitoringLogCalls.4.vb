@@ -364,9 +364,10 @@ Partial Public Class frmPhoneMonitoringLogCalls
 
     Private Sub btnNewContact_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewContact.Click
         ' A company must be chosen first. Its ID is placed in ApplicationVariables.gCompanyID
-        ' before the contact form opens.
+        ' before the contact form opens, and gContactID is cleared so that the form creates one.
         If CLng(cbxCustomerCompany.Value) > 0 Then
             ApplicationVariables.gCompanyID = CInt(cbxCustomerCompany.Value)
+            ApplicationVariables.gContactID = 0
 
             Dim contactForm As New frmContactEdit(frmContactEdit.FormMode.Create)
             If contactForm.ShowDialog = Windows.Forms.DialogResult.OK Then

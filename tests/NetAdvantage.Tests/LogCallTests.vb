@@ -229,6 +229,8 @@ Public Class LogCallTests
     <Fact>
     Public Sub DotButtonsOpenTheirDialogsAndSelectWhatWasAddedOrPicked()
         ApplicationVariables.gContactPicture = New Byte() {}
+        ' As a contact opened from the company view leaves it.
+        ApplicationVariables.gContactID = CInt(jane)
         clsDatabaseFunctions.DepartmentInsert("SA", "Sales", True)
         Ui.Run(Sub()
                    Dim f = OpenFromMenu(Of frmPhoneMonitoringLogCalls)("Calls", "PhoneMonitoringLogCalls")

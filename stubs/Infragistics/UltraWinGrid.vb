@@ -1099,6 +1099,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private _displayMember As String = ""
         Private _valueMember As String = ""
         Private _selectedRow As UltraGridRow
+        Private _pendingValue As Object
         Private _quiet As Integer
         Private _binding As Boolean
 
@@ -1162,9 +1163,11 @@ Namespace Infragistics.Win.UltraWinGrid
             End Set
         End Property
 
-        ''' <summary>Reads the data source again; the selected value stays when a new row has it.</summary>
+        ''' <summary>Reads the data source again; the selected value stays when a new row has it, and a
+        ''' value set while no row had it selects its new row.</summary>
         Public Sub DataBind()
             Dim keep As Object = If(_valueMember <> "", Value, Nothing)
+            Dim pending = _pendingValue
             _binding = True
             Try
                 DisplayLayout.Bind(_dataSource)
@@ -1172,13 +1175,19 @@ Namespace Infragistics.Win.UltraWinGrid
             Finally
                 _binding = False
                 FillItems()
-                ' A new row with the same value keeps it selected, without a ValueChanged.
-                Dim row As UltraGridRow = Nothing
-                If keep IsNot Nothing Then row = Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) ValuesEqual(FieldValue(r, _valueMember), keep))
-                If row IsNot Nothing Then _selectedRow = row
+                ' A new row with the same value keeps it selected, without a ValueChanged; the row of a
+                ' pending value is selected with one.
+                Dim row = FindRow(keep)
+                If row IsNot Nothing Then _selectedRow = row Else row = FindRow(pending)
                 SelectRow(row, row IsNot Nothing)
+                If row Is Nothing Then _pendingValue = pending
             End Try
         End Sub
+
+        Private Function FindRow(ByVal value As Object) As UltraGridRow
+            If value Is Nothing OrElse TypeOf value Is DBNull OrElse _valueMember = "" Then Return Nothing
+            Return Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) ValuesEqual(FieldValue(r, _valueMember), value))
+        End Function
 
         ''' <summary>ValueMember of the selected row; Nothing when none is selected.</summary>
         Public Property Value As Object
@@ -1189,11 +1198,10 @@ Namespace Infragistics.Win.UltraWinGrid
                 Return FieldValue(_selectedRow, member)
             End Get
             Set(ByVal value As Object)
-                Dim row As UltraGridRow = Nothing
-                If value IsNot Nothing AndAlso Not TypeOf value Is DBNull AndAlso _valueMember <> "" Then
-                    row = Rows.Cast(Of UltraGridRow).FirstOrDefault(Function(r) ValuesEqual(FieldValue(r, _valueMember), value))
-                End If
+                Dim row = FindRow(value)
                 SelectRow(row, True)
+                ' A value that no row has yet is kept until a DataBind brings its row.
+                If row Is Nothing AndAlso Not TypeOf value Is DBNull Then _pendingValue = value
             End Set
         End Property
 
@@ -1262,6 +1270,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Private Sub SelectRow(ByVal row As UltraGridRow, ByVal setText As Boolean)
             Dim changed = row IsNot _selectedRow
             _selectedRow = row
+            _pendingValue = Nothing
             _quiet += 1
             Try
                 Dim index = If(row Is Nothing, -1, row.Index)

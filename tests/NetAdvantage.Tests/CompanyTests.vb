@@ -300,17 +300,24 @@ Public Class CompanyTests
 
     <Fact>
     Public Sub LogCallsPicksACustomerAndQuickAddsAnUnknownOneRefusingAnUnknownType()
-        Dim intID As Integer
-        clsDatabaseFunctions.CompanyInsert("ACME", "Acme Pty", "", True, "", "Customer", "", intID)
         Ui.Run(Sub()
                    Dim lc As New frmPhoneMonitoringLogCalls(New Form)
                    lc.Show()
+                   ' A company inserted in the picker, with a contact, and then selected.
                    Ui.OnShown(Of frmCompanyView)(Sub(v)
+                                                     Ui.OnShown(Of frmCompanyEdit)(Sub(e)
+                                                                                       e.cmbCoType.Text = "Customer"
+                                                                                       Code(e, "GAM", "Gamma Glass")
+                                                                                       clsDatabaseFunctions.ContactInsert("GG1", "", "Gina", "Glass", "", "", "", "", "", "", "", True, 1, Id("SELECT CompanyID FROM xCompanies"), 1, New Byte() {})
+                                                                                       Click(e.uebMainMenu, "Company", "Exit")
+                                                                                   End Sub)
+                                                     Click(v.UltraExplorerBar1, "Company", "Insert")
                                                      v.dg.ActiveRow = v.dg.Rows(0)
                                                      Click(v.UltraExplorerBar1, "Company", "Select")
                                                  End Sub)
                    lc.btnNewCustomerCompany.PerformClick()
-                   Assert.Equal(intID, CInt(lc.cbxCustomerCompany.Value))
+                   Assert.Equal("Gamma Glass", lc.cbxCustomerCompany.Text)
+                   Assert.Equal("Gina", lc.cbxCustomerContactName.Rows(0).Cells("ContactFirstName").Value)
 
                    Dim refused As Boolean
                    Ui.SaveDialog(Of frmQuickAddCustomer)(Sub(f)

@@ -1166,7 +1166,7 @@ Namespace Infragistics.Win.UltraWinGrid
         ''' <summary>Reads the data source again; the selected value stays when a new row has it, and a
         ''' value set while no row had it selects its new row.</summary>
         Public Sub DataBind()
-            Dim keep As Object = If(_valueMember <> "", Value, Nothing)
+            Dim keep = Value
             Dim pending = _pendingValue
             _binding = True
             Try

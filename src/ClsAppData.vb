@@ -47,10 +47,10 @@ Public Class ClsAppData
 
     Public Shared Sub RemoveDefaultCompanyTradeAsLinkID()
         Try
-            ' Zero is written as the "no default" marker, and any failure here is ignored.
+            ' Zero is written as the "no default" marker, and any failure here is passed to the caller.
             WriteAppSettingKey("DefaultCompanyTradeAsLinkID", "0")
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 

@@ -34,15 +34,15 @@ Public Class clsAppconfigSettings
         Dim appSettingsNode As XmlNode = xmlDoc.SelectSingleNode("//appSettings")
         Dim keyNode As XmlElement
 
-        ' This throw is outside the Try, so the caller receives it. Errors after this point raise
-        ' no exception.
+        ' This throw is outside the Try, so the caller receives it. Errors after this point are
+        ' passed on to the caller as well.
         If (appSettingsNode Is Nothing) Then Throw New InvalidOperationException("appSettings section not found in config file.")
 
         Try
 
             ' An existing entry is updated in place, and otherwise a new add element is appended.
             ' Either way, one entry per key results.
-            keyNode = CType(appSettingsNode.SelectSingleNode(String.Format("//add[@key='{0}']", key)), XmlElement)
+            keyNode = CType(appSettingsNode.SelectSingleNode(String.Format("add[@key='{0}']", key)), XmlElement)
 
             If (keyNode IsNot Nothing) Then
                 keyNode.SetAttribute("value", value)
@@ -56,7 +56,7 @@ Public Class clsAppconfigSettings
             xmlDoc.Save(getConfigFilePath)
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -73,13 +73,14 @@ Public Class clsAppconfigSettings
         Try
             If (appSettingsNode Is Nothing) Then Throw New InvalidOperationException("appSettings section not found in config file.")
 
-            ' When the key is absent, the lookup yields Nothing and RemoveChild throws, so the
-            ' file is left unsaved.
-            appSettingsNode.RemoveChild(appSettingsNode.SelectSingleNode(String.Format("//add[@key='{0}']", key)))
+            ' An absent key leaves nothing to remove, so the file is left as it is.
+            Dim keyNode As XmlNode = appSettingsNode.SelectSingleNode(String.Format("add[@key='{0}']", key))
+            If keyNode Is Nothing Then Exit Sub
+            appSettingsNode.RemoveChild(keyNode)
             xmlDoc.Save(getConfigFilePath)
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub

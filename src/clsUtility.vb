@@ -39,6 +39,7 @@ Public Class clsUtility
             ' logged below.
             If strToMailAddress.Length > 0 Then
                 clsGeneralMethods.SendEmail(strMessageSubject, strPlaintContent, gEMailSentFrom, strToName, strToMailAddress)
+                Return True
             End If
         Catch ex As Exception
             clsGeneralMethods.WriteToLogFile("SendMissedCallNotificationEmail", ex.Message)
@@ -139,6 +140,7 @@ Public Class clsUtility
     Public Shared Sub SendMail(ByVal message As MailMessage)
         Try
             Dim client As New SmtpClient()
+            AddHandler client.SendCompleted, Sub(sender, e) DirectCast(sender, SmtpClient).Dispose()
             ' SendAsync returns before delivery, so this Catch only sees errors raised while
             ' starting the send; delivery failures arrive through the SendCompleted event. The
             ' message must stay undisposed until then. With no arguments, the client takes its
@@ -152,7 +154,7 @@ Public Class clsUtility
 
     Public Shared Function ValidateEmailAddress(ByVal strEmailAddress As String) As Boolean
         strEmailAddress = Trim(strEmailAddress)
-        Return Text.RegularExpressions.Regex.IsMatch(strEmailAddress, "^[\w\.\-]+@[a-zA-Z0-9\-]+(\.[a-zA-Z0-9\-]{1,})*(\.[a-zA-Z]{2,3}){1,2}$")
+        Return Text.RegularExpressions.Regex.IsMatch(strEmailAddress, "^[\w\.\-]+@[a-zA-Z0-9\-]+(\.[a-zA-Z0-9\-]{1,})*(\.[a-zA-Z]{2,}){1,2}$")
     End Function
 #End Region
 

@@ -62,6 +62,7 @@ Public Class frmAddressTypeView
                 frm.ShowDialog()
 
             Case "Update"
+                If dg.ActiveRow Is Nothing Then Exit Select
                 Dim objID As Object = dg.ActiveRow.Cells(0).Value
 
                 Try
@@ -78,12 +79,13 @@ Public Class frmAddressTypeView
                 Dim i As Object = MsgBox("Are you sure you want to delete Address Type?", MsgBoxStyle.OkCancel, "Deleting Address Type")
                 Select Case i
                     Case MsgBoxResult.Ok
+                        If dg.ActiveRow Is Nothing Then Exit Select
                         Dim objID As Object = dg.ActiveRow.Cells(0).Value
                         Try
                             ' CStr(False) passes the text "False" as the new status.
                             clsDatabaseFunctions.AddressTypeUpdateStatus(CInt(objID), CStr(False))
                         Catch ex As Exception
-
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Deleting Address Type")
                         End Try
                 End Select
 

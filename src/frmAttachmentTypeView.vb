@@ -116,7 +116,9 @@ Public Class frmAttachmentTypeView
                             ' Delete only sets the status to inactive; the row is not removed.
                             clsDatabaseFunctions.AttachmentTypeUpdateStatus(CInt(obj), False)
                         Catch ex As Exception
-
+                            clsGeneralMethods.WriteToLogFile("DeleteAttachmentType", ex.Message)
+                            MsgBox("Attachment Type could not be deleted: " & ex.Message, MsgBoxStyle.Exclamation, _
+                                   "Deleting Attachment Type")
                         End Try
                     End If
                 End If

@@ -32,6 +32,7 @@ Public Class frmAttachmentView
                 Dim frmInsert As New frmAttachmentEdit
                 frmInsert.ShowDialog()
             Case "Update"
+                If dg.ActiveRow Is Nothing Then Exit Select
                 Dim obj As Object = dg.ActiveRow.Cells(0).Value
                 Try
                     ' A first-cell value that cannot convert to Integer falls back to 0, the same
@@ -50,6 +51,7 @@ Public Class frmAttachmentView
                         Dim da As New xAttachmentDataAdapter
 
                         '****** Load the dataSet from the dataAdapter
+                        If dg.ActiveRow Is Nothing Then Exit Select
                         Dim obj As Object = dg.ActiveRow.Cells(0).Value
 
                         Try
@@ -59,6 +61,7 @@ Public Class frmAttachmentView
                             ds.xAttachment(0).Delete()
                             da.Update(ds)
                         Catch ex As Exception
+                            MsgBox("Attachment was not deleted: " & ex.Message, MsgBoxStyle.Exclamation, "Deleting Attachment")
                         End Try
                 End Select
 

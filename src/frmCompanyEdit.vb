@@ -164,6 +164,8 @@ Public Class frmCompanyEdit
                                     End If
                                     If blnCompanyOK Then
                                         lblMsg.Text = "Company Saved."
+                                        mode = FormMode.Edit
+                                        m_strCode = txtCode.Text.Trim
                                     End If
                                 Else
                                     ' The trading-as branches must come before the gCompanyID
@@ -194,6 +196,8 @@ Public Class frmCompanyEdit
                                         End If
                                         If blnCompanyOK Then
                                             lblMsg.Text = "Company Saved."
+                                            mode = FormMode.Edit
+                                            m_strCode = txtCode.Text.Trim
                                         End If
                                     ElseIf blnIsTradingAsType And lngEditedCompanyID > 0 Then
                                         blnCompanyOK = clsDatabaseFunctions.CompanyUpdate(CInt(lngEditedCompanyID), _
@@ -227,16 +231,19 @@ Public Class frmCompanyEdit
                             Me.Close()
                     End Select
                 Case "Addresses"
-                    ' Addresses need a saved company, so an unsaved one is inserted first, without
-                    ' ValidateEntry and with the code as typed. If that insert fails, no address
-                    ' form opens.
-                    If gCompanyID = 0 Then
-                        blnCompanyOK = clsDatabaseFunctions.CompanyInsert(txtCode.Text, txtName.Text, txtABN.Text, _
+                    ' A new address needs a saved company, so before Insert an unsaved one is
+                    ' validated and inserted first, with the code Save would use. If that fails, no
+                    ' address form opens.
+                    If gCompanyID = 0 And e.Item.Text = "Insert" Then
+                        If Not ValidateEntry() Then Exit Sub
+                        blnCompanyOK = clsDatabaseFunctions.CompanyInsert(GetSaveCode(), txtName.Text, txtABN.Text, _
                                                 True, txtNote.Text, cmbCoType.Text, txtWebsite.Text, gCompanyID)
                         If Not blnCompanyOK Then
                             lblMsg.Text = "Error - can not save company."
                             Exit Sub
                         End If
+                        mode = FormMode.Edit
+                        m_strCode = txtCode.Text.Trim
                     End If
                     strKey = e.Item.Text
                     Select Case strKey
@@ -538,8 +545,7 @@ Public Class frmCompanyEdit
 
     ''' <summary>
     ''' Returns False when the code or name is blank, or when the code is already in use. Any
-    ''' exception ends in the empty Catch, so the function returns its default False and Save does
-    ''' nothing, with no message.
+    ''' exception is shown and logged, and the function returns False.
     ''' </summary>
     Private Function ValidateEntry() As Boolean
         Try
@@ -549,9 +555,9 @@ Public Class frmCompanyEdit
                 Return False
             End If
 
-            ' Create mode rejects any existing company with this code.
+            ' Create mode rejects any existing company with the code that will be inserted.
             If mode = FormMode.Create Then
-                Dim dsCoCode As DataSet = clsDatabaseFunctions.GetCompanyByCodeName(txtCode.Text, "")
+                Dim dsCoCode As DataSet = clsDatabaseFunctions.GetCompanyByCodeName(GetSaveCode(), "")
                 If dsCoCode.Tables(0).Rows.Count > 0 Then
                     MessageBox.Show("Duplicate Company Code! Try again!", "Insert/Update Company", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     Return False
@@ -577,8 +583,17 @@ Public Class frmCompanyEdit
 
             Return True
         Catch ex As Exception
-
+            MessageBox.Show("Error ValidateEntry" & ex.Message)
+            clsGeneralMethods.WriteToLogFile("ValidateCompany", ex.Message)
+            Return False
         End Try
+    End Function
+
+    Private Function GetSaveCode() As String
+        If txtCode.Text.ToLower.Contains("default") Then
+            Return txtName.Text & " " & cmbCoType.Text
+        End If
+        Return txtCode.Text
     End Function
 
 

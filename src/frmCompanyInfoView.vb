@@ -131,8 +131,8 @@ Public Class frmCompanyInfoView
                         MsgBoxButtonClicked = MsgBox("Are you sure you want to delete company address?", MsgBoxStyle.YesNo, "Delete Data")
                         Select Case MsgBoxButtonClicked
                             Case MsgBoxResult.Yes
-                                ' With no active row the exception is swallowed: nothing is
-                                ' deleted and no message is shown.
+                                ' With no active row the exception is caught: nothing is
+                                ' deleted and an error message is shown.
                                 Try
                                     If Not dgAddresses.ActiveRow.Cells(0).Value Is Nothing Then
                                         Dim id As Object = dgAddresses.ActiveRow.Cells(0).Value
@@ -144,6 +144,7 @@ Public Class frmCompanyInfoView
                                         End If
                                     End If
                                 Catch ex As Exception
+                                    SetTextResult("Deleted Error", Color.Red)
                                 End Try
                         End Select
                         ' Runs even when the user answers No.
@@ -184,8 +185,10 @@ Public Class frmCompanyInfoView
                                         ' Contacts are deactivated through a status change rather
                                         ' than deleted.
                                         clsDatabaseFunctions.ContactUpdateStatus(CInt(id), False)
+                                        SetTextResult("Deleted Company Contact", Color.Green)
                                     End If
                                 Catch ex As Exception
+                                    SetTextResult("Deleted Error", Color.Red)
                                 End Try
                         End Select
                         PopulateContactGrid(gCompanyID)
@@ -195,11 +198,13 @@ Public Class frmCompanyInfoView
             Case "Trading As"
                 Select Case e.Item.Text
                     Case "Insert"
-                        ' From here gCompanyID holds 0 until Save or Load sets it again. Address
-                        ' and contact refreshes read that global.
+                        ' gCompanyID holds 0 while the edit form is open and is restored afterwards.
+                        ' Address and contact refreshes read that global.
+                        Dim savedCompanyID = gCompanyID
                         gCompanyID = 0
                         Dim frm As New frmCompanyEdit(True, gCompanyID, 0, Nothing, frmCompanyEdit.FormMode.Create)
                         frm.ShowDialog()
+                        gCompanyID = savedCompanyID
                         PopulateTradingAsGrid()
                     Case "Update"
                         ' id stays 0 when no trading-as row is active.
@@ -213,7 +218,7 @@ Public Class frmCompanyInfoView
                                 id = 0
                             End If
                         Catch ex As Exception
-                            gCompanyID = 0
+                            id = 0
                         End Try
                         Dim frm As New frmCompanyEdit(True, gCompanyID, id, Nothing, frmCompanyEdit.FormMode.Edit)
                         frm.ShowDialog()
@@ -225,14 +230,16 @@ Public Class frmCompanyInfoView
                             Case MsgBoxResult.Yes
                                 Try
                                     If Not dgTradingAs.ActiveRow.Cells("CompanyID").Value Is Nothing Then
-                                        ' Overwrites gCompanyID with the trading-as company's ID.
-                                        ' Address and contact refreshes read that global.
-                                        gCompanyID = dgTradingAs.ActiveRow.Cells("CompanyID").Value
+                                        ' Reads the trading-as company's ID into a local, leaving
+                                        ' gCompanyID for the address and contact refreshes.
+                                        Dim id As Object = dgTradingAs.ActiveRow.Cells("CompanyID").Value
                                         ' Deactivation only. The company drops out of the grid
                                         ' because PopulateTradingAsGrid keeps only active rows.
-                                        clsDatabaseFunctions.CompanyChangeStatus(gCompanyID, False)
+                                        clsDatabaseFunctions.CompanyChangeStatus(id, False)
+                                        SetTextResult("Deleted Company", Color.Green)
                                     End If
                                 Catch ex As Exception
+                                    SetTextResult("Deleted Error", Color.Red)
                                 End Try
                         End Select
                         PopulateTradingAsGrid()
@@ -254,9 +261,9 @@ Public Class frmCompanyInfoView
         If ds.Tables(0).Rows.Count = 1 Then
             txtCode.Text = ds.Tables(0).Rows(0).Item(1)
             txtName.Text = ds.Tables(0).Rows(0).Item(2)
-            txtABN.Text = ds.Tables(0).Rows(0).Item(3)
-            txtNote.Text = ds.Tables(0).Rows(0).Item(6)
-            txtWebsite.Text = ds.Tables(0).Rows(0).Item(8)
+            txtABN.Text = ds.Tables(0).Rows(0).Item(3).ToString()
+            txtNote.Text = ds.Tables(0).Rows(0).Item(6).ToString()
+            txtWebsite.Text = ds.Tables(0).Rows(0).Item(8).ToString()
             id = ds.Tables(0).Rows(0).Item(0)
         Else
         End If

@@ -66,6 +66,7 @@ Public Class frmCompanyTypeView
                 frm.ShowDialog()
             Case "Update"
                 Dim _selected As Object
+                If dg.ActiveRow Is Nothing Then Exit Select
                 _selected = dg.ActiveRow.Cells(0).Value
                 Try
                     ' An ID that does not convert falls back to 0, the same value Insert sets.
@@ -86,6 +87,7 @@ Public Class frmCompanyTypeView
                         CompanyType = New xCompanyTypesDataSet
                         CompanyTypeTA = New xCompanyTypesDataAdapter
                         Dim _selected As Object
+                        If dg.ActiveRow Is Nothing Then Exit Select
                         _selected = dg.ActiveRow.Cells(0).Value
                         Try
                             CompanyTypeTA.Fill(CompanyType, _selected)
@@ -93,6 +95,7 @@ Public Class frmCompanyTypeView
                             CompanyType.xCompanyTypes(0).CompanyTypeShow = False
                             CompanyTypeTA.Update(CompanyType)
                         Catch ex As Exception
+                            MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Deleting Company Type")
                         End Try
                 End Select
 

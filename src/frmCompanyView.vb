@@ -106,8 +106,8 @@ Public Class frmCompanyView
         gridNav.MyGrid = dg
     End Sub
     ''' <summary>
-    ''' Uses intCoID from the last activated row. Any failure is swallowed and the staff grid keeps
-    ''' its current contents.
+    ''' Uses intCoID from the last activated row. Any failure is logged and the staff grid is
+    ''' cleared.
     ''' </summary>
     Private Sub PopulateDGEmployee()
         Try
@@ -116,6 +116,8 @@ Public Class frmCompanyView
             dgEmployee.DataSource = ds
             dgEmployee.DataBind()
         Catch ex As Exception
+            dgEmployee.DataSource = Nothing
+            clsGeneralMethods.WriteToLogFile("CompanyContacts", ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -270,6 +272,7 @@ Public Class frmCompanyView
                 If Not dg.ActiveRow Is Nothing Then
                     cmbCompany.Value = dg.ActiveRow.Cells(0).Value
                     Me.Close()
+                    Exit Sub
                 Else
                     Exit Sub
                 End If

@@ -62,8 +62,9 @@ Public Class frmConfigurationView
             Select Case e.Item.Text
                 Case "Insert"
                     gConfigurationKey = ""
-                    Dim frmE As New frmConfigurationEdit
-                    frmE.ShowDialog()
+                    Using frmE As New frmConfigurationEdit
+                        frmE.ShowDialog()
+                    End Using
                 Case "Update"
                     Try
                         ' With no active row, ActiveRow is Nothing, so the key falls back to "" as
@@ -73,12 +74,14 @@ Public Class frmConfigurationView
                     Catch ex As Exception
                         gConfigurationKey = ""
                     End Try
-                    Dim frmE As New frmConfigurationEdit
-                    frmE.ShowDialog()
+                    Using frmE As New frmConfigurationEdit
+                        frmE.ShowDialog()
+                    End Using
             End Select
             PopulateDG(txtKey.Text, txtValue.Text, txtPC.Text)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -90,6 +90,11 @@ Public Class frmDatabaseConnection
                 End If
             Next
         Catch ex As Exception
+        Finally
+            Try
+                SQLServer.DisConnect()
+            Catch
+            End Try
         End Try
     End Sub
 

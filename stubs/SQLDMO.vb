@@ -74,6 +74,10 @@ Namespace SQLDMO
             Next
         End Sub
 
+        ' Connect holds no connection open, so there is nothing to close.
+        Public Sub DisConnect()
+        End Sub
+
         Public ReadOnly Property Databases() As List(Of Database)
             Get
                 Return mDatabases

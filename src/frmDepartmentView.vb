@@ -85,6 +85,7 @@ Public Class frmDepartmentView
                 ApplicationVariables.gDepartmentID = 0
                 frmDepartment = New frmDepartmentEdit(frmDepartmentEdit.FormMode.Create)
                 frmDepartment.ShowDialog()
+                frmDepartment.Dispose()
             Case "Update"
                 Try
                     If Not dg.ActiveRow Is Nothing Then
@@ -93,6 +94,7 @@ Public Class frmDepartmentView
                         ApplicationVariables.gDepartmentID = CInt(objPkey)
                         frmDepartment = New frmDepartmentEdit(frmDepartmentEdit.FormMode.Edit)
                         frmDepartment.ShowDialog()
+                        frmDepartment.Dispose()
                     End If
                 Catch ex As Exception
                     ApplicationVariables.gDepartmentID = 0
@@ -111,6 +113,7 @@ Public Class frmDepartmentView
                                 clsDatabaseFunctions.DepartmentUpdateStatus(CInt(objPkey), False)
                             Catch ex As Exception
                                 clsGeneralMethods.WriteToLogFile("DepartmentDeleteMnu", ex.Message)
+                                MsgBox("The Department could not be deleted.", MsgBoxStyle.Exclamation, "Deleting Department")
                             End Try
                     End Select
 

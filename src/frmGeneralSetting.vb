@@ -61,7 +61,7 @@ Public Class frmGeneralSetting
         End If
 
         ' frmParent is set only by the constructor that takes a form.
-        If frmParent.WindowState = FormWindowState.Maximized Then
+        If frmParent IsNot Nothing AndAlso frmParent.WindowState = FormWindowState.Maximized Then
             Me.WindowState = FormWindowState.Maximized
         Else
             Me.WindowState = FormWindowState.Normal

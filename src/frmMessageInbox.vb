@@ -56,14 +56,14 @@ Public Class frmMessageInbox
             Dim activeRow As UltraGridRow = Me.dgMessages.ActiveRow
 
             Try
-                ' If a cell is missing or its value is Nothing, the exception is swallowed, so the
+                ' If a cell is missing, the exception is swallowed, so the
                 ' fields above may still show parts of the previously selected row.
-                Me.txtMessage.Text = activeRow.Cells("Message").Value.ToString()
-                Me.lblTitle.Text = activeRow.Cells("Title").Value.ToString()
+                Me.txtMessage.Text = Convert.ToString(activeRow.Cells("Message").Value)
+                Me.lblTitle.Text = Convert.ToString(activeRow.Cells("Title").Value)
                 ' Changing cbxCompleted.Checked here fires cbxCompleted_CheckedChanged, which
                 ' loads the message and calls Update. Selecting a row whose status differs from
                 ' the last one therefore writes that status back to the database.
-                If (activeRow.Cells("Status").Value.ToString().ToLower() = "completed") Then
+                If (Convert.ToString(activeRow.Cells("Status").Value).ToLower() = "completed") Then
                     Me.cbxCompleted.Checked = True
                 Else
                     Me.cbxCompleted.Checked = False
@@ -82,20 +82,22 @@ Public Class frmMessageInbox
             Try
                 Dim msgID As Long = CType(activeRow.Cells("MessageID").Value.ToString, Long)
                 Dim msg As CallMessage = clsDatabaseFunctions.GetCallMessage(msgID)
+                Dim strStatus As String
                 If (Me.cbxCompleted.Checked) Then
                     ' Statuses are looked up by name, so "Completed" and "Unprocessed" must match
                     ' the stored call status names exactly.
                     msg.CallStatusID = clsDatabaseFunctions.GetCallStatus("Completed").CallStatusID
-                    ' The grid cell is updated as well, so the list shows the new status without
-                    ' another search.
-                    activeRow.Cells("Status").Value = "Completed"
+                    ' The grid cell is updated after the save, so the list shows the new status
+                    ' without another search.
+                    strStatus = "Completed"
                 Else
                     msg.CallStatusID = clsDatabaseFunctions.GetCallStatus("Unprocessed").CallStatusID
-                    activeRow.Cells("Status").Value = "Unprocessed"
+                    strStatus = "Unprocessed"
                 End If
                 msg.Update()
+                activeRow.Cells("Status").Value = strStatus
             Catch ex As Exception
-                SetTextResult("Please Select Message!", Color.Red)
+                SetTextResult("Failed to update Message", Color.Red)
             End Try
         Else
             SetTextResult("Please Select Message!", Color.Red)

@@ -964,7 +964,7 @@ Partial Class frmPhoneCallList
         '
         'frmPhoneCallList
         '
-        Me.AcceptButton = Me.btnClear
+        Me.AcceptButton = Me.btnSearch
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(818, 768)

@@ -37,10 +37,13 @@ Public Class frmPhoneCallList
     End Sub
 
     ''' <summary>
-    ''' The Load handler reads frmParent's WindowState and Size, so frmParent must be set before the
-    ''' form loads.
+    ''' The Load handler reads frmParent's WindowState and Size to size the grid. Without a parent
+    ''' form the designer layout is kept.
     ''' </summary>
     Private Sub frmPhoneCallList_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If IsNothing(frmParent) Then
+            Return
+        End If
         If frmParent.WindowState = FormWindowState.Maximized Then
             Me.WindowState = FormWindowState.Maximized
             ' Grid height is the parent's height minus the stats panel, the search box and a 130
@@ -359,7 +362,8 @@ Public Class frmPhoneCallList
                 frmEdit.ShowDialog()
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.OkOnly, "Error")
+            WriteToLogFile("CallList", ex.Message)
         End Try
     End Sub
     Private Sub SetTextResult(ByVal strText As String, ByVal color As System.Drawing.Color)

@@ -97,16 +97,16 @@ Partial Public Class frmPhoneMonitoringLogCalls
             InitCallStatus()
             InitCbxReferTo()
             InitDefaultValue()
-            ' The time is set as text in day/month/year, 12-hour form, so seconds are dropped; a
+            ' The time is passed through text in day/month/year, 12-hour form, so seconds are dropped; a
             ' call at 14:05:37 shows as 02:05 PM.
-            dtpTimeOfCall.Value = DateTime.Now.ToString("dd/MM/yy hh:mm tt")
+            dtpTimeOfCall.Value = DateTime.ParseExact(DateTime.Now.ToString("dd/MM/yy hh:mm tt", System.Globalization.CultureInfo.InvariantCulture), "dd/MM/yy hh:mm tt", System.Globalization.CultureInfo.InvariantCulture)
             ' These run after the defaults and the current time, so a stored call's values replace
             ' them.
             If mode = FormMode.Edit Then
                 cbxCustomerContactName.Value = callCurrent.ContactID
                 txtCallNotes.Text = callCurrent.CallNotes
                 txtInquiry.Text = callCurrent.CallEnquiry
-                dtpTimeOfCall.Value = callCurrent.CallDate.ToString("dd/MM/yy hh:mm tt")
+                dtpTimeOfCall.Value = DateTime.ParseExact(callCurrent.CallDate.ToString("dd/MM/yy hh:mm tt", System.Globalization.CultureInfo.InvariantCulture), "dd/MM/yy hh:mm tt", System.Globalization.CultureInfo.InvariantCulture)
                 txtFaxNo.Text = callCurrent.CallContactFax
                 txtTeleNo.Text = callCurrent.CallContactPhone
                 txtEmail.Text = callCurrent.CallContactEmail

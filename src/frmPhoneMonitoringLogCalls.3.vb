@@ -153,7 +153,7 @@ Partial Public Class frmPhoneMonitoringLogCalls
 
     Private Sub InitCbxTradingAs()
         ' This branch runs on every company change while editing. It rebinds the list for the
-        ' selected company and then selects the call's saved trading-as ID in it.
+        ' selected company and selects the call's saved trading-as ID when it belongs to that company.
         If mode = FormMode.Edit Then
             Me.cbxTradingAs.DisplayMember = "CompanyName"
             Me.cbxTradingAs.ValueMember = "CompanyID"
@@ -166,7 +166,9 @@ Partial Public Class frmPhoneMonitoringLogCalls
 
             Dim ctaCurrent As New CompanyTradeAs
             ctaCurrent.Fill(callCurrent.CompanyTradeAsID)
-            Me.cbxTradingAs.Value = ctaCurrent.TradeAsID
+            If CLng(ctaCurrent.CompanyID) = CLng(cbxCompanyName.Value) Then
+                Me.cbxTradingAs.Value = ctaCurrent.TradeAsID
+            End If
         Else
             ' In Create mode with no company chosen, the trading-as list is unbound rather than
             ' loaded.
@@ -187,8 +189,10 @@ Partial Public Class frmPhoneMonitoringLogCalls
 
         ' Caption and width are set by position, so they land on whatever column is fifth in the
         ' bound data.
-        Me.cbxTradingAs.DisplayLayout.Bands(0).Columns(4).Header.Caption = "Company Name"
-        Me.cbxTradingAs.DisplayLayout.Bands(0).Columns(4).Width = 200
+        If Not IsNothing(Me.cbxTradingAs.DataSource) Then
+            Me.cbxTradingAs.DisplayLayout.Bands(0).Columns(4).Header.Caption = "Company Name"
+            Me.cbxTradingAs.DisplayLayout.Bands(0).Columns(4).Width = 200
+        End If
     End Sub
 
     Private Sub InitCbxCalledFromCompany()
@@ -315,14 +319,14 @@ Partial Public Class frmPhoneMonitoringLogCalls
 
     Private Sub cbxCustomerCompany_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxCustomerCompany.ValueChanged
 
+        ' The contact text is cleared on every customer change, before the contact list is
+        ' reloaded.
+        Me.cbxCustomerContactName.Text = ""
+
         ' init the customer contacts
         If Me.cbxCustomerCompany.Text.Length > 0 Then
             InitCbxCustomerContactName()
         End If
-
-        ' The contact text is cleared after every customer change, even after the contact list has
-        ' just been reloaded.
-        Me.cbxCustomerContactName.Text = ""
 
     End Sub
 

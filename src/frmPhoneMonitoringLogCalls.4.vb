@@ -220,6 +220,8 @@ Partial Public Class frmPhoneMonitoringLogCalls
             Else
                 txtEmail.BackColor = Color.White
             End If
+        Else
+            txtEmail.BackColor = Color.White
         End If
 
 

@@ -60,7 +60,9 @@ Public Class frmPrivilegeView
                 Dim f As New frmPrivilegeEdit
                 ' ShowDialog blocks, so the reload at the end runs only after the editor closes.
                 f.ShowDialog()
+                f.Dispose()
             Case "Update"
+                If dg.ActiveRow Is Nothing Then Exit Select
                 Dim strPrivilegeID As Object = dg.ActiveRow.Cells(0).Value
                 Try
                     ApplicationVariables.gPrivilegeID = CType(strPrivilegeID, Integer)
@@ -70,6 +72,7 @@ Public Class frmPrivilegeView
                 End Try
                 Dim f As New frmPrivilegeEdit
                 f.ShowDialog()
+                f.Dispose()
             Case "Delete"
 
                 Dim msgConfirm As Object
@@ -80,15 +83,16 @@ Public Class frmPrivilegeView
 
                         Dim xPrivileges As New PhoneMonitoringBF.xPrivilegesDataSet
                         Dim xPrivilegesTa As New PhoneMonitoringBF.xPrivilegesDataAdapter
+                        If dg.ActiveRow Is Nothing Then Exit Select
                         Dim mPrivilegeID As Object = dg.ActiveRow.Cells(0).Value
-                        ' Any failure in the fill, delete or update is discarded, and the grid is
+                        ' Any failure in the fill, delete or update is reported, and the grid is
                         ' still reloaded below.
                         Try
                             xPrivilegesTa.Fill(xPrivileges, mPrivilegeID)
                             xPrivileges.xPrivileges(0).Delete()
                             xPrivilegesTa.Update(xPrivileges)
                         Catch ex As Exception
-
+                            MsgBox("Unable to delete privilege: " & ex.Message, MsgBoxStyle.Exclamation, "Deleting Privileges")
                         End Try
 
                 End Select

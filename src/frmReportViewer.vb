@@ -37,6 +37,8 @@ Public Class frmReportViewer
             ' traced.
             clsGeneralMethods.WriteToLogFile("Load Report", ex.Message)
             clsGeneralMethods.WriteToLogFile("File Path", str)
+            objRpt.Dispose()
+            Exit Sub
         End Try
 
         'all reports will be listed here
@@ -190,5 +192,14 @@ Public Class frmReportViewer
         objRpt.SetDataSource(ds.Tables(0))
         Me.crystalRptVw.ReportSource = objRpt
         crystalRptVw.Refresh()
+    End Sub
+
+    Private Sub frmReportViewer_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Dim rpt As ReportDocument = TryCast(Me.crystalRptVw.ReportSource, ReportDocument)
+        Me.crystalRptVw.ReportSource = Nothing
+        If rpt IsNot Nothing Then
+            rpt.Close()
+            rpt.Dispose()
+        End If
     End Sub
 End Class

@@ -3,6 +3,7 @@
 Namespace CrystalDecisions.CrystalReports.Engine
 
     Public Class ReportDocument
+        Inherits System.ComponentModel.Component
         Private ReadOnly mDefinition As New ReportDefinition
         Private mFileName As String = ""
         Private mData As DataTable
@@ -30,6 +31,12 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
         Public Sub SetDataSource(ByVal dataTable As DataTable)
             mData = dataTable
+        End Sub
+
+        ' Lets go of the loaded file and its rows.
+        Public Sub Close()
+            mFileName = ""
+            mData = Nothing
         End Sub
 
         Friend ReadOnly Property Data() As DataTable

@@ -21,14 +21,14 @@ Public Class frmSalutationEdit
     End Function
 
     Private Sub btnSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveExit.Click
-        ' Only null or empty text is rejected here; text made only of spaces passes this check.
-        If String.IsNullOrEmpty(Me.txtSalutation.Text) = True Then
+        ' Text that is empty once leading and trailing spaces are removed is rejected here.
+        If String.IsNullOrEmpty(Me.txtSalutation.Text.Trim) = True Then
             MsgBox("Salutation is empty.", MsgBoxStyle.OkOnly, "Data Error")
             Exit Sub
         End If
 
         If gSalutationID = 0 Then
-            clsDatabaseFunctions.SalutationInsert(txtSalutation.Text)
+            clsDatabaseFunctions.SalutationInsert(txtSalutation.Text.Trim)
         Else
             clsDatabaseFunctions.SalutationUpdate(gSalutationID, Me.txtSalutation.Text.Trim)
         End If

@@ -65,6 +65,7 @@ Public Class frmSalutationView
                 Dim frm As New frmSalutationEdit
                 frm.ShowDialog()
             Case "Update"
+                If dg.ActiveRow Is Nothing Then Exit Select
                 Dim salutationID As Object = dg.ActiveRow.Cells(0).Value
                 Try
                     gSalutationID = CInt(salutationID)
@@ -79,13 +80,14 @@ Public Class frmSalutationView
                     Case vbOK
                         Dim customerDS As New PhoneMonitoringBF.xSalutationDataSet
                         Dim customerAdapter As New PhoneMonitoringBF.xSalutationDataAdapter
+                        If dg.ActiveRow Is Nothing Then Exit Select
                         salutationID = dg.ActiveRow.Cells(0).Value
                         Try
                             customerAdapter.Fill(customerDS, salutationID)
                             customerDS.xSalutation(0).Delete()
                             customerAdapter.Update(customerDS)
                         Catch ex As Exception
-
+                            MsgBox("Unable to delete salutation: " & ex.Message, vbOKOnly, "Deleting User")
                         End Try
                 End Select
 

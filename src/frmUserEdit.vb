@@ -55,9 +55,8 @@ Public Class frmUserEdit
             End If
 
         Catch ex As Exception
-            result = -1
-
             clsGeneralMethods.WriteToLogFile("CheckingDuplicateUserName", ex.Message)
+            Throw
         End Try
 
         Return result
@@ -163,6 +162,7 @@ Public Class frmUserEdit
 
         Catch ex As Exception
             clsGeneralMethods.WriteToLogFile("SaveExitUpdUserClicked", ex.Message)
+            MsgBox("The user could not be saved: " & ex.Message, MsgBoxStyle.Critical, "Insert/Update Info")
         End Try
 
         Return

@@ -6,6 +6,7 @@ Imports PhoneMonitoringBO
 Public Class frmUserGeneralInfoView
     Inherits System.Windows.Forms.Form
     Private frmParent As Form
+    Private blnLoaded As Boolean = False
 
     Public Sub New()
 
@@ -28,6 +29,7 @@ Public Class frmUserGeneralInfoView
         Else
             Me.WindowState = FormWindowState.Normal
         End If
+        blnLoaded = True
     End Sub
 
     Private Sub uebMainMenu_ItemClick(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinExplorerBar.ItemEventArgs) Handles uebMainMenu.ItemClick
@@ -164,8 +166,10 @@ Public Class frmUserGeneralInfoView
     End Function
 
     Private Sub frmUserGeneralInfoView_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
-        ' Every resize, including the maximize at load, re-reads the stored values into the fields
-        ' and replaces unsaved typing.
-        InitFormData()
+        ' Only resizes before loading completes, such as the maximize at load, re-read the stored
+        ' values into the fields; later resizes keep unsaved typing.
+        If Not blnLoaded Then
+            InitFormData()
+        End If
     End Sub
 End Class

@@ -76,7 +76,11 @@ Public Class frmDatabaseEnterprise
                 End If
             Next DB
         Catch ex As Exception
-
+        Finally
+            Try
+                mySrv.DisConnect()
+            Catch
+            End Try
         End Try
 
     End Sub

@@ -265,6 +265,7 @@ Public Class frmCompanyView
                     End If
                 Catch ex As Exception
                     clsGeneralMethods.WriteToLogFile("DeleteCompany", ex.Message)
+                    MsgBox("The company could not be made inactive.", MsgBoxStyle.Exclamation, "Change Status")
                     Exit Sub
                 End Try
 

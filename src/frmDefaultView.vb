@@ -99,7 +99,7 @@ Public Class frmDefaultView
 							ds.xDefaults.Item(0).Delete()
 							da.Update(ds)
 						Catch ex As Exception
-
+							MsgBox(ex.Message, MsgBoxStyle.Exclamation, "Deleting Defaults")
 						End Try
 				End Select
 			Case Else

@@ -130,6 +130,7 @@ Public Class frmUsersView
                 Catch ex As Exception
                     gUserID = 0
                     clsGeneralMethods.WriteToLogFile("UserDeleteMnuClicked", ex.Message)
+                    MsgBox("The user could not be made inactive.", MsgBoxStyle.Exclamation, "User Status")
 
                 End Try
             Case Is = "Select"

@@ -613,10 +613,10 @@ Public Class frmCompanyEdit
             daAddresses.Fill(dsAddresses, CLng(intID))
             txtCode.Text = CType(dsAddresses.Tables(0).Rows(0).Item(1), String)
             txtName.Text = CType(dsAddresses.Tables(0).Rows(0).Item(2), String)
-            txtABN.Text = CType(dsAddresses.Tables(0).Rows(0).Item(3), String)
-            txtNote.Text = CType(dsAddresses.Tables(0).Rows(0).Item(6), String)
+            txtABN.Text = dsAddresses.Tables(0).Rows(0).Item(3).ToString()
+            txtNote.Text = dsAddresses.Tables(0).Rows(0).Item(6).ToString()
             cmbCoType.Value = dsAddresses.Tables(0).Rows(0).Item(7)
-            txtWebsite.Text = CType(dsAddresses.Tables(0).Rows(0).Item("CompanyWebsite"), String)
+            txtWebsite.Text = dsAddresses.Tables(0).Rows(0).Item("CompanyWebsite").ToString()
 
         Catch ex As Exception
             MessageBox.Show("Error PopulateForm" & ex.Message)

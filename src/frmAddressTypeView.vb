@@ -60,6 +60,7 @@ Public Class frmAddressTypeView
                 gAddressTypeID = 0
                 Dim frm As New frmAddressTypeEdit()
                 frm.ShowDialog()
+                frm.Dispose()
 
             Case "Update"
                 If dg.ActiveRow Is Nothing Then Exit Select
@@ -74,6 +75,7 @@ Public Class frmAddressTypeView
                 End Try
                 Dim frm As New frmAddressTypeEdit()
                 frm.ShowDialog()
+                frm.Dispose()
 
             Case "Delete"
                 Dim i As Object = MsgBox("Are you sure you want to delete Address Type?", MsgBoxStyle.OkCancel, "Deleting Address Type")

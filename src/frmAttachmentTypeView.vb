@@ -86,6 +86,7 @@ Public Class frmAttachmentTypeView
                 ApplicationVariables.gAttachmentTypeID = 0
                 Dim frm As New frmAttachmentTypeEdit()
                 Call frm.ShowDialog()
+                frm.Dispose()
             Case Is = "Update"
                 Try
                     If Me.dg.ActiveRow IsNot Nothing Then
@@ -95,6 +96,7 @@ Public Class frmAttachmentTypeView
 
                         Dim frm As New frmAttachmentTypeEdit()
                         Call frm.ShowDialog()
+                        frm.Dispose()
                     End If
                 Catch ex As Exception
                     ApplicationVariables.gAttachmentTypeID = 0

@@ -31,6 +31,7 @@ Public Class frmAttachmentView
                 gAttachmentTypeID = 0
                 Dim frmInsert As New frmAttachmentEdit
                 frmInsert.ShowDialog()
+                frmInsert.Dispose()
             Case "Update"
                 If dg.ActiveRow Is Nothing Then Exit Select
                 Dim obj As Object = dg.ActiveRow.Cells(0).Value
@@ -43,6 +44,7 @@ Public Class frmAttachmentView
                 End Try
                 Dim frmUpdate As New frmAttachmentEdit
                 frmUpdate.ShowDialog()
+                frmUpdate.Dispose()
             Case "Delete"
                 Dim answer = MsgBox("Are you sure you want to delete Attachment?", MsgBoxStyle.OkCancel, "Deleting Attachment")
                 Select Case answer

@@ -64,6 +64,7 @@ Public Class frmCompanyTypeView
                 gCompanyTypeID = 0
                 Dim frm As New frmCompanyTypeEdit
                 frm.ShowDialog()
+                frm.Dispose()
             Case "Update"
                 Dim _selected As Object
                 If dg.ActiveRow Is Nothing Then Exit Select
@@ -76,6 +77,7 @@ Public Class frmCompanyTypeView
                 End Try
                 Dim frm As New frmCompanyTypeEdit
                 frm.ShowDialog()
+                frm.Dispose()
             Case "Delete"
                 Dim msgReturn As Object
                 Dim CompanyType As xCompanyTypesDataSet

@@ -70,6 +70,7 @@ Public Class frmDefaultView
 				ApplicationVariables.gDefaultID = 0
 				Dim frm As New frmDefaultEdit
 				frm.ShowDialog()
+				frm.Dispose()
 
 			Case "Update"
 				Dim strID As Object
@@ -83,6 +84,7 @@ Public Class frmDefaultView
 				End Try
 				Dim frm As New frmDefaultEdit
 				frm.ShowDialog()
+				frm.Dispose()
 
 			Case "Delete"
 				Dim intResponse As Object

@@ -64,6 +64,7 @@ Public Class frmSalutationView
                 gSalutationID = 0
                 Dim frm As New frmSalutationEdit
                 frm.ShowDialog()
+                frm.Dispose()
             Case "Update"
                 If dg.ActiveRow Is Nothing Then Exit Select
                 Dim salutationID As Object = dg.ActiveRow.Cells(0).Value
@@ -74,6 +75,7 @@ Public Class frmSalutationView
                 End Try
                 Dim frm As New frmSalutationEdit
                 frm.ShowDialog()
+                frm.Dispose()
             Case "Delete"
                 Dim salutationID As Object = MsgBox("Are you sure you want to delete user?", vbOKCancel, "Deleting User")
                 Select Case salutationID

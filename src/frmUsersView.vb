@@ -99,6 +99,7 @@ Public Class frmUsersView
                 gUserID = 0
                 Dim frm As New frmUserEdit(frmUserEdit.FormMode.Create)
                 frm.ShowDialog()
+                frm.Dispose()
             Case Is = "Update"
                 Try
                     If Not gridUserNav.ActiveRow Is Nothing Then
@@ -108,6 +109,7 @@ Public Class frmUsersView
                         gUserID = cellValue
                         Dim frm As New frmUserEdit(frmUserEdit.FormMode.Edit)
                         frm.ShowDialog()
+                        frm.Dispose()
                     End If
                 Catch ex As Exception
                     gUserID = 0

@@ -69,7 +69,9 @@ Public Class CallListTests
                    Assert.Equal("", l.cbxStatus.Text & l.cbxReferTo.Text)
                    Assert.Equal("A B C", Search(l))
                    l.cbxCompanyName.Text = "Acme"
-                   Assert.Equal("A C", Search(l))
+                   ' Enter in the criteria searches, as the button does.
+                   Ui.Invoke(l, "ProcessDialogKey", Keys.Enter)
+                   Assert.Equal("A C", Found(l))
                    Assert.Equal(1, l.cbxTradingAs.Rows.Count)
                    l.cbxTradingAs.Text = "Acme Trading"
                    Assert.Equal("A", Search(l))

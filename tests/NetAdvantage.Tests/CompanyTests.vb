@@ -99,6 +99,10 @@ Public Class CompanyTests
                    Assert.Equal({"Company code can not be blank.", "Company name can not be blank."}, Ui.Messages)
                    Dim intID As Integer = Id("SELECT CompanyID FROM xCompanies WHERE CompanyCode = 'ACME'")
                    Assert.Equal(intID, gCompanyID)
+                   ' Saved again, the new company is updated rather than refused as a duplicate of itself.
+                   f.txtNote.Text = "Head office"
+                   Click(f.uebMainMenu, "Company", "Save")
+                   Assert.Equal("Head office", Db.Scalar("SELECT CompanyNote FROM xCompanies WHERE CompanyID = " & intID))
 
                    Ui.SaveDialog(Of frmAddressEdit)(Sub(a)
                                                         a.cmbAddressTypes.Text = "Postal"

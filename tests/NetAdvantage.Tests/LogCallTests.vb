@@ -157,6 +157,14 @@ Public Class LogCallTests
                    Click(f.uebMainMenu, "General", "GeneralSave")
                    Assert.Equal("Fields in red are invalid", f.lblErrorInfo.Text)
                    Assert.Equal({False, True}, {combos.Any(Function(c) c.Appearance.BackColor = Drawing.Color.Red), f.txtEmail.BackColor = Drawing.Color.Red})
+                   ' Still refused for the referral: an emptied email is no longer red, nor is one whose
+                   ' top-level domain has four letters.
+                   f.cbxReferral.Text = ""
+                   For Each strEmail In {"", "jane@acme.info"}
+                       f.txtEmail.Text = strEmail
+                       Click(f.uebMainMenu, "General", "GeneralSave")
+                       Assert.False(f.txtEmail.BackColor = Drawing.Color.Red, strEmail)
+                   Next
                End Sub)
         Assert.Equal(0L, CLng(Db.Scalar("SELECT COUNT(*) FROM Call")))
     End Sub

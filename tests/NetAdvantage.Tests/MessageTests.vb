@@ -194,8 +194,10 @@ Public Class MessageTests
                    Dim timer = CType(GetType(frmMainMenu).GetField("timerDesktopAlert", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timers.Timer)
                    Assert.Equal(180000.0, timer.Interval)
                    Assert.True(timer.Enabled)
+                   ' A resize keeps what is typed and not saved.
+                   view.txtFirstName.Text = "Rob"
                    view.Width += 1
-                   Assert.Equal("3", view.txtDesktopAlertLooptime.Text)
+                   Assert.Equal({"Rob", "3"}, {view.txtFirstName.Text, view.txtDesktopAlertLooptime.Text})
                    timer.Stop()
                    ClsAppData.DesktopAlertLoopTime = 0
                End Sub)

@@ -34,7 +34,7 @@ Public Class frmAddressTypeView
         dg.DisplayLayout.Bands(0).Columns(0).Hidden = True
         dg.DisplayLayout.Bands(0).Columns(2).Hidden = True
     End Sub
-    Private Sub frmAttachmentTypeView_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmAddressTypeView_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PopulateDG("")
     End Sub
 

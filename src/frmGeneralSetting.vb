@@ -25,7 +25,7 @@ Public Class frmGeneralSetting
 #End Region
 
 #Region "Form Event"
-    Private Sub frmMyAccountSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmGeneralSetting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         InitCbxCompany()
         InitCbxReferTo()

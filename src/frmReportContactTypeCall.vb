@@ -3,7 +3,7 @@ Public Class frmReportContactTypeCall
     ''' <summary>
     ''' No company filter is used here, and any company values already set are left in place.
     ''' </summary>
-    Private Sub frmReportPrinciple_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmReportContactTypeCall_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ApplicationVariables.gCallStartDate = Format(Today.Date, "yyyy-MM-dd 00:00:00") 'Set default date to today for start date time
         ApplicationVariables.gCallEndDate = Format(Today.Date, "yyyy-MM-dd 23:59:59") 'Set default date to today for end date time
 

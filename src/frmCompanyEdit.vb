@@ -382,10 +382,10 @@ Public Class frmCompanyEdit
                                     ' Looked up by column name, unlike the address and contact
                                     ' grids. The value is narrowed through CInt, then widened back
                                     ' to Long.
-                                    Dim contactid As Long = CInt(dgTradingAs.ActiveRow.Cells("CompanyID").Value)
+                                    Dim tradingAsID As Long = CInt(dgTradingAs.ActiveRow.Cells("CompanyID").Value)
                                     Dim blnIsTradeAsFormType As Boolean = True
                                     Dim lngHeadCompanyID As Long = gCompanyID
-                                    Dim lngEditedCompanyID As Long = contactid
+                                    Dim lngEditedCompanyID As Long = tradingAsID
                                     Dim cmbCompany As Infragistics.Win.UltraWinGrid.UltraCombo = Nothing
                                     objFrm = New frmCompanyEdit(blnIsTradeAsFormType, lngHeadCompanyID, lngEditedCompanyID, cmbCompany, FormMode.Edit)
                                     objFrm.ShowDialog()
@@ -607,16 +607,16 @@ Public Class frmCompanyEdit
         If intID = 0 Then
             Exit Sub '--Nothing
         End If
-        Dim dsAddresses As New PhoneMonitoringBF.xCompaniesDataSet
-        Dim daAddresses As New PhoneMonitoringBF.xCompaniesDataAdapter
+        Dim dsCompany As New PhoneMonitoringBF.xCompaniesDataSet
+        Dim daCompany As New PhoneMonitoringBF.xCompaniesDataAdapter
         Try
-            daAddresses.Fill(dsAddresses, CLng(intID))
-            txtCode.Text = CType(dsAddresses.Tables(0).Rows(0).Item(1), String)
-            txtName.Text = CType(dsAddresses.Tables(0).Rows(0).Item(2), String)
-            txtABN.Text = dsAddresses.Tables(0).Rows(0).Item(3).ToString()
-            txtNote.Text = dsAddresses.Tables(0).Rows(0).Item(6).ToString()
-            cmbCoType.Value = dsAddresses.Tables(0).Rows(0).Item(7)
-            txtWebsite.Text = dsAddresses.Tables(0).Rows(0).Item("CompanyWebsite").ToString()
+            daCompany.Fill(dsCompany, CLng(intID))
+            txtCode.Text = CType(dsCompany.Tables(0).Rows(0).Item(1), String)
+            txtName.Text = CType(dsCompany.Tables(0).Rows(0).Item(2), String)
+            txtABN.Text = dsCompany.Tables(0).Rows(0).Item(3).ToString()
+            txtNote.Text = dsCompany.Tables(0).Rows(0).Item(6).ToString()
+            cmbCoType.Value = dsCompany.Tables(0).Rows(0).Item(7)
+            txtWebsite.Text = dsCompany.Tables(0).Rows(0).Item("CompanyWebsite").ToString()
 
         Catch ex As Exception
             MessageBox.Show("Error PopulateForm" & ex.Message)

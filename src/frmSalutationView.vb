@@ -80,14 +80,14 @@ Public Class frmSalutationView
                 Dim salutationID As Object = MsgBox("Are you sure you want to delete user?", vbOKCancel, "Deleting User")
                 Select Case salutationID
                     Case vbOK
-                        Dim customerDS As New PhoneMonitoringBF.xSalutationDataSet
-                        Dim customerAdapter As New PhoneMonitoringBF.xSalutationDataAdapter
+                        Dim salutationDS As New PhoneMonitoringBF.xSalutationDataSet
+                        Dim salutationAdapter As New PhoneMonitoringBF.xSalutationDataAdapter
                         If dg.ActiveRow Is Nothing Then Exit Select
                         salutationID = dg.ActiveRow.Cells(0).Value
                         Try
-                            customerAdapter.Fill(customerDS, salutationID)
-                            customerDS.xSalutation(0).Delete()
-                            customerAdapter.Update(customerDS)
+                            salutationAdapter.Fill(salutationDS, salutationID)
+                            salutationDS.xSalutation(0).Delete()
+                            salutationAdapter.Update(salutationDS)
                         Catch ex As Exception
                             MsgBox("Unable to delete salutation: " & ex.Message, vbOKOnly, "Deleting User")
                         End Try

@@ -148,20 +148,11 @@ Public Class frmCompanyEdit
                                 ' Branch for a new top-level company: no current company, no
                                 ' edited id, and not trading-as.
                                 If gCompanyID = 0 And lngEditedCompanyID = 0 And Not blnIsTradingAsType Then
-                                    ' Any code containing "default" in any case, including the
-                                    ' untouched "[Default]", is replaced by the name plus the type
-                                    ' text. Name "North Depot" with type "Branch" gives the code
-                                    ' "North Depot Branch".
-                                    If txtCode.Text.ToLower.Contains("default") Then
-                                        ' Inserts pass the type's display text from
-                                        ' cmbCoType.Text, while the updates below pass the numeric
-                                        ' id from cmbCoType.Value.
-                                        blnCompanyOK = clsDatabaseFunctions.CompanyInsert(txtName.Text & " " & cmbCoType.Text, _
-                                                    txtName.Text, txtABN.Text, True, txtNote.Text, cmbCoType.Text, txtWebsite.Text, gCompanyID)
-                                    Else
-                                        blnCompanyOK = clsDatabaseFunctions.CompanyInsert(txtCode.Text, txtName.Text, _
-                                            txtABN.Text, True, txtNote.Text, cmbCoType.Text, txtWebsite.Text, gCompanyID)
-                                    End If
+                                    ' Inserts pass the type's display text from cmbCoType.Text,
+                                    ' while the updates below pass the numeric id from
+                                    ' cmbCoType.Value.
+                                    blnCompanyOK = clsDatabaseFunctions.CompanyInsert(GetSaveCode(), txtName.Text, _
+                                        txtABN.Text, True, txtNote.Text, cmbCoType.Text, txtWebsite.Text, gCompanyID)
                                     If blnCompanyOK Then
                                         lblMsg.Text = "Company Saved."
                                         mode = FormMode.Edit
@@ -173,13 +164,8 @@ Public Class frmCompanyEdit
                                     ' while this child form is open. Testing gCompanyID first
                                     ' would write the trading-as fields over the head company.
                                     If blnIsTradingAsType And lngEditedCompanyID = 0 Then
-                                        If txtCode.Text.ToLower.Contains("default") Then
-                                            blnCompanyOK = clsDatabaseFunctions.CompanyInsertTradingAs(txtName.Text & " " & cmbCoType.Text, _
-                                                        txtName.Text, txtABN.Text, True, txtNote.Text, cmbCoType.Text, txtWebsite.Text, lngHeadCompanyID, lngEditedCompanyID)
-                                        Else
-                                            blnCompanyOK = clsDatabaseFunctions.CompanyInsertTradingAs(txtCode.Text, txtName.Text, _
-                                                txtABN.Text, True, txtNote.Text, cmbCoType.Text, txtWebsite.Text, lngHeadCompanyID, lngEditedCompanyID)
-                                        End If
+                                        blnCompanyOK = clsDatabaseFunctions.CompanyInsertTradingAs(GetSaveCode(), txtName.Text, _
+                                            txtABN.Text, True, txtNote.Text, cmbCoType.Text, txtWebsite.Text, lngHeadCompanyID, lngEditedCompanyID)
 
                                         ' This runs only when a caller combo was supplied. It
                                         ' rebinds the combo to the head company's trading-as list,
@@ -589,6 +575,11 @@ Public Class frmCompanyEdit
         End Try
     End Function
 
+    ''' <summary>
+    ''' The code an insert stores. Any code containing "default" in any case, including the
+    ''' untouched "[Default]", is replaced by the name plus the type text: name "North Depot" with
+    ''' type "Branch" gives the code "North Depot Branch".
+    ''' </summary>
     Private Function GetSaveCode() As String
         If txtCode.Text.ToLower.Contains("default") Then
             Return txtName.Text & " " & cmbCoType.Text

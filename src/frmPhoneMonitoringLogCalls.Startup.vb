@@ -97,16 +97,15 @@ Partial Public Class frmPhoneMonitoringLogCalls
             InitCallStatus()
             InitCbxReferTo()
             InitDefaultValue()
-            ' The time is passed through text in day/month/year, 12-hour form, so seconds are dropped; a
-            ' call at 14:05:37 shows as 02:05 PM.
-            dtpTimeOfCall.Value = DateTime.ParseExact(DateTime.Now.ToString("dd/MM/yy hh:mm tt", System.Globalization.CultureInfo.InvariantCulture), "dd/MM/yy hh:mm tt", System.Globalization.CultureInfo.InvariantCulture)
+            ' Seconds are dropped: a call at 14:05:37 shows as 02:05 PM.
+            dtpTimeOfCall.Value = ToTheMinute(DateTime.Now)
             ' These run after the defaults and the current time, so a stored call's values replace
             ' them.
             If mode = FormMode.Edit Then
                 cbxCustomerContactName.Value = callCurrent.ContactID
                 txtCallNotes.Text = callCurrent.CallNotes
                 txtInquiry.Text = callCurrent.CallEnquiry
-                dtpTimeOfCall.Value = DateTime.ParseExact(callCurrent.CallDate.ToString("dd/MM/yy hh:mm tt", System.Globalization.CultureInfo.InvariantCulture), "dd/MM/yy hh:mm tt", System.Globalization.CultureInfo.InvariantCulture)
+                dtpTimeOfCall.Value = ToTheMinute(callCurrent.CallDate)
                 txtFaxNo.Text = callCurrent.CallContactFax
                 txtTeleNo.Text = callCurrent.CallContactPhone
                 txtEmail.Text = callCurrent.CallContactEmail
@@ -118,6 +117,10 @@ Partial Public Class frmPhoneMonitoringLogCalls
             clsGeneralMethods.WriteToLogFile("InitFormDataLogCall", ex.Message)
         End Try
     End Sub
+
+    Private Shared Function ToTheMinute(ByVal d As Date) As Date
+        Return New Date(d.Year, d.Month, d.Day, d.Hour, d.Minute, 0)
+    End Function
 
 #End Region
 

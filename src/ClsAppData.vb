@@ -46,12 +46,8 @@ Public Class ClsAppData
     End Property
 
     Public Shared Sub RemoveDefaultCompanyTradeAsLinkID()
-        Try
-            ' Zero is written as the "no default" marker, and any failure here is passed to the caller.
-            WriteAppSettingKey("DefaultCompanyTradeAsLinkID", "0")
-        Catch ex As Exception
-            Throw
-        End Try
+        ' Zero is written as the "no default" marker, and any failure here is passed to the caller.
+        WriteAppSettingKey("DefaultCompanyTradeAsLinkID", "0")
     End Sub
 
     Public Shared Property DefaultReferToID() As Long

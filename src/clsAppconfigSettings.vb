@@ -34,30 +34,23 @@ Public Class clsAppconfigSettings
         Dim appSettingsNode As XmlNode = xmlDoc.SelectSingleNode("//appSettings")
         Dim keyNode As XmlElement
 
-        ' This throw is outside the Try, so the caller receives it. Errors after this point are
-        ' passed on to the caller as well.
+        ' Every error, this one included, reaches the caller.
         If (appSettingsNode Is Nothing) Then Throw New InvalidOperationException("appSettings section not found in config file.")
 
-        Try
+        ' An existing entry is updated in place, and otherwise a new add element is appended.
+        ' Either way, one entry per key results.
+        keyNode = CType(appSettingsNode.SelectSingleNode(String.Format("add[@key='{0}']", key)), XmlElement)
 
-            ' An existing entry is updated in place, and otherwise a new add element is appended.
-            ' Either way, one entry per key results.
-            keyNode = CType(appSettingsNode.SelectSingleNode(String.Format("add[@key='{0}']", key)), XmlElement)
+        If (keyNode IsNot Nothing) Then
+            keyNode.SetAttribute("value", value)
+        Else
+            keyNode = xmlDoc.CreateElement("add")
+            keyNode.SetAttribute("key", key)
+            keyNode.SetAttribute("value", value)
+            appSettingsNode.AppendChild(keyNode)
+        End If
 
-            If (keyNode IsNot Nothing) Then
-                keyNode.SetAttribute("value", value)
-            Else
-                keyNode = xmlDoc.CreateElement("add")
-                keyNode.SetAttribute("key", key)
-                keyNode.SetAttribute("value", value)
-                appSettingsNode.AppendChild(keyNode)
-            End If
-
-            xmlDoc.Save(getConfigFilePath)
-
-        Catch ex As Exception
-            Throw
-        End Try
+        xmlDoc.Save(getConfigFilePath)
 
     End Sub
 
@@ -70,18 +63,13 @@ Public Class clsAppconfigSettings
         Dim xmlDoc As XmlDocument = loadConfigDocument()
         Dim appSettingsNode As XmlNode = xmlDoc.SelectSingleNode("//appSettings")
 
-        Try
-            If (appSettingsNode Is Nothing) Then Throw New InvalidOperationException("appSettings section not found in config file.")
+        If (appSettingsNode Is Nothing) Then Throw New InvalidOperationException("appSettings section not found in config file.")
 
-            ' An absent key leaves nothing to remove, so the file is left as it is.
-            Dim keyNode As XmlNode = appSettingsNode.SelectSingleNode(String.Format("add[@key='{0}']", key))
-            If keyNode Is Nothing Then Exit Sub
-            appSettingsNode.RemoveChild(keyNode)
-            xmlDoc.Save(getConfigFilePath)
-
-        Catch ex As Exception
-            Throw
-        End Try
+        ' An absent key leaves nothing to remove, so the file is left as it is.
+        Dim keyNode As XmlNode = appSettingsNode.SelectSingleNode(String.Format("add[@key='{0}']", key))
+        If keyNode Is Nothing Then Exit Sub
+        appSettingsNode.RemoveChild(keyNode)
+        xmlDoc.Save(getConfigFilePath)
 
     End Sub
 

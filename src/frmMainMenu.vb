@@ -66,7 +66,8 @@ Public Class frmMainMenu
 
             ' The timer is made even with a zero loop time, so that a loop time saved later in My
             ' Account reaches it: ToggleDesktopAlertThread sets the interval (a zero one throws and
-            ' is logged) before it starts the timer.
+            ' is logged) before it starts the timer. A re-login disposes the previous user's timer.
+            If timerDesktopAlert IsNot Nothing Then timerDesktopAlert.Dispose()
             timerDesktopAlert = New Timers.Timer
             AddHandler timerDesktopAlert.Elapsed, New System.Timers.ElapsedEventHandler(AddressOf OnTimedDesktopAlert)
             ' The timer is created stopped. Whether it starts depends on the user's alert
@@ -198,11 +199,12 @@ Public Class frmMainMenu
 #Region "FORM SIZE AND CLOSING EVENTS"
 #Region "ON FORM CLOSING EVENT"
     ''' <summary>
-    ''' Every close request is cancelled and turned into a minimise, which OnResize then sends to
-    ''' the tray. MyBase.OnFormClosing is never called, so the FormClosing event never fires for
-    ''' this form.
+    ''' Every close request but a Windows logoff or shutdown is cancelled and turned into a minimise,
+    ''' which OnResize then sends to the tray. MyBase.OnFormClosing is never called, so the
+    ''' FormClosing event never fires for this form.
     ''' </summary>
     Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
+        If e.CloseReason = CloseReason.WindowsShutDown Then Return
         e.Cancel = True
         Me.WindowState = FormWindowState.Minimized
     End Sub

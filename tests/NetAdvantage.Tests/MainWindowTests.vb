@@ -36,6 +36,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub StartShowsTheMainWindowWithTheCallListClosingKeepsItAndExitAsksFirst()
         Dim groupsShown As String = Nothing, view As Form = Nothing, openAfterClose As Boolean, openAfterNo As Boolean
+        Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
         LoginAs("admin", "admin")
         Ui.OnShown(Of frmMainMenu)(Sub(m) m.BeginInvoke(Sub()
                                                             groupsShown = Groups(m)
@@ -46,6 +47,8 @@ Public Class MainWindowTests
                                                             Ui.Answers.Enqueue(DialogResult.No)
                                                             m.ExitToolStripMenuItem.PerformClick()
                                                             openAfterNo = Not m.IsDisposed
+                                                            ' A Windows logoff or shutdown is not held up.
+                                                            Ui.Invoke(m, "OnFormClosing", shutdown)
                                                             m.ExitToolStripMenuItem.PerformClick()
                                                         End Sub))
         Ui.Run(Sub() Ui.Invoke(GetType(mdlStartUp), "Main"))
@@ -53,6 +56,7 @@ Public Class MainWindowTests
         Assert.IsType(Of frmPhoneCallList)(view)
         Assert.True(openAfterClose)
         Assert.True(openAfterNo)
+        Assert.False(shutdown.Cancel)
         Assert.Equal({"Are you sure to exit this application?", "Are you sure to exit this application?"}, Ui.Messages)
     End Sub
 
@@ -60,10 +64,19 @@ Public Class MainWindowTests
     Public Sub LogoutFromBothMenusLogsInAnotherUserWithTheirGroupsAndAFailedLoginEnds()
         clsDatabaseFunctions.UserInsert("general", "g", True, 2, "Gen", "User", "g@localhost")
         clsDatabaseFunctions.UserInsert("guest", "h", True, 3, "Guest", "User", "h@localhost")
+        Dim info = clsDatabaseFunctions.GetUserInfo(1)
+        clsDatabaseFunctions.UserInfoUpdate(info.UserInfoEmail, False, 1, info.UserInfoID, info.UserInfoFirstName, "", True, 1)
+        ClsAppData.DesktopAlertLoopTime = 1
+        Dim alertTimer = Function() CType(GetType(frmMainMenu).GetField("timerDesktopAlert", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), Timers.Timer)
         Ui.Run(Sub()
                    Dim m = Open(1)
+                   Dim adminTimer = alertTimer()
+                   Assert.True(adminTimer.Enabled)
                    LoginAs("general", "g")
                    m.LogoutToolStripMenuItem.PerformClick()
+                   ClsAppData.DesktopAlertLoopTime = 0
+                   ' The admin's alerts stop with the admin's session; general has them off.
+                   Assert.False(adminTimer.Enabled OrElse alertTimer().Enabled)
                    Assert.Equal("general", ApplicationVariables.CurrentUser.UserName)
                    Assert.Equal("Reports Contacts Messages Calls MyAccount Settings", Groups(m))
                    Assert.IsType(Of frmPhoneCallList)(View(m))

@@ -307,9 +307,10 @@ Public Class frmQuickAddCustomer
                 ' inserted or found above, taking the first row.
                 If m_lngCompanyID = 0 Then
                     dtsMaster = clsDatabaseFunctions.GetCompanyByCodeName(strCompanyCode, "")
-                    If Not dtsMaster Is Nothing Then
+                    If dtsMaster.Tables(0).Rows.Count > 0 Then
                         m_lngCompanyID = CLng(dtsMaster.Tables(0).Rows(0).Item("CompanyID").ToString)
                     Else
+                        MsgBox("Error! Customer and Contact not saved.")
                         txtCode.SelectAll()
                         Exit Sub
                     End If

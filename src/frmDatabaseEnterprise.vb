@@ -65,13 +65,13 @@ Public Class frmDatabaseEnterprise
         Try
             mySrv.LoginTimeout = 10
             mySrv.LoginSecure = True
+            cmbDatabaseNames.Items.Clear()
             mySrv.Connect(cmbServerNames.Text)
 
             Dim DB As SQLDMO.Database
             For Each DB In mySrv.Databases
                 ' Only user databases are offered; system databases are skipped.
                 If Not DB.SystemObject Then
-                    ' Names are added to whatever the list already holds.
                     cmbDatabaseNames.Items.Add(DB.Name)
                 End If
             Next DB

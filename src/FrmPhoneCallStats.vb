@@ -23,7 +23,7 @@ Public Class FrmPhoneCallStats
     End Sub
 
     ''' <summary>
-    ''' frmParent must be set before Load runs, and only the New(frm) constructor sets it.
+    ''' Only the New(frm) constructor sets frmParent; without it the form keeps its designer size.
     ''' </summary>
     Private Sub FrmPhoneCallStats_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         'set the datasource
@@ -36,6 +36,7 @@ Public Class FrmPhoneCallStats
         gridNav.MyGrid = dgCall
 
         'size this form to the parent form size
+        If frmParent Is Nothing Then Return
         If frmParent.WindowState = FormWindowState.Maximized Then       'if the parent form is maximized, this form should be too
             Me.WindowState = FormWindowState.Maximized
             ' dgCall is anchored on all sides, so growing the group box stretches the grid, and

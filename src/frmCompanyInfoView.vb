@@ -170,7 +170,7 @@ Public Class frmCompanyInfoView
                         Catch ex As Exception
                             gContactID = 0
                         End Try
-                        Dim frm As New frmContactEdit(frmContactEdit.FormMode.Create)
+                        Dim frm As New frmContactEdit(frmContactEdit.FormMode.Edit)
                         frm.ShowDialog()
                         PopulateContactGrid(gCompanyID)
                     Case "Delete"
